@@ -398,8 +398,8 @@ Public Class frm勘定科目
         End If
 
         ' 大分類必須チェック
-        If Not IsDBNull(dt(e.RowIndex)(1)) Then
-            If dt(e.RowIndex)(1).ToString() = "" Then
+        If Not IsDBNull(dt.Rows(e.RowIndex)(1)) Then
+            If dt.Rows(e.RowIndex)(1).ToString() = "" Then
                 Exit Sub
             End If
         Else
@@ -407,8 +407,8 @@ Public Class frm勘定科目
         End If
 
         ' 中分類必須チェック
-        If Not IsDBNull(dt(e.RowIndex)(2)) Then
-            If dt(e.RowIndex)(2).ToString() = "" Then
+        If Not IsDBNull(dt.Rows(e.RowIndex)(2)) Then
+            If dt.Rows(e.RowIndex)(2).ToString() = "" Then
                 Exit Sub
             End If
         Else
@@ -416,8 +416,8 @@ Public Class frm勘定科目
         End If
 
         ' 小分類必須チェック
-        If Not IsDBNull(dt(e.RowIndex)(3)) Then
-            If dt(e.RowIndex)(3).ToString() = "" Then
+        If Not IsDBNull(dt.Rows(e.RowIndex)(3)) Then
+            If dt.Rows(e.RowIndex)(3).ToString() = "" Then
                 Exit Sub
             End If
         Else
@@ -425,8 +425,8 @@ Public Class frm勘定科目
         End If
 
         ' 科目名称必須チェック
-        If Not IsDBNull(dt(e.RowIndex)(5)) Then
-            If dt(e.RowIndex)(5).ToString() = "" Then
+        If Not IsDBNull(dt.Rows(e.RowIndex)(5)) Then
+            If dt.Rows(e.RowIndex)(5).ToString() = "" Then
                 Exit Sub
             End If
         Else

@@ -10,6 +10,7 @@ Partial Public Class frm初期設定
     Private components As System.ComponentModel.IContainer
 
     Public intTAB As Integer = 0
+    Public intKamokuIndex As Integer
     Private strZigyouZaisan As String = "事業財産"
     Private _tabIndex As Integer = -1
     Private strShisan As String = "[資産]"

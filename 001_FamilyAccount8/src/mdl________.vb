@@ -16,6 +16,28 @@ Public Class 伝票
 	Public 期末 As Boolean
 	Public 伝票登録日 As Date
 
+	'伝票IDの伝票をデータベースから読み込む
+	Public Sub New(ByVal 伝票ID As Integer)
+		Dim cmd As New OleDbCommand("SELECT * FROM T_伝票 WHERE 伝票ID=@伝票ID AND ユーザID=@ユーザID", cn)
+		Dim dt As New DataTable
+		cmd.Parameters.Add("@伝票ID", OleDbType.Integer).Value = 伝票ID
+		cmd.Parameters.Add("@ユーザID", OleDbType.Integer).Value = frmMDIParent.giUserID
+		Call New OleDbDataAdapter(cmd).Fill(dt)
+		With dt.Rows(0)
+			Me.伝票ID = 伝票ID
+			日付 = .Item("伝票日付")
+			借方勘定科目ID = .Item("借方勘定科目ID").ToString
+			借方補助科目ID = .Item("借方補助科目ID").ToString
+			貸方勘定科目ID = .Item("貸方勘定科目ID").ToString
+			貸方補助科目ID = .Item("貸方補助科目ID").ToString
+			金額 = .Item("金額")
+			摘要 = .Item("摘要").ToString
+			期初 = .Item("期初")
+			期末 = .Item("期末")
+			伝票登録日 = .Item("伝票登録日")
+		End With
+	End Sub
+
 	'伝票データをデータベースに保存する
 	Public Sub 保存(ByVal 日付 As Date, ByVal 借方勘定科目ID As String, ByVal 借方補助科目ID As String, ByVal 貸方勘定科目ID As String, ByVal 貸方補助科目ID As String, ByVal 金額 As Long, ByVal 摘要 As String, Optional ByVal 期初 As Boolean = False, Optional ByVal 期末 As Boolean = False)
 		Dim cmd As OleDbCommand

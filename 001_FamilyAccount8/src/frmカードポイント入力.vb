@@ -1,0 +1,4 @@
+Public Class frmカードポイント入力
+
+
+End Class

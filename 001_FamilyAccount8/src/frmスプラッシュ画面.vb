@@ -1,0 +1,4 @@
+Public Class frmスプラッシュ画面
+
+
+End Class

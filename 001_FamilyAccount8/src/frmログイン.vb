@@ -1,0 +1,4 @@
+Public Class frmログイン
+
+
+End Class

@@ -1,0 +1,4 @@
+Public Class frm初期設定_BSPL
+
+
+End Class

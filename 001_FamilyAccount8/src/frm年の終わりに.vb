@@ -1,0 +1,4 @@
+Public Class frm年の終わりに
+
+
+End Class

@@ -17,11 +17,62 @@ Partial Class AboutBox
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
+        Me.LabelProductName = New System.Windows.Forms.Label()
+        Me.LabelVersion = New System.Windows.Forms.Label()
+        Me.OKButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'LabelProductName
+        '
+        Me.LabelProductName.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.LabelProductName.Location = New System.Drawing.Point(12, 15)
+        Me.LabelProductName.Name = "LabelProductName"
+        Me.LabelProductName.Size = New System.Drawing.Size(300, 23)
+        Me.LabelProductName.TabIndex = 0
+        Me.LabelProductName.Text = "家庭決算書"
+        '
+        'LabelVersion
+        '
+        Me.LabelVersion.Location = New System.Drawing.Point(12, 45)
+        Me.LabelVersion.Name = "LabelVersion"
+        Me.LabelVersion.Size = New System.Drawing.Size(300, 23)
+        Me.LabelVersion.TabIndex = 1
+        Me.LabelVersion.Text = "バージョン"
+        '
+        'OKButton
+        '
+        Me.OKButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.OKButton.Location = New System.Drawing.Point(212, 80)
+        Me.OKButton.Name = "OKButton"
+        Me.OKButton.Size = New System.Drawing.Size(100, 23)
+        Me.OKButton.TabIndex = 2
+        Me.OKButton.Text = "OK"
+        Me.OKButton.UseVisualStyleBackColor = True
+        '
+        'AboutBox
+        '
+        Me.AcceptButton = Me.OKButton
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.OKButton
+        Me.ClientSize = New System.Drawing.Size(324, 115)
+        Me.Controls.Add(Me.OKButton)
+        Me.Controls.Add(Me.LabelVersion)
+        Me.Controls.Add(Me.LabelProductName)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
         Me.Name = "AboutBox"
+        Me.Text = "バージョン情報"
         Me.ResumeLayout(False)
+
     End Sub
+    Friend WithEvents LabelProductName As System.Windows.Forms.Label
+    Friend WithEvents LabelVersion As System.Windows.Forms.Label
+    Friend WithEvents OKButton As System.Windows.Forms.Button
 End Class

@@ -13,6 +13,11 @@ Public Class ライセンス認証
     ''' Must agree with ProgressBar1.Maximum and the 90 days stated in RichTextBox1 in the designer.
     ''' </summary>
     Private Const CNS_SHIYO_KIKAN As Long = 90	'試用期間(日）
+    ''' <summary>
+    ''' Set where Application.Exit is called. Under Mono that call does not stop a start still in
+    ''' OnInitialize, so MyApplication ends the start itself when this is set.
+    ''' </summary>
+    Friend bln終了 As Boolean = False
 
     Public Const CNS_STANDARD As String = "STANDARD"
     Public Const CNS_FAMILY As String = "FAMILY"
@@ -35,6 +40,7 @@ Public Class ライセンス認証
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         'キャンセルボタン押下時
+        bln終了 = True
         Application.Exit()
     End Sub
 
@@ -43,6 +49,7 @@ Public Class ライセンス認証
         ' what keeps a valid trial from ending the program; a user close with an expired trial
         ' exits.
         If e.CloseReason = CloseReason.UserClosing And Not bln試用可 Then
+            bln終了 = True
             Application.Exit()	'閉じるボタン押下時
         End If
     End Sub

@@ -48,16 +48,17 @@ Partial Public Class frmMDIParent
     End Sub
 
     Private Sub frmMDIParent_MdiChildActivate(sender As Object, e As EventArgs) Handles Me.MdiChildActivate
-        ' When the last child closes, ActiveMdiChild is Nothing and both menu items keep whatever
-        ' Enabled state they last had.
+        ' When the last child closes, ActiveMdiChild is Nothing and both menu items are disabled.
         If ActiveMdiChild Is Nothing Then
+            ToolStripMenuItem4.Enabled = False
+            ToolStripMenuItem5.Enabled = False
             Exit Sub
         End If
 
         ' Compares against the My.Forms backing fields rather than the default-instance
         ' properties, so this check never creates a form just to test it. Item 4 (CSV export) is
-        ' enabled only for the statement and daily detail windows.
-        If ActiveMdiChild Is My.Forms.m_frm家庭決算書 Or ActiveMdiChild Is My.Forms.m_frm科目日別明細 Then
+        ' enabled only for the statement, daily detail and year-end windows.
+        If ActiveMdiChild Is My.Forms.m_frm家庭決算書 Or ActiveMdiChild Is My.Forms.m_frm科目日別明細 Or ActiveMdiChild Is My.Forms.m_frm年の終わりに Then
             ToolStripMenuItem4.Enabled = True
         Else
             ToolStripMenuItem4.Enabled = False
@@ -193,13 +194,24 @@ Partial Public Class frmMDIParent
 
     End Sub
 
-    Private Sub tbBunsekiHelp_Click(sender As Object, e As EventArgs) Handles tbsKeieiBunsekiHelp.Click, 家庭の経営分析ToolStripMenuItem.Click
+    Private Sub tbBunsekiHelp_Click(sender As Object, e As EventArgs) Handles tbsKeieiBunsekiHelp.Click
         Try
             gsubOpenPDFFile("\document\事例\", My.Settings.JIREI_KEIEI_BUNSEKI_PDF_FILE_NAME)
         Catch ex As Exception
             MessageBox.Show("次のエラーが発生しました。：" + ex.Message, "家庭決算書", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
+    End Sub
+
+    Private Sub 家庭の経営分析ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 家庭の経営分析ToolStripMenuItem.Click
+        If frm家庭の経営分析.Visible Then
+            frm家庭の経営分析.BringToFront()
+        Else
+            frm家庭の経営分析.StartPosition = FormStartPosition.Manual
+            frm家庭の経営分析.Location = GetPosition()
+            frm家庭の経営分析.MdiParent = Me
+            frm家庭の経営分析.Show()
+        End If
     End Sub
 
     Private Sub tsbKaisetsu1_Click(sender As Object, e As EventArgs) Handles tsbKaisetsu1.Click

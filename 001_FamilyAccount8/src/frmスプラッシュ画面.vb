@@ -1,4 +1,3 @@
 Public Class frmスプラッシュ画面
 
-
 End Class

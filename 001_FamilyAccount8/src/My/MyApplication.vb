@@ -54,8 +54,12 @@ Namespace My
             ' Reads the license again because the license dialog may have changed it. If this read
             ' fails, neither the login nor the user ID is set.
             If My.Forms.ライセンス認証.gFncGetYearLicense(My.Settings.STR_KIJYUN_NEN, strKeyWord1, strKeyWord2, strKeyWord3, strKeyWord4, strLicense) Then
+                ' キャンセル, or closing once the trial has ended, called Application.Exit, which does not
+                ' stop the start here under Mono: the start ends, unless a key has been registered.
+                If My.Forms.ライセンス認証.bln終了 AndAlso strLicense = "0" Then Return False
                 If My.Settings.STR_VERSION = "FAMILY" Then
-                    showLogin()
+                    ' The login sets the user; cancelling it ends the program.
+                    If showLogin() <> DialogResult.OK Then Return False
                 ElseIf My.Settings.STR_VERSION = "STANDARD" Or My.Settings.STR_VERSION = "PRIVATE" Or My.Settings.STR_VERSION = "KOZINZIGYOUNUSHI" Then
                     '管理ユーザが作成されていない場合は、管理ユーザを作成します。(個人は管理ユーザがいりません。)
                     If mdl基本モジュール.GetUserCount() = 0 AndAlso mdl基本モジュール.GetHojoUserCount("1") = 0 Then
@@ -81,10 +85,10 @@ Namespace My
             My.Forms.ライセンス認証.ShowDialog()
         End Sub
 
-        Private Sub showLogin()
+        Private Function showLogin() As DialogResult
             My.Forms.frmログイン.StartPosition = FormStartPosition.CenterScreen
-            My.Forms.frmログイン.ShowDialog()
-        End Sub
+            Return My.Forms.frmログイン.ShowDialog()
+        End Function
 
         'accessファイルに接続
         Private Sub mdbConnection()

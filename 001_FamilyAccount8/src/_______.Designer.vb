@@ -144,7 +144,7 @@ Partial Class ライセンス認証
         Me.ProgressBar1.Maximum = 90
         Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Size = New System.Drawing.Size(228, 18)
-        Me.ProgressBar1.Style = System.Windows.Forms.ProgressBarStyle.Marquee
+        Me.ProgressBar1.Style = System.Windows.Forms.ProgressBarStyle.Blocks
         Me.ProgressBar1.TabIndex = 0
         '
         'Label1

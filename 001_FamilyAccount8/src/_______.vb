@@ -15,9 +15,10 @@ Public Class ライセンス認証
     Private Const CNS_SHIYO_KIKAN As Long = 90	'試用期間(日）
     ''' <summary>
     ''' Set where Application.Exit is called. Under Mono that call does not stop a start still in
-    ''' OnInitialize, so MyApplication ends the start itself when this is set.
+    ''' OnInitialize, so MyApplication ends the start itself when this is set. Shared, because
+    ''' Application.Exit may dispose the default instance that set it.
     ''' </summary>
-    Friend bln終了 As Boolean = False
+    Friend Shared bln終了 As Boolean = False
 
     Public Const CNS_STANDARD As String = "STANDARD"
     Public Const CNS_FAMILY As String = "FAMILY"

@@ -58,6 +58,7 @@ Partial Class frmスプラッシュ画面
         Me.Name = "frmスプラッシュ画面"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.TopMost = True
         Me.ResumeLayout(False)
 
     End Sub

@@ -56,7 +56,7 @@ Namespace My
             If My.Forms.ライセンス認証.gFncGetYearLicense(My.Settings.STR_KIJYUN_NEN, strKeyWord1, strKeyWord2, strKeyWord3, strKeyWord4, strLicense) Then
                 ' キャンセル, or closing once the trial has ended, called Application.Exit, which does not
                 ' stop the start here under Mono: the start ends, unless a key has been registered.
-                If My.Forms.ライセンス認証.bln終了 AndAlso strLicense = "0" Then Return False
+                If ライセンス認証.bln終了 AndAlso strLicense = "0" Then Return False
                 If My.Settings.STR_VERSION = "FAMILY" Then
                     ' The login sets the user; cancelling it ends the program.
                     If showLogin() <> DialogResult.OK Then Return False

@@ -1,8 +1,7 @@
 Public Class AboutBox
 
     Private Sub AboutBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        'メイン画面の表題(版と年)とアセンブリのバージョンを表示する
-        Me.LabelProductName.Text = Me.MdiParent.Text
+        'アセンブリのバージョンを表示する
         Me.LabelVersion.Text = "バージョン " & My.Application.Info.Version.ToString
     End Sub
 

@@ -120,7 +120,7 @@ Partial Class frmログイン
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.btnCancel
-        Me.ClientSize = New System.Drawing.Size(244, 198)
+        Me.ClientSize = New System.Drawing.Size(244, 210)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnChgPW)
         Me.Controls.Add(Me.btnRegist)
@@ -133,7 +133,7 @@ Partial Class frmログイン
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "frmログイン"
-        Me.Text = "家庭決算書(ファミリー版) ログイン"
+        Me.Text = "ログイン"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

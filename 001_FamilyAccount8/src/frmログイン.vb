@@ -35,6 +35,7 @@ Public Class frmログイン
         If row("パスワード").ToString <> txtPassword.Text Then
             lblMsg.Text = "パスワードが違います。"
             txtPassword.Text = ""
+            txtPassword.Focus()
             Exit Sub
         End If
 
@@ -45,6 +46,7 @@ Public Class frmログイン
 
     Private Sub btnRegist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRegist.Click
         Dim frmShow As frmRegistUser = New frmRegistUser
+        frmShow.StartPosition = FormStartPosition.CenterParent
         frmShow.ShowDialog(Me)
         frmShow.Dispose()
         LoadUser()
@@ -60,6 +62,7 @@ Public Class frmログイン
         frmShow.USER_ID = row("ユーザID").ToString
         frmShow.OLD_PW = row("パスワード").ToString
         frmShow.lblUserName.Text = row("ユーザ名").ToString
+        frmShow.StartPosition = FormStartPosition.CenterParent
         frmShow.ShowDialog(Me)
         frmShow.Dispose()
         LoadUser()

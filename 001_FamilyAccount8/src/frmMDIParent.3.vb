@@ -85,30 +85,34 @@ Partial Public Class frmMDIParent
     End Sub
 
     Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem6.Click, ToolStripButton2.Click
-        ' Option Compare Text makes this comparison case-insensitive, so any casing of the edition
-        ' string selects the sole proprietor branch.
-        If My.Settings.STR_VERSION = CNS_KOZINZIGYONUSHI Then
-            ' The edition decides both the folder and which settings key names the manual. The
-            ' file is checked first so a missing PDF gives a message instead of a launch failure.
-            If File.Exists(Application.StartupPath + "\document\個人事業主版\" + My.Settings.TEBIKI_K_MANUAL) Then
-                Dim info0 As New System.Diagnostics.ProcessStartInfo
-                info0.FileName = Application.StartupPath + "\document\個人事業主版\" + My.Settings.TEBIKI_K_MANUAL '指定したPDFファイルが実行ファイルとして登録される
-                info0.Verb = "open"                                 '動詞openで（個人のバージョンに依存している）プロセスがスタートする
-                System.Diagnostics.Process.Start(info0) 'プロセススタート！（PDF Complete Edit）
+        Try
+            ' Option Compare Text makes this comparison case-insensitive, so any casing of the edition
+            ' string selects the sole proprietor branch.
+            If My.Settings.STR_VERSION = CNS_KOZINZIGYONUSHI Then
+                ' The edition decides both the folder and which settings key names the manual. The
+                ' file is checked first so a missing PDF gives a message instead of a launch failure.
+                If File.Exists(Application.StartupPath + "\document\個人事業主版\" + My.Settings.TEBIKI_K_MANUAL) Then
+                    Dim info0 As New System.Diagnostics.ProcessStartInfo
+                    info0.FileName = Application.StartupPath + "\document\個人事業主版\" + My.Settings.TEBIKI_K_MANUAL '指定したPDFファイルが実行ファイルとして登録される
+                    info0.Verb = "open"                                 '動詞openで（個人のバージョンに依存している）プロセスがスタートする
+                    System.Diagnostics.Process.Start(info0) 'プロセススタート！（PDF Complete Edit）
+                Else
+                    MessageBox.Show("マニュアルPDFが見つかりません。")
+                End If
             Else
-                MessageBox.Show("マニュアルPDFが見つかりません。")
+                ' Household edition manual sits directly under the document folder.
+                If File.Exists(Application.StartupPath + "\document\" + My.Settings.MANUAL_PDF_FILE_NAME) Then
+                    Dim info0 As New System.Diagnostics.ProcessStartInfo
+                    info0.FileName = Application.StartupPath + "\document\" + My.Settings.MANUAL_PDF_FILE_NAME '指定したPDFファイルが実行ファイルとして登録される
+                    info0.Verb = "open"                                 '動詞openで（個人のバージョンに依存している）プロセスがスタートする
+                    System.Diagnostics.Process.Start(info0) 'プロセススタート！（PDF Complete Edit）
+                Else
+                    MessageBox.Show("マニュアルPDFが見つかりません。")
+                End If
             End If
-        Else
-            ' Household edition manual sits directly under the document folder.
-            If File.Exists(Application.StartupPath + "\document\" + My.Settings.MANUAL_PDF_FILE_NAME) Then
-                Dim info0 As New System.Diagnostics.ProcessStartInfo
-                info0.FileName = Application.StartupPath + "\document\" + My.Settings.MANUAL_PDF_FILE_NAME '指定したPDFファイルが実行ファイルとして登録される
-                info0.Verb = "open"                                 '動詞openで（個人のバージョンに依存している）プロセスがスタートする
-                System.Diagnostics.Process.Start(info0) 'プロセススタート！（PDF Complete Edit）
-            Else
-                MessageBox.Show("マニュアルPDFが見つかりません。")
-            End If
-        End If
+        Catch ex As Exception
+            MessageBox.Show("次のエラーが発生しました。：" + ex.Message, "家庭決算書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub ToolStripButton1_Click_1(sender As Object, e As EventArgs) Handles tsb家庭決算書QA.Click, 家庭決算書QAToolStripMenuItem.Click

@@ -110,7 +110,7 @@ Partial Public Class frm初期設定
 
 
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
 
         If MessageBox.Show("初期設定をキャンセルします。入力途中のデータは破棄されます。" & vbCrLf & _
                 "よろしいですか？", "確認", _
@@ -209,7 +209,7 @@ Partial Public Class frm初期設定
 
     End Function
 
-    Private Sub btnFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinish.Click
 
         If MessageBox.Show("初期設定入力を終え、はじめの財産対照表を表示します。" & vbCrLf & _
                 "よろしいですか？", "確認", _
@@ -281,6 +281,8 @@ Partial Public Class frm初期設定
                         End If
                         kamokuKubun = dgv(i)(1, j).Value
                         nyuryokuGaku = CInt(dgv(i)(2, j).Value)
+                        biko1 = ""
+                        biko2 = ""
                         If Not IsDBNull(dgv(i)(3, j).Value) And dgv(i)(3, j).Value IsNot Nothing Then
                             biko1 = dgv(i)(3, j).Value.ToString
                         End If
@@ -376,7 +378,7 @@ Partial Public Class frm初期設定
 
             dgv不動産.Rows(index).Cells(0).Value = -1
             dgv不動産.Rows(index).Cells(1).Value = "土地"
-            dgv不動産.Rows(index).Cells(2).Value = "\0"
+            dgv不動産.Rows(index).Cells(2).Value = FormatCurrency(0)
             dgv不動産.Rows(index).Cells(3).Value = ""
             dgv不動産.Rows(index).Cells(4).Value = ""
 
@@ -386,7 +388,7 @@ Partial Public Class frm初期設定
 
             dgv不動産.Rows(index).Cells(0).Value = -1
             dgv不動産.Rows(index).Cells(1).Value = "建物"
-            dgv不動産.Rows(index).Cells(2).Value = "\0"
+            dgv不動産.Rows(index).Cells(2).Value = FormatCurrency(0)
             dgv不動産.Rows(index).Cells(3).Value = ""
             dgv不動産.Rows(index).Cells(4).Value = ""
 
@@ -396,7 +398,7 @@ Partial Public Class frm初期設定
 
             dgv不動産.Rows(index).Cells(0).Value = -1
             dgv不動産.Rows(index).Cells(1).Value = "マンション"
-            dgv不動産.Rows(index).Cells(2).Value = "\0"
+            dgv不動産.Rows(index).Cells(2).Value = FormatCurrency(0)
             dgv不動産.Rows(index).Cells(3).Value = ""
             dgv不動産.Rows(index).Cells(4).Value = ""
 

@@ -338,7 +338,7 @@ Partial Public Class frm初期設定
         ' Pages are matched by caption text. Renaming a page changes whether it is removed here.
         ' These two editions are tested by literal strings, not constants.
         If My.Settings.STR_VERSION = "STANDARD" Or My.Settings.STR_VERSION = "FAMILY" Then
-            For Each objTP As TabPage In TabControl1.TabPages
+            For Each objTP As TabPage In TabControl1.TabPages.Cast(Of TabPage).ToList()
                 intR = TabControl1.TabPages.IndexOf(objTP)
                 If TabControl1.TabPages(intR).Text = "棚卸資産" Or _
                    TabControl1.TabPages(intR).Text = "事業主貸" Or _
@@ -356,7 +356,7 @@ Partial Public Class frm初期設定
         ' The sole-proprietor edition keeps only the business tabs. Every personal-asset and
         ' personal-debt page is removed by caption.
         If My.Settings.STR_VERSION = CNS_KOZINZIGYONUSHI Then
-            For Each objTP As TabPage In TabControl1.TabPages
+            For Each objTP As TabPage In TabControl1.TabPages.Cast(Of TabPage).ToList()
                 intR = TabControl1.TabPages.IndexOf(objTP)
                 If TabControl1.TabPages(intR).Text = "カードポイント" Or _
                    TabControl1.TabPages(intR).Text = "その他預金" Or _
@@ -377,7 +377,7 @@ Partial Public Class frm初期設定
         ' The private edition drops the market-valued asset pages and all business pages. Those
         ' assets are entered under その他資産 instead, as the label text explains.
         If My.Settings.STR_VERSION = CNS_PRIVATE Then
-            For Each objTP As TabPage In TabControl1.TabPages
+            For Each objTP As TabPage In TabControl1.TabPages.Cast(Of TabPage).ToList()
                 intR = TabControl1.TabPages.IndexOf(objTP)
                 If TabControl1.TabPages(intR).Text = "不動産" Or _
                    TabControl1.TabPages(intR).Text = "有価証券" Or _

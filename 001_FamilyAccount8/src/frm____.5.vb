@@ -56,8 +56,7 @@ Public Class 通貨入力テキストボックス
 				Me.Text = FormatCurrency(Me.Text, 0)
 			End If
 		Else
-			' VB strings have no escapes, so this is a backslash followed by 0.
-			Me.Text = "\0"
+			Me.Text = FormatCurrency(0, 0)
 		End If
 	End Sub
 

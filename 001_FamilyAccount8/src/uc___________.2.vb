@@ -182,7 +182,7 @@ Public Class uc補助科目データグリッド
         If e.ColumnIndex = 2 Then
             If Me(e.ColumnIndex, e.RowIndex).FormattedValue = "" Then
                 '空白の場合「\0」を設定
-                Me(e.ColumnIndex, e.RowIndex).Value = "\0"
+                Me(e.ColumnIndex, e.RowIndex).Value = FormatCurrency(0)
             Else
                 '入力後のnumericValueをコンマ編集した値にセットする
                 '「\」付与でもコンマ編集される

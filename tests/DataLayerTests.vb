@@ -1,8 +1,12 @@
+' The tests of every area share the programs' module state (the connection, the user, the working
+' folder), so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The data layer (issue 3): the databases the build makes and the Jet stand-in under them, run
 ''' through the programs' own code on a copy of a built database in a temp folder.
 ''' </summary>
-Public Class DataLayerTests
+Partial Public Class DataLayerTests
     Implements IDisposable
 
     Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "data-" & Path.GetRandomFileName())
@@ -23,9 +27,14 @@ Public Class DataLayerTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        接続を閉じる()
         Environment.CurrentDirectory = 元のフォルダ
         AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
         Directory.Delete(作業フォルダ, True)
+    End Sub
+
+    ''' <summary>Closes the user program's connection (DataLayerTests.Program.vb).</summary>
+    Partial Private Sub 接続を閉じる()
     End Sub
 
     <Fact>

@@ -50,7 +50,7 @@ Namespace Global.System.Data.OleDb
                 If i > 0 AndAlso part.Substring(0, i).Trim.Equals("Data Source", StringComparison.OrdinalIgnoreCase) Then src = part.Substring(i + 1).Trim
             Next
             Dim dir As String = If(TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String), AppDomain.CurrentDomain.BaseDirectory)
-            src = src.Replace("|DataDirectory|", dir.TrimEnd("/"c, "\"c) & "\").Replace("\"c, Path.DirectorySeparatorChar)
+            src = src.Replace("|DataDirectory|", dir.TrimEnd("/"c, "\"c)).Replace("\"c, Path.DirectorySeparatorChar)
             Return Path.GetFullPath(src)
         End Function
 

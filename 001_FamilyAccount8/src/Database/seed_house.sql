@@ -1,3 +1,5 @@
+-- Seed rows of account4.mdb (STANDARD, FAMILY, admin program): the household chart as user 0 (the template copied for
+-- each user). No licence key is shipped: REG_FLG '0', empty keys; the install date is empty until the first start.
 INSERT INTO M_勘定科目 VALUES ('1000','1','資産','流動','現金・預金','現金',0,-1,0,0,NULL,0);
 INSERT INTO M_補助科目 VALUES (0,'00','1000','現金','',0,'',-1,0,0,'','');
 INSERT INTO M_勘定科目 VALUES ('1001','1','資産','流動','現金・預金','電子マネー',-1,-1,0,-1,NULL,0);

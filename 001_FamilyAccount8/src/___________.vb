@@ -144,7 +144,7 @@ Partial Public Class frm初期設定
                     ' A row counts only if it has a name and a numeric amount. CInt rounds to a
                     ' whole number and throws on amounts beyond the Integer range.
                     If dgv(i)(1, j).ToString.Length > 0 And IsNumeric(dgv(i)(2, j).Value) Then
-                        arr.Add(New Object() {dgv(i)(0, j).Value, dgv(i)(1, j).Value, CInt(dgv(i)(2, j).Value), IIf(IsDBNull(dgv(i)(3, j).Value), "", dgv(i)(3, j).Value.ToString), IIf(IsDBNull(dgv(i)(4, j).Value), "", dgv(i)(4, j).Value.ToString)})
+                        arr.Add(New Object() {dgv(i)(0, j).Value, dgv(i)(1, j).Value, CInt(dgv(i)(2, j).Value), Convert.ToString(dgv(i)(3, j).Value), Convert.ToString(dgv(i)(4, j).Value)})
                     End If
                 Next
             Next
@@ -175,7 +175,7 @@ Partial Public Class frm初期設定
             For i = index To indexEnd
                 For j = 0 To dgv(i).Rows.Count - 1
                     If dgv(i)(1, j).ToString.Length > 0 And IsNumeric(dgv(i)(2, j).Value) Then
-                        arr.Add(New Object() {dgv(i)(0, j).Value, dgv(i)(1, j).Value, CInt(dgv(i)(2, j).Value), IIf(IsDBNull(dgv(i)(3, j).Value), "", dgv(i)(3, j).Value.ToString), IIf(IsDBNull(dgv(i)(4, j).Value), "", dgv(i)(4, j).Value.ToString)})
+                        arr.Add(New Object() {dgv(i)(0, j).Value, dgv(i)(1, j).Value, CInt(dgv(i)(2, j).Value), Convert.ToString(dgv(i)(3, j).Value), Convert.ToString(dgv(i)(4, j).Value)})
                     End If
                 Next
             Next
@@ -286,7 +286,7 @@ Partial Public Class frm初期設定
                         If Not IsDBNull(dgv(i)(3, j).Value) And dgv(i)(3, j).Value IsNot Nothing Then
                             biko1 = dgv(i)(3, j).Value.ToString
                         End If
-                        If Not IsDBNull(dgv(i)(4, j).Value) Then
+                        If Not IsDBNull(dgv(i)(4, j).Value) And dgv(i)(4, j).Value IsNot Nothing Then
                             biko2 = dgv(i)(4, j).Value.ToString
                         End If
 

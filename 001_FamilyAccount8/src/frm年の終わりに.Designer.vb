@@ -123,7 +123,6 @@ Partial Class frm年の終わりに
         Me.UcBS2.Name = "UcBS2"
         Me.UcBS2.ReadOnly = True
         Me.UcBS2.RowHeadersVisible = False
-        Me.UcBS2.RowTemplate.Height = 21
         Me.UcBS2.Size = New System.Drawing.Size(344, 516)
         Me.UcBS2.TabIndex = 3
         Me.UcBS2.YosanVisible = False
@@ -166,7 +165,6 @@ Partial Class frm年の終わりに
         Me.UcBS1.Name = "UcBS1"
         Me.UcBS1.ReadOnly = True
         Me.UcBS1.RowHeadersVisible = False
-        Me.UcBS1.RowTemplate.Height = 21
         Me.UcBS1.Size = New System.Drawing.Size(344, 516)
         Me.UcBS1.TabIndex = 4
         Me.UcBS1.YosanVisible = False

@@ -1,0 +1,105 @@
+''' <summary>
+''' 元帳と一覧（issue 9）: 科目日別明細、科目月別残高、仕訳日計表、年の終わりに。組み上がった
+''' account4_Sole.mdb の写しに伝票登録で伝票を入れ、画面のコードで読む。
+''' </summary>
+Public Class LedgerTests
+    Implements IDisposable
+
+    Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "ledger-" & Path.GetRandomFileName())
+    Private ReadOnly 元のフォルダ As String = Environment.CurrentDirectory
+
+    Public Sub New()
+        Directory.CreateDirectory(作業フォルダ)
+        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
+        Dim 構成 As String = Path.GetFileName(Path.GetDirectoryName(出力))
+        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "001_FamilyAccount8", "src", "bin", 構成, "net48", "account4_Sole.mdb"),
+                  Path.Combine(作業フォルダ, "account4_Sole.mdb"))
+        Environment.CurrentDirectory = 作業フォルダ
+        ' 起動時と同じく利用者1を雛形から作る
+        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = "Data Source=account4_Sole.mdb"
+        FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
+        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
+        FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
+        ' 4月: 売上 50,000 入金、仕入 12,000 出金 / 5月: 通信費 2,000 出金、売上 30,000 入金
+        伝票("2026/04/01", "1000", "00", "5001", "00", 50000, "A社売上")
+        伝票("2026/04/10", "4002", "02", "1000", "00", 12000, "仕入")
+        伝票("2026/05/05", "4002", "05", "1000", "00", 2000, "電話代")
+        伝票("2026/05/25", "1000", "00", "5001", "00", 30000, "B社売上")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FamilyAccount8.mdl基本モジュール.cn.Close()
+        Environment.CurrentDirectory = 元のフォルダ
+        Directory.Delete(作業フォルダ, True)
+    End Sub
+
+    Private Sub 伝票(日付 As String, 借方 As String, 借方補助 As String, 貸方 As String, 貸方補助 As String, 金額 As Long, 摘要 As String)
+        FamilyAccount8.mdl伝票モジュール.伝票登録(CDate(日付), 借方, 借方補助, 貸方, 貸方補助, 金額, 摘要)
+    End Sub
+
+    Private Function 列(dgv As DataGridView, c As Integer) As String()
+        Return dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(c).Value)).ToArray
+    End Function
+
+    <Fact>
+    Public Sub 科目日別明細は月の伝票を残高つきで出す()
+        Dim f As FamilyAccount8.frm科目日別明細 = FamilyAccount8.My.MyProject.Forms.frm科目日別明細
+        f.Kamoku = 100000
+        f.Month = "5"
+        f.Show()
+        Assert.Equal({"電話代", "B社売上"}, 列(f.dgv1, 2))
+        Assert.Equal({"0", "30000"}, 列(f.dgv1, 4))
+        Assert.Equal({"2000", "0"}, 列(f.dgv1, 5))
+        ' 4月末の 38,000 から続く
+        Assert.Equal({"36000", "66000"}, 列(f.dgv1, 6))
+        Assert.Equal("現金　5月", f.lblタイトル.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub 科目月別残高は資産を月ごとに積み上げ損益は月ごとに出し明細から日別明細を開く()
+        Dim f As FamilyAccount8.frm科目月別残高 = FamilyAccount8.My.MyProject.Forms.frm科目月別残高
+        f.Show()
+        Dim l As ListBox = f.Uc科目選択リストボックス1
+        Dim 選ぶ = Sub(名称 As String) l.SelectedIndex = Enumerable.Range(0, l.Items.Count).First(Function(i) l.Items(i)("名称").ToString.Trim = 名称)
+        選ぶ("現金")
+        Assert.Equal({"0", "0", "0", "38000", "66000", "66000"}, 列(f.dgv1, 1).Take(6))
+        選ぶ("仕入")
+        Assert.Equal({"0", "0", "0", "12000", "0", "0"}, 列(f.dgv1, 1).Take(6))
+        ' 4月の「明細」をクリックすると補助科目（仕入）の日別明細が開く
+        Dim クリック As New DataGridViewCellMouseEventArgs(2, 3, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgv1, {クリック})
+        Dim 明細 As FamilyAccount8.frm科目日別明細 = FamilyAccount8.My.MyProject.Forms.frm科目日別明細
+        Assert.Equal({"仕入"}, 列(明細.dgv1, 2))
+        Assert.Equal({"12000"}, 列(明細.dgv1, 6))
+        明細.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub 仕訳日計表は月の伝票を並べる()
+        Dim f As FamilyAccount8.frm仕訳日計表 = FamilyAccount8.My.MyProject.Forms.frm仕訳日計表
+        f.Month = 4
+        f.Show()
+        Assert.Equal({"A社売上", "仕入"}, 列(f.dgv1, 6))
+        Assert.Equal({"50000", "12000"}, 列(f.dgv1, 5))
+        f.ListBox1.SelectedIndex = 12
+        Assert.Equal(4, f.dgv1.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub 年の終わりには今年の期末残高を来年度の左右に載せる()
+        Dim f As FamilyAccount8.frm年の終わりに = FamilyAccount8.My.MyProject.Forms.frm年の終わりに
+        f.Show()
+        ' PrtForm_3 は UcBS2 を左（資産）、UcBS1 を右（負債・事業財産）に印刷する
+        Dim 左 = f.UcBS2.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) CStr(r.Cells(2).Value) & CStr(r.Cells(0).Value).Trim, Function(r) r.Cells(1).Value)
+        Dim 右 = f.UcBS1.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) CStr(r.Cells(2).Value) & CStr(r.Cells(0).Value).Trim, Function(r) r.Cells(1).Value)
+        Assert.Equal(66000L, CLng(左("100000現金")))
+        ' 当期の損益 66,000 は剰余金へ移り、当期事業損益は 0 から始まる
+        Assert.Equal(66000L, CLng(右("300100剰余金")))
+        Assert.Equal(0L, CLng(右("300300当期事業損益")))
+        f.Close()
+    End Sub
+
+End Class

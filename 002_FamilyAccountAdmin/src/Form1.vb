@@ -607,6 +607,9 @@ Public Class frm勘定科目
             dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value = ApplyValue
 
             dgv勘定科目.EndEdit()
+        ElseIf Not mdicUpdID.ContainsKey(dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value) Then
+            ' 科目名称のみの変更は科目コードそのままでUPDATE対象リストに追加
+            mdicUpdID.Add(dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value, dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value)
         End If
 
         btnCommit.Enabled = True

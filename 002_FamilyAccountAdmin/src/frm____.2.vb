@@ -98,7 +98,7 @@ Public Class frm補助科目
         Dim dtImage As New DataTable
         'T_伝票に存在した場合の処理
         For Each dr As DataRow In dtHojyo.Select("", "UPD_MODE")
-            If CInt(dr.Item("UPD_MODE")) = Enum_UPD_MODE.Update Then
+            If CInt(dr.Item("UPD_MODE")) = Enum_UPD_MODE.Delete Then
                 'ポータブルの場合、単に切断すると保存処理が走るため強制的に接続
                 If cn.State = ConnectionState.Closed Then
                     cn.Open()
@@ -175,7 +175,7 @@ Public Class frm補助科目
             Dim ocmd科目一覧 As New OleDb.OleDbCommand("SELECT 勘定科目ID + '：' + 科目名称   " &
                                                         "FROM M_勘定科目 " &
                                                         " WHERE 補助科目有無 = True   " &
-                                                        " AND ユーザID=@ユーザID" &
+                                                        " AND 勘定科目ID IN (SELECT 勘定科目ID FROM M_補助科目 WHERE ユーザID=@ユーザID)" &
                                                         " ORDER BY 勘定科目ID ", cn)
             ocmd科目一覧.Parameters.Add("@ユーザID", OleDb.OleDbType.Integer)
             ocmd科目一覧.Parameters("@ユーザID").Value = giUserID

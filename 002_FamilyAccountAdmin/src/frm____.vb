@@ -110,7 +110,7 @@ Public Class frm年度更新
         Me.dgvUpdYear.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.Cyan
 
         dt = Me.dgvUpdYear.DataSource
-        ' An edited new row stays Insert. Other rows become Update, and their current year is
+        ' An edited new row stays Insert. Other rows become Update, and their year as loaded is
         ' recorded once in mlstYear.
         If dt.Rows(e.RowIndex)("UPD_MODE") <> Enum_UPD_MODE.Insert Then
 
@@ -118,10 +118,10 @@ Public Class frm年度更新
             dt.Rows(e.RowIndex)("UPD_MODE") = Enum_UPD_MODE.Update
 
             If Not Me.mlstYear.Exists(Function(s As String)
-                                          Return s = dt.Rows(e.RowIndex)("年度")
+                                          Return s = dt.Rows(e.RowIndex)("年度", DataRowVersion.Original)
                                       End Function) Then
 
-                Me.mlstYear.Add(dt.Rows(e.RowIndex)("年度"))
+                Me.mlstYear.Add(dt.Rows(e.RowIndex)("年度", DataRowVersion.Original))
 
             End If
 

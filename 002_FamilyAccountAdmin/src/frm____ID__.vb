@@ -38,12 +38,12 @@ Public Class frmユーザーID選択
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        ' Set before the form is shown; the text after the separator is not used here.
-        frm補助科目.giUserID = CInt(Split(Me.cmbUserName.SelectedValue.ToString, SEP)(0))
-
         If My.Forms.frm補助科目.Visible Then
             My.Forms.frm補助科目.Close()
         End If
+        ' Set after the old screen is closed (a closed default instance is made anew) and before
+        ' the form is shown; the text after the separator is not used here.
+        frm補助科目.giUserID = CInt(Split(Me.cmbUserName.SelectedValue.ToString, SEP)(0))
         My.Forms.frm補助科目.StartPosition = FormStartPosition.Manual
         My.Forms.frm補助科目.MdiParent = frmMDIParentAdmin
         My.Forms.frm補助科目.Show()

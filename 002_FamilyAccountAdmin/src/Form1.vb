@@ -59,6 +59,9 @@ Public Class frm勘定科目
     ' 更新対象用Dictionary（ key:勘定科目ID ）
     Dim mdicUpdID As Dictionary(Of String, String)
 
+    ' 科目コード書き戻し中フラグ
+    Dim mblnID書込中 As Boolean
+
 
 #Region "イベントハンドラ"
     Private Sub frm勘定科目_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
@@ -382,6 +385,7 @@ Public Class frm勘定科目
     End Sub
 
     Private Sub dgv勘定科目_CellValueChanged(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv勘定科目.CellValueChanged
+        If mblnID書込中 Then Exit Sub
 
         ' 行を編集中ＢＧカラー
         dgv勘定科目.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.Cyan
@@ -604,9 +608,13 @@ Public Class frm勘定科目
                 End If
             End If
 
+            ' Mono raises CellValueChanged again for an equal value (.NET does not), so the
+            ' events these two calls raise are not handled again.
+            mblnID書込中 = True
             dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value = ApplyValue
 
             dgv勘定科目.EndEdit()
+            mblnID書込中 = False
         ElseIf Not mdicUpdID.ContainsKey(dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value) Then
             ' 科目名称のみの変更は科目コードそのままでUPDATE対象リストに追加
             mdicUpdID.Add(dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value, dgv勘定科目(GridColId.COL_ID, e.RowIndex).Value)

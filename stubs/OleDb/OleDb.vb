@@ -191,8 +191,9 @@ Namespace Global.System.Data.OleDb
                         If type Is GetType(Long) AndAlso YesNo.Contains(col.ColumnName) Then type = GetType(Boolean)
                         dataTable.Columns.Add(col.ColumnName, type)
                     Next
+                    ' Rows come in unchanged, as Fill leaves them (their loaded values are the Original ones).
                     For Each r As DataRow In tmp.Rows
-                        dataTable.Rows.Add(r.ItemArray)
+                        dataTable.Rows.Add(r.ItemArray).AcceptChanges()
                     Next
                     Return tmp.Rows.Count
                 End Using

@@ -1,0 +1,190 @@
+''' <summary>
+''' The admin program (issue 12): each job run from its main window, through its forms and module, on
+''' a copy of the account4.mdb its build makes, in a temp folder.
+''' </summary>
+Public Class AdminTests
+    Implements IDisposable
+
+    Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "admin-" & Path.GetRandomFileName())
+    Private WithEvents 応答 As New Timer With {.Interval = 50}
+    Private 聞かれたこと As New List(Of String)
+    Private 開いた画面 As Form
+
+    ''' <summary>
+    ''' The copy is found through |DataDirectory|, as the start finds account4.mdb beside the exe.
+    ''' </summary>
+    Public Sub New()
+        Directory.CreateDirectory(作業フォルダ)
+        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
+        Dim 構成 As String = Path.GetFileName(Path.GetDirectoryName(出力))
+        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "002_FamilyAccountAdmin", "src", "bin", 構成, "net48", "account4.mdb"),
+                  Path.Combine(作業フォルダ, "account4.mdb"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", 作業フォルダ)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If 開いた画面 IsNot Nothing Then 開いた画面.Close()
+        応答.Stop()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        Directory.Delete(作業フォルダ, True)
+    End Sub
+
+    Private ReadOnly Property 画面 As FamilyAccountAdmin.frmMDIParentAdmin
+        Get
+            Return FamilyAccountAdmin.My.MyProject.Forms.frmMDIParentAdmin
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Starts as the user does: the password box gets the start-up password the code holds, and
+    ''' every later question is answered Yes (OK).
+    ''' </summary>
+    Private Sub 起動()
+        応答.Start()
+        開いた画面 = 画面
+        画面.Show()
+    End Sub
+
+    Private Sub 応答_Tick(sender As Object, e As EventArgs) Handles 応答.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not f.Modal Then Continue For
+            聞かれたこと.Add(f.Text)
+            Dim 入力 As TextBox = f.Controls.OfType(Of TextBox).FirstOrDefault
+            If 入力 IsNot Nothing Then 入力.Text = "YOUR_STARTUP_PASSWORD"
+            f.DialogResult = If(入力 Is Nothing, DialogResult.Yes, DialogResult.OK)
+        Next
+    End Sub
+
+    ''' <summary>Runs SQL on the copy through the admin's own connection (late bound).</summary>
+    Private Function 値(sql As String) As Object
+        Dim cn As Object = FamilyAccountAdmin.mdlAdmin基本モジュール.cn
+        cn.Open()
+        Try
+            Return Activator.CreateInstance(cn.GetType.Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, cn).ExecuteScalar()
+        Finally
+            cn.Close()
+        End Try
+    End Function
+
+    ''' <summary>A user as the user program registers one: its row and a copy of user 0's sub-accounts.</summary>
+    Private Sub ユーザー登録()
+        値("INSERT INTO M_ユーザ管理(ユーザID, ユーザ名, パスワード) VALUES (1, 'taro', 'pw')")
+        値("INSERT INTO M_補助科目 SELECT 1, 補助科目ID, 勘定科目ID, 補助科目名, 種類, 残高, 備考, 集計可否, 非表示, 入力可否, ユーザー設定1, ユーザー設定2 FROM M_補助科目 WHERE ユーザID=0")
+    End Sub
+
+    Private Shared Function 行(dgv As DataGridView, 列 As Integer, 値 As String) As Integer
+        Return dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(列).Value.ToString.StartsWith(値)).Index
+    End Function
+
+    ''' <summary>Picks the user in frmユーザーID選択 and selects the account in the frm補助科目 it opens.</summary>
+    Private Function 補助科目画面(ユーザー As String, 勘定科目ID As String) As FamilyAccountAdmin.frm補助科目
+        画面.補助科目登録StripButton.PerformClick()
+        Dim 選択 = FamilyAccountAdmin.My.MyProject.Forms.frmユーザーID選択
+        選択.cmbUserName.SelectedIndex = 選択.cmbUserName.FindStringExact(ユーザー)
+        選択.OK.PerformClick()
+        Dim f = FamilyAccountAdmin.My.MyProject.Forms.frm補助科目
+        f.dgv科目一覧.CurrentCell = f.dgv科目一覧(0, 行(f.dgv科目一覧, 0, 勘定科目ID & "："))
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub 起動パスワードを答えると管理者画面がaccount4_mdbにつながって開く()
+        起動()
+        Assert.Contains("パスワード入力", 聞かれたこと)
+        Assert.True(画面.Visible)
+        Assert.True(値("SELECT COUNT(*) FROM M_勘定科目") > 0)
+    End Sub
+
+    <Fact>
+    Public Sub 年度更新は打ち込んだキーから次の年度を作り年度の書き換えで元の年度を残さない()
+        起動()
+        画面.年度更新StripButton.PerformClick()
+        Dim f = FamilyAccountAdmin.My.MyProject.Forms.frm年度更新
+        For 列 As Integer = 1 To 3
+            f.dgvUpdYear(列, 0).Value = "TEST-00000001"
+        Next
+        f.btnCommit.PerformClick()
+        f.btnRowsAdd.PerformClick()
+        f.btnCommit.PerformClick()
+        Assert.Equal("TEST-00000002", 値("SELECT F_LICENSE_KEY FROM T_ライセンス WHERE L_YEAR='2027'"))
+
+        f.dgvUpdYear(0, 行(f.dgvUpdYear, 0, "2027")).Value = "2028"
+        f.btnCommit.PerformClick()
+        Assert.Equal("2026,2028", String.Join(",", f.dgvUpdYear.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value)))
+        Assert.Equal(2L, 値("SELECT COUNT(*) FROM T_ライセンス"))
+    End Sub
+
+    <Fact>
+    Public Sub 勘定科目を複製で追加し名称を変えて削除すると補助科目の行も付いてくる()
+        起動()
+        画面.勘定科目登録StripButton.PerformClick()
+        Dim f = FamilyAccountAdmin.My.MyProject.Forms.frm勘定科目
+        Dim g = f.dgv勘定科目
+        Const 名称 As Integer = FamilyAccountAdmin.frm勘定科目.GridColId.COL_NAME
+        g.CurrentCell = g(名称, 行(g, FamilyAccountAdmin.frm勘定科目.GridColId.COL_ID, "1051"))
+        f.btnCopy.PerformClick()
+        g(名称, g.Rows.Count - 1).Value = "外貨預金"
+        f.btnCommit.PerformClick()
+        Assert.Equal("外貨預金", 値("SELECT 科目名称 FROM M_勘定科目 WHERE 勘定科目ID='1052'"))
+        Assert.Equal("外貨預金", 値("SELECT 補助科目名 FROM M_補助科目 WHERE ユーザID=0 AND 補助科目ID='00' AND 勘定科目ID='1052'"))
+
+        g(名称, 行(g, 名称, "外貨預金")).Value = "外貨普通預金"
+        f.btnCommit.PerformClick()
+        Assert.Equal("外貨普通預金", 値("SELECT 科目名称 FROM M_勘定科目 WHERE 勘定科目ID='1052'"))
+
+        g.CurrentCell = g(名称, 行(g, 名称, "外貨普通預金"))
+        f.btnDel.PerformClick()
+        f.btnCommit.PerformClick()
+        Assert.Equal(0L, 値("SELECT COUNT(*) FROM M_勘定科目 WHERE 勘定科目ID='1052'"))
+        Assert.Equal(0L, 値("SELECT COUNT(*) FROM M_補助科目 WHERE 勘定科目ID='1052'"))
+    End Sub
+
+    <Fact>
+    Public Sub 補助科目は選び直したユーザーに追加され削除される()
+        起動()
+        ユーザー登録()
+        補助科目画面("0", "4002")
+        Dim f = 補助科目画面("taro", "4002")
+        f.btnRowsAdd.PerformClick()
+        f.dgv補助科目一覧(1, f.dgv補助科目一覧.Rows.Count - 1).Value = "学用品費"
+        f.btnCommit.PerformClick()
+        Assert.Equal("08", 値("SELECT 補助科目ID FROM M_補助科目 WHERE ユーザID=1 AND 勘定科目ID='4002' AND 補助科目名='学用品費'"))
+
+        f.dgv科目一覧.CurrentCell = f.dgv科目一覧(0, 行(f.dgv科目一覧, 0, "4002："))
+        f.dgv補助科目一覧.CurrentCell = f.dgv補助科目一覧(1, 行(f.dgv補助科目一覧, 1, "学用品費"))
+        f.btnDel.PerformClick()
+        f.btnCommit.PerformClick()
+        Assert.Equal(0L, 値("SELECT COUNT(*) FROM M_補助科目 WHERE 補助科目名='学用品費'"))
+    End Sub
+
+    <Fact>
+    Public Sub 伝票のある補助科目は名称変更で伝票が残り削除で伝票も消える()
+        起動()
+        ユーザー登録()
+        値("INSERT INTO T_伝票(ユーザID, 伝票日付, 借方勘定科目ID, 借方補助科目ID, 貸方勘定科目ID, 貸方補助科目ID, 金額, 摘要, 期初, 期末, 伝票登録日) VALUES (1, '2026-01-10 00:00:00', '4002', '01', '1000', '00', 1000, '米', 0, 0, '2026-01-10 00:00:00')")
+        Dim f = 補助科目画面("taro", "4002")
+        f.dgv補助科目一覧(1, 0).Value = "食費"
+        f.btnCommit.PerformClick()
+        Assert.Equal(1L, 値("SELECT COUNT(*) FROM T_伝票"))
+
+        f.dgv科目一覧.CurrentCell = f.dgv科目一覧(0, 行(f.dgv科目一覧, 0, "4002："))
+        f.dgv補助科目一覧.CurrentCell = f.dgv補助科目一覧(1, 0)
+        f.btnDel.PerformClick()
+        f.btnCommit.PerformClick()
+        Assert.Contains("伝票削除の確認", 聞かれたこと)
+        Assert.Equal(0L, 値("SELECT COUNT(*) FROM T_伝票"))
+    End Sub
+
+    <Fact>
+    Public Sub 仮パスワードを選んだユーザーに設定する()
+        起動()
+        ユーザー登録()
+        画面.仮パスワード設定StripButton.PerformClick()
+        Dim f = FamilyAccountAdmin.My.MyProject.Forms.frm仮パスワード設定
+        f.cmbUserName.SelectedIndex = f.cmbUserName.FindStringExact("taro")
+        f.txtNewPW.Text = "kari01"
+        f.btnOK.PerformClick()
+        Assert.Equal("kari01", 値("SELECT パスワード FROM M_ユーザ管理 WHERE ユーザID=1"))
+    End Sub
+
+End Class

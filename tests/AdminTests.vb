@@ -66,10 +66,15 @@ Public Class AdminTests
         End Try
     End Function
 
-    ''' <summary>A user as the user program registers one: its row and a copy of user 0's sub-accounts.</summary>
+    ''' <summary>
+    ''' User 1 as the user program registers one: its row, then the program's own copy of user 0's
+    ''' sub-accounts, on the same file (its account4.mdb in |DataDirectory|).
+    ''' </summary>
     Private Sub ユーザー登録()
         値("INSERT INTO M_ユーザ管理(ユーザID, ユーザ名, パスワード) VALUES (1, 'taro', 'pw')")
-        値("INSERT INTO M_補助科目 SELECT 1, 補助科目ID, 勘定科目ID, 補助科目名, 種類, 残高, 備考, 集計可否, 非表示, 入力可否, ユーザー設定1, ユーザー設定2 FROM M_補助科目 WHERE ユーザID=0")
+        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\account4.mdb;"
+        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
+        FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
     End Sub
 
     Private Shared Function 行(dgv As DataGridView, 列 As Integer, 値 As String) As Integer
@@ -115,7 +120,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub 勘定科目を複製で追加し名称を変えて削除すると補助科目の行も付いてくる()
+    Public Sub 勘定科目を複製で追加し名称を変えて削除すると利用者プログラムの科目も変わる()
         起動()
         画面.勘定科目登録StripButton.PerformClick()
         Dim f = FamilyAccountAdmin.My.MyProject.Forms.frm勘定科目
@@ -127,16 +132,18 @@ Public Class AdminTests
         f.btnCommit.PerformClick()
         Assert.Equal("外貨預金", 値("SELECT 科目名称 FROM M_勘定科目 WHERE 勘定科目ID='1052'"))
         Assert.Equal("外貨預金", 値("SELECT 補助科目名 FROM M_補助科目 WHERE ユーザID=0 AND 補助科目ID='00' AND 勘定科目ID='1052'"))
+        ユーザー登録()
+        Assert.Equal("外貨預金", FamilyAccount8.mdl基本モジュール.Get科目名("105200"))
 
         g(名称, 行(g, 名称, "外貨預金")).Value = "外貨普通預金"
         f.btnCommit.PerformClick()
-        Assert.Equal("外貨普通預金", 値("SELECT 科目名称 FROM M_勘定科目 WHERE 勘定科目ID='1052'"))
+        Assert.Equal("外貨普通預金", FamilyAccount8.mdl基本モジュール.Get科目名("105200"))
 
         g.CurrentCell = g(名称, 行(g, 名称, "外貨普通預金"))
         f.btnDel.PerformClick()
         f.btnCommit.PerformClick()
-        Assert.Equal(0L, 値("SELECT COUNT(*) FROM M_勘定科目 WHERE 勘定科目ID='1052'"))
-        Assert.Equal(0L, 値("SELECT COUNT(*) FROM M_補助科目 WHERE 勘定科目ID='1052'"))
+        Assert.Equal(0L, 値("SELECT COUNT(*) FROM M_補助科目 WHERE ユーザID=0 AND 勘定科目ID='1052'"))
+        Assert.Equal("", FamilyAccount8.mdl基本モジュール.Get科目名("105200"))
     End Sub
 
     <Fact>

@@ -147,29 +147,33 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub 補助科目は選び直したユーザーに追加され削除される()
+    Public Sub 補助科目は選んだユーザーに追加され削除され選び直すと次のユーザーの画面になる()
         起動()
         ユーザー登録()
-        補助科目画面("0", "4002")
-        Dim f = 補助科目画面("taro", "4002")
+        Dim f = 補助科目画面("0", "4002")
         f.btnRowsAdd.PerformClick()
         f.dgv補助科目一覧(1, f.dgv補助科目一覧.Rows.Count - 1).Value = "学用品費"
         f.btnCommit.PerformClick()
-        Assert.Equal("08", 値("SELECT 補助科目ID FROM M_補助科目 WHERE ユーザID=1 AND 勘定科目ID='4002' AND 補助科目名='学用品費'"))
+        Assert.Equal("08", 値("SELECT 補助科目ID FROM M_補助科目 WHERE ユーザID=0 AND 勘定科目ID='4002' AND 補助科目名='学用品費'"))
 
         f.dgv科目一覧.CurrentCell = f.dgv科目一覧(0, 行(f.dgv科目一覧, 0, "4002："))
         f.dgv補助科目一覧.CurrentCell = f.dgv補助科目一覧(1, 行(f.dgv補助科目一覧, 1, "学用品費"))
         f.btnDel.PerformClick()
         f.btnCommit.PerformClick()
         Assert.Equal(0L, 値("SELECT COUNT(*) FROM M_補助科目 WHERE 補助科目名='学用品費'"))
+
+        画面.補助科目登録StripButton.PerformClick()
+        Dim 選択 = FamilyAccountAdmin.My.MyProject.Forms.frmユーザーID選択
+        選択.cmbUserName.SelectedIndex = 選択.cmbUserName.FindStringExact("taro")
+        選択.OK.PerformClick()
+        Assert.Equal(1, FamilyAccountAdmin.My.MyProject.Forms.frm補助科目.giUserID)
     End Sub
 
     <Fact>
     Public Sub 伝票のある補助科目は名称変更で伝票が残り削除で伝票も消える()
         起動()
-        ユーザー登録()
-        値("INSERT INTO T_伝票(ユーザID, 伝票日付, 借方勘定科目ID, 借方補助科目ID, 貸方勘定科目ID, 貸方補助科目ID, 金額, 摘要, 期初, 期末, 伝票登録日) VALUES (1, '2026-01-10 00:00:00', '4002', '01', '1000', '00', 1000, '米', 0, 0, '2026-01-10 00:00:00')")
-        Dim f = 補助科目画面("taro", "4002")
+        値("INSERT INTO T_伝票(ユーザID, 伝票日付, 借方勘定科目ID, 借方補助科目ID, 貸方勘定科目ID, 貸方補助科目ID, 金額, 摘要, 期初, 期末, 伝票登録日) VALUES (0, '2026-01-10 00:00:00', '4002', '01', '1000', '00', 1000, '米', 0, 0, '2026-01-10 00:00:00')")
+        Dim f = 補助科目画面("0", "4002")
         f.dgv補助科目一覧(1, 0).Value = "食費"
         f.btnCommit.PerformClick()
         Assert.Equal(1L, 値("SELECT COUNT(*) FROM T_伝票"))

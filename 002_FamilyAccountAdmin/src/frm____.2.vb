@@ -175,7 +175,7 @@ Public Class frm補助科目
             Dim ocmd科目一覧 As New OleDb.OleDbCommand("SELECT 勘定科目ID + '：' + 科目名称   " &
                                                         "FROM M_勘定科目 " &
                                                         " WHERE 補助科目有無 = True   " &
-                                                        " AND 勘定科目ID IN (SELECT 勘定科目ID FROM M_補助科目 WHERE ユーザID=@ユーザID)" &
+                                                        " AND ユーザID=@ユーザID" &
                                                         " ORDER BY 勘定科目ID ", cn)
             ocmd科目一覧.Parameters.Add("@ユーザID", OleDb.OleDbType.Integer)
             ocmd科目一覧.Parameters("@ユーザID").Value = giUserID

@@ -99,11 +99,15 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub 個人事業版の初期設定は16ページで開く()
+    Public Sub 個人事業版の初期設定は16ページで開き棚卸合計は数に戻せる()
         Using f As New FamilyAccount8.frm初期設定
             f.Show()
             Assert.Equal(16, f.TabControl1.TabPages.Count)
             Assert.Equal("事業財産", f.TabControl1.TabPages(15).Text)
+            ' The 棚卸資産 total box takes its amount back as a number when it gets the focus.
+            f.TabControl1.SelectedTab = f.通貨入力棚卸合計.Parent
+            f.通貨入力棚卸合計.Focus()
+            Assert.Equal("0", f.通貨入力棚卸合計.Text)
         End Using
     End Sub
 

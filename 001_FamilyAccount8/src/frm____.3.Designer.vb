@@ -498,7 +498,7 @@ Partial Class frm初期設定
         Me.通貨入力棚卸合計.ReadOnly = True
         Me.通貨入力棚卸合計.Size = New System.Drawing.Size(138, 19)
         Me.通貨入力棚卸合計.TabIndex = 23
-        Me.通貨入力棚卸合計.Text = "¥0"
+        Me.通貨入力棚卸合計.Text = "0"
         Me.通貨入力棚卸合計.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label140

@@ -64,6 +64,7 @@ Public Class PrtForm_4
             CellReport1.Cell("**title").Value = "家庭決算書　消費損益月次推移内訳表"
         End If
         CellReport1.Cell("**today").Value = DateTime.Now.ToString("yyyy/MM/dd")
+        CellReport1.Cell("**remark").Value = mainFrm.txt思い出.Text
 
         ' A page breaks once intIC passes 42, so each table page holds 43 rows.
         intMaxR = 42
@@ -334,7 +335,7 @@ Public Class PrtForm_4
 
                     CellReport1.Cell("**remark", 0, intIC).Value = strRemarkMidasiMENaiyou
                     intRowIdx = intRowIdx + intSetRemarkLine
-                    If cntRemarkNaiyou - 1 > 1 And intR2hukusi <> cntRemarkNaiyou - 1 Then
+                    If cntRemarkNaiyou - 1 > 0 And intR2hukusi <> cntRemarkNaiyou - 1 Then
                         intIC = intIC + 1
                     End If
                 Next

@@ -438,7 +438,7 @@ Public Class PrtForm_5
                         .Cell("C" & 3 + remark_sum & ":P" & 3 + remark_sum).Attr.MergeCells = True
                         .Cell("**remark", 0, remark_sum).Value = remark_str
                         remark = remark + remark_limit
-                        If remark_page - 1 > 1 And (w <> remark_page - 1) Then
+                        If remark_page - 1 > 0 And (w <> remark_page - 1) Then
                             remark_sum = remark_sum + 1
                         End If
 

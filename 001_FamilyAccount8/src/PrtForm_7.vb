@@ -57,6 +57,7 @@ Public Class PrtForm_7
         End If
 
         CellReport1.Cell("**today").Value = DateTime.Now.ToString("yyyy/MM/dd")
+        CellReport1.Cell("**remark").Value = mainFrm.txt思い出.Text
 
         Dim cnt As Integer      'データ行のカウント
         Dim maxRow As Integer   '１ページ内の行最大数

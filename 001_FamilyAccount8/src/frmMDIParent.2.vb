@@ -234,6 +234,8 @@ Partial Public Class frmMDIParent
     ''' </summary>
     Private Sub ToolStrip月次BSButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 家庭決算書StripButton.Click, 家庭決算書ToolStripMenuItem2.Click
         Cursor.Current = Cursors.WaitCursor
+        ' 年次の表示のままなら月次に戻します
+        If frm家庭決算書.Month = 13 Then frm家庭決算書.Month = Now.Month
         If frm家庭決算書.Visible = True Then
             frm家庭決算書.BringToFront()
         Else

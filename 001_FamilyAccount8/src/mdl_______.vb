@@ -342,9 +342,7 @@ Module mdl伝票モジュール
             cmd.Parameters.Add(paramNames(k), OleDb.OleDbType.VarChar).Value = kanjoIDs(k).Trim().Trim("'"c)
         Next
         cmd.Parameters.Add("@補助科目ID", OleDb.OleDbType.VarChar).Value = strHojoKamokuID
-        ' The connection must be closed on entry, since it is opened here without checking its
-        ' state.
-        cn.Open()
+        If cn.State = ConnectionState.Closed Then cn.Open()
         buf = cmd.ExecuteScalar
         cn.Close()
         ' SUM over no matching rows yields NULL, which is returned as 0.

@@ -56,7 +56,7 @@ Partial Class ucBS
         Me.MultiSelect = False
         Me.ReadOnly = True
         Me.RowHeadersVisible = False
-        Me.RowTemplate.Height = 21
+        Me.RowTemplate.Height = 22
         Me.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.ContextMenuStrip1.ResumeLayout(False)
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()

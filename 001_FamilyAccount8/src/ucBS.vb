@@ -16,6 +16,9 @@ Public Class ucBS
         If e.Button = Windows.Forms.MouseButtons.Right And e.RowIndex > -1 And Columns(e.ColumnIndex).HeaderText = "予算" Then
             ' Selects the row under the right click so the edited account is shown as current.
             Rows(e.RowIndex).Selected = True
+            ' CellContextMenuStripNeeded is raised only for a bound grid, and never under Mono, so the
+            ' menu is shown here.
+            If _YosanVisible Then ContextMenuStrip1.Show(Cursor.Position)
         End If
     End Sub
     Private Sub DataGridView1_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Me.CellMouseEnter

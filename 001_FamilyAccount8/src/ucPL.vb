@@ -16,6 +16,9 @@ Public Class ucPL
     Private Sub DataGridView1_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles MyBase.CellMouseDown
         If e.Button = Windows.Forms.MouseButtons.Right And e.RowIndex > -1 And Columns(e.ColumnIndex).HeaderText = "予算" Then
             Rows(e.RowIndex).Selected = True
+            ' CellContextMenuStripNeeded is raised only for a bound grid, and never under Mono, so the
+            ' menu is shown here.
+            If _YosanVisible Then ContextMenuStrip1.Show(Cursor.Position)
         End If
     End Sub
 

@@ -178,6 +178,7 @@ Partial Class frm予算実績比較
         '
         '名称1
         '
+        Me.名称1.FillWeight = 200.0!
         Me.名称1.HeaderText = "科目"
         Me.名称1.Name = "名称1"
         '
@@ -234,6 +235,7 @@ Partial Class frm予算実績比較
         '
         '名称2
         '
+        Me.名称2.FillWeight = 200.0!
         Me.名称2.HeaderText = "科目"
         Me.名称2.Name = "名称2"
         '
@@ -288,6 +290,7 @@ Partial Class frm予算実績比較
         '
         '名称3
         '
+        Me.名称3.FillWeight = 200.0!
         Me.名称3.HeaderText = "科目"
         Me.名称3.Name = "名称3"
         '
@@ -342,6 +345,7 @@ Partial Class frm予算実績比較
         '
         '名称4
         '
+        Me.名称4.FillWeight = 200.0!
         Me.名称4.HeaderText = "科目"
         Me.名称4.Name = "名称4"
         '

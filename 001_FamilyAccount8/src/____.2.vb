@@ -273,7 +273,7 @@ Public Class frm現金入力
         ' Direction is passed as the combo index, so the Items order fixes the code: 0 is 出金(減)
         ' and 1 is 入金(増). Tag is either -1 or the ID of the slip loaded by 訂正. The returned value
         ' is matched against the hidden 伝票ID column below.
-        bottanNo = mdl伝票モジュール.現金追加(Me.日付ピッカー.Value, CShort(Me.入出金コンボ.SelectedIndex), CLng(Me.金額テキスト.Text), CInt(Me.科目選択コンボ.SelectedValue), Me.摘要コンボ.Text, CInt(Me.登録ボタン.Tag), Me.摘要コンボ.SelectedIndex)
+        bottanNo = mdl伝票モジュール.現金追加(Me.日付ピッカー.Value, CShort(Me.入出金コンボ.SelectedIndex), CLng(Me.金額テキスト.Text), CInt(Me.科目選択コンボ.SelectedValue), Me.摘要コンボ.Text, CInt(Me.登録ボタン.Tag), IIf(Me.摘要コンボ.SelectedIndex > -1, Me.摘要コンボ.SelectedValue, -1))
 
         DataBind()
 

@@ -140,7 +140,7 @@ Public Class frmカード入力
         Dim 戻り値 As Integer
 
         戻り値 = カード購入追加(日付ピッカー.Value, CLng(金額テキスト.Text), 科目選択コンボ.SelectedValue, 摘要コンボ.Text, _yokinKamokuID, _
-                       登録ボタン.Tag, 摘要コンボ.SelectedIndex)
+                       登録ボタン.Tag, IIf(摘要コンボ.SelectedIndex > -1, 摘要コンボ.SelectedValue, -1))
 
         DataBind()
 

@@ -176,7 +176,7 @@ Public Class frm普通預金入力
         RecNo = 普通預金追加(日付ピッカー.Value, 入出金コンボ.SelectedIndex, _
                                   金額テキスト.Text, 科目選択コンボ.SelectedValue, _
                                   摘要コンボ.Text, _yokinKamokuID, _
-                                  登録ボタン.Tag, 摘要コンボ.SelectedIndex)
+                                  登録ボタン.Tag, IIf(摘要コンボ.SelectedIndex > -1, 摘要コンボ.SelectedValue, -1))
 
         DataBind()
 

@@ -135,7 +135,7 @@ Public Class frm買掛金未払金入力
 
         '伝票を登録する
 
-        intNo = 普通預金追加(日付ピッカー.Value, CShort(入出金コンボ.SelectedIndex), CLng(金額テキスト.Text), CInt(科目選択コンボ.SelectedValue), 摘要コンボ.Text, CInt(_yokinKamokuID), CInt(登録ボタン.Tag), 摘要コンボ.SelectedIndex)
+        intNo = 普通預金追加(日付ピッカー.Value, CShort(入出金コンボ.SelectedIndex), CLng(金額テキスト.Text), CInt(科目選択コンボ.SelectedValue), 摘要コンボ.Text, CInt(_yokinKamokuID), CInt(登録ボタン.Tag), IIf(摘要コンボ.SelectedIndex > -1, 摘要コンボ.SelectedValue, -1))
 
         'データグリッドの再表示　
         DataBind()

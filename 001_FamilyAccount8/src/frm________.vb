@@ -147,7 +147,7 @@ Public Class frm売掛金未収金入力
         ' is 減少 and 1 is 増加, from the combo's item order. The call returns the saved 伝票ID.
         new_denpyou_id = mdl伝票モジュール.普通預金追加(日付ピッカー.Value, 入出金コンボ.SelectedIndex, _
                                            金額テキスト.Text, 科目選択コンボ.SelectedValue, 摘要コンボ.Text, _
-                                           _yokinKamokuID, 登録ボタン.Tag, 摘要コンボ.SelectedIndex)
+                                           _yokinKamokuID, 登録ボタン.Tag, IIf(摘要コンボ.SelectedIndex > -1, 摘要コンボ.SelectedValue, -1))
 
         DataBind()
 

@@ -109,6 +109,12 @@ Module mdl伝票モジュール
                 ElseIf 借方勘定科目ID = 2100 Or 貸方勘定科目ID = 2100 Then
                     intNyuryokuForm = 5
                     _KamokuID = 借方勘定科目ID + 借方補助科目ID
+                ElseIf 借方勘定科目ID = 1051 Or 貸方勘定科目ID = 1051 Then
+                    intNyuryokuForm = 7
+                    _KamokuID = IIf(借方勘定科目ID = 1051, 貸方勘定科目ID + 貸方補助科目ID, 借方勘定科目ID + 借方補助科目ID)
+                ElseIf 借方勘定科目ID = 2020 Or 貸方勘定科目ID = 2020 Then
+                    intNyuryokuForm = 8
+                    _KamokuID = IIf(借方勘定科目ID = 2020, 貸方勘定科目ID + 貸方補助科目ID, 借方勘定科目ID + 借方補助科目ID)
                 End If
 
                 摘要 = Replace(摘要, "'", "''")

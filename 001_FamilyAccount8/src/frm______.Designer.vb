@@ -384,7 +384,6 @@ Partial Class frm普通預金入力
         Me.金額テキスト.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.金額テキスト.Size = New System.Drawing.Size(79, 19)
         Me.金額テキスト.TabIndex = 4
-        Me.金額テキスト.Text = "¥0"
         Me.金額テキスト.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         '科目選択コンボ

@@ -192,7 +192,6 @@ Partial Class frmその他科目入力
         Me.金額テキスト.Name = "金額テキスト"
         Me.金額テキスト.Size = New System.Drawing.Size(79, 19)
         Me.金額テキスト.TabIndex = 4
-        Me.金額テキスト.Text = "¥0"
         Me.金額テキスト.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'FlowLayoutPanel1

@@ -212,7 +212,6 @@ Partial Class frmカードポイント入力
         Me.金額テキスト.Name = "金額テキスト"
         Me.金額テキスト.Size = New System.Drawing.Size(79, 19)
         Me.金額テキスト.TabIndex = 4
-        Me.金額テキスト.Text = "¥0"
         Me.金額テキスト.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TableLayoutPanel3
@@ -323,7 +322,7 @@ Partial Class frmカードポイント入力
         '
         Me.Label1.Margin = New System.Windows.Forms.Padding(0)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(200, 27)
+        Me.Label1.Size = New System.Drawing.Size(81, 27)
         Me.Label1.TabIndex = 6
         Me.Label1.Text = "降順表示"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.BottomLeft

@@ -233,6 +233,7 @@ Partial Class frmその他科目入力
         Me.FlowLayoutPanel2.Margin = New System.Windows.Forms.Padding(0)
         Me.FlowLayoutPanel2.Name = "FlowLayoutPanel2"
         Me.FlowLayoutPanel2.TabIndex = 3
+        Me.FlowLayoutPanel2.WrapContents = False
         '
         'cmdKamokuHelpPL
         '
@@ -262,9 +263,9 @@ Partial Class frmその他科目入力
         '
         Me.Label6.Margin = New System.Windows.Forms.Padding(0)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(280, 27)
+        Me.Label6.Size = New System.Drawing.Size(200, 27)
         Me.Label6.Text = "右クリックで編集・複写・削除"
-        Me.Label6.TextAlign = System.Drawing.ContentAlignment.BottomLeft
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'dgv1
         '

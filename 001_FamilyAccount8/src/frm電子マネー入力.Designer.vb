@@ -293,6 +293,7 @@ Partial Class frm電子マネー入力
         Me.FlowLayoutPanel3.Margin = New System.Windows.Forms.Padding(0)
         Me.FlowLayoutPanel3.Name = "FlowLayoutPanel3"
         Me.FlowLayoutPanel3.TabIndex = 6
+        Me.FlowLayoutPanel3.WrapContents = False
         '
         'cmdKamokuHelpPL
         '
@@ -325,7 +326,7 @@ Partial Class frm電子マネー入力
         Me.Label1.Size = New System.Drawing.Size(81, 27)
         Me.Label1.TabIndex = 6
         Me.Label1.Text = "降順表示"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.BottomLeft
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'dgv1
         '

@@ -59,10 +59,15 @@ Public Class uc明細
 
     Public ReadOnly Property SelectedDenpyoIndex() As Integer
         Get
-            ' Reads column 0 of the row under the cell the mouse last entered, not of the selected
-            ' row. Until the mouse enters a cell, this field is Nothing.
-            Return Rows(theCellImHoveringOver.RowIndex).Cells(0).Value
+            ' Column 0 of the selected row; a right-click on a row selects it first (CellMouseDown),
+            ' and the latest selection comes first in SelectedRows.
+            Return SelectedRows(0).Cells(0).Value
         End Get
     End Property
+
+    ' The menu is also shown over the headers and empty space, so it needs a selected row to act on.
+    Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
+        e.Cancel = SelectedRows.Count = 0
+    End Sub
 
 End Class

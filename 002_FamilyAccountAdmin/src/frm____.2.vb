@@ -98,7 +98,7 @@ Public Class frm補助科目
         Dim dtImage As New DataTable
         'T_伝票に存在した場合の処理
         For Each dr As DataRow In dtHojyo.Select("", "UPD_MODE")
-            If CInt(dr.Item("UPD_MODE")) = Enum_UPD_MODE.Update Then
+            If CInt(dr.Item("UPD_MODE")) = Enum_UPD_MODE.Delete Then
                 'ポータブルの場合、単に切断すると保存処理が走るため強制的に接続
                 If cn.State = ConnectionState.Closed Then
                     cn.Open()

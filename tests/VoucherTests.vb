@@ -1,0 +1,117 @@
+''' <summary>
+''' Voucher input screens (issue 6, jobs U4-U9, H2, H3): vouchers entered through the screens' own
+''' inputs and buttons on a copy of the built database, read back from T_伝票集計.
+''' </summary>
+Partial Public Class DataLayerTests
+
+    ''' <summary>Raises the grid's CellClick as a click on the cell does (訂正 7, 複写 8).</summary>
+    Private Sub セルを押す(ByVal 表 As DataGridView, ByVal 列 As Integer, ByVal 行 As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(表, {New DataGridViewCellEventArgs(列, 行)})
+    End Sub
+
+    Private Function 集計(ByVal 勘定科目ID As String, ByVal 補助科目ID As String) As Long
+        Return 読む("SELECT 金額 FROM T_伝票集計 WHERE ユーザID=1 AND 月=3 AND 勘定科目ID=? AND 補助科目ID=?", 勘定科目ID, 補助科目ID).Rows(0)(0)
+    End Function
+
+    <Fact>
+    Public Sub 電子マネーの伝票は登録訂正複写削除で残高と伝票集計を動かす()
+        利用者1で開く()
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("1001", "-1", "Suica", False)
+        Using f As New FamilyAccount8.frm電子マネー入力
+            f.Show()
+            f.日付ピッカー.Value = #3/10/2026#
+            f.入出金コンボ.SelectedIndex = 0
+            f.科目選択コンボ.SelectedValue = "400203"
+            f.摘要コンボ.Text = "電車"
+            f.金額テキスト.Text = "3000"
+            f.登録ボタン.PerformClick()
+            Assert.Equal(-3000L, 集計("1001", "01"))
+            セルを押す(f.dgv1, 7, 0)
+            f.金額テキスト.Text = "5000"
+            f.登録ボタン.PerformClick()
+            セルを押す(f.dgv1, 8, 0)
+            f.登録ボタン.PerformClick()
+            Assert.Equal(2, f.dgv1.Rows.Count)
+            Assert.Equal(-10000L, CLng(f.dgv1(6, 1).Value))
+            Assert.Equal(-10000L, 集計("1001", "01"))
+            FamilyAccount8.mdl伝票モジュール.伝票削除(f.dgv1(0, 0).Value)
+        End Using
+        Assert.Equal(-5000L, 集計("1001", "01"))
+        Assert.Equal(5000L, 集計("4002", "03"))
+    End Sub
+
+    <Fact>
+    Public Sub 振替帳は二つの科目の伝票を明細の右クリックで編集し複写する()
+        利用者1で開く()
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("2020", "-1", "B物産", False)
+        Using f As New FamilyAccount8.frmその他科目入力
+            f.Show()
+            f.日付ピッカー.Value = #3/10/2026#
+            f.借方科目コンボ.SelectedValue = "400202"
+            f.貸方科目コンボ.SelectedValue = "202001"
+            f.金額テキスト.Text = "20000"
+            f.登録ボタン.PerformClick()
+            f.dgv1.ToolStripMenuItem1.PerformClick()
+            f.金額テキスト.Text = "25000"
+            f.登録ボタン.PerformClick()
+            f.dgv1.ToolStripMenuItem2.PerformClick()
+            f.登録ボタン.PerformClick()
+            Assert.Equal(2, f.dgv1.Rows.Count)
+            Assert.Equal("買掛金・未払金 / B物産", f.dgv1(4, 0).Value)
+        End Using
+        Assert.Equal(50000L, 集計("2020", "01"))
+        Assert.Equal(50000L, 集計("4002", "02"))
+    End Sub
+
+    ''' <summary>
+    ''' 伝票登録 files a new memo under the 入力フォーム its accounts point to, and the screen passes the
+    ''' picked memo's 摘要ID (not its list position) so the same memo is counted again.
+    ''' </summary>
+    <Fact>
+    Public Sub 売掛金で覚えた摘要は同じ画面に出て選ぶと回数が増える()
+        利用者1で開く()
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("1051", "-1", "A商事", False)
+        For Each 回 As Integer In {1, 2}
+            Using f As New FamilyAccount8.frm売掛金未収金入力
+                f.Show()
+                If 回 = 1 Then
+                    f.摘要コンボ.Text = "A商事 売上"
+                Else
+                    Assert.Equal("A商事 売上", f.摘要コンボ.GetItemText(f.摘要コンボ.Items(0)))
+                    f.摘要コンボ.SelectedIndex = 0
+                End If
+                f.日付ピッカー.Value = #3/10/2026#
+                f.入出金コンボ.SelectedIndex = 1
+                f.科目選択コンボ.SelectedValue = "500100"
+                f.金額テキスト.Text = "50000"
+                f.登録ボタン.PerformClick()
+            End Using
+        Next
+        Assert.Equal({"7:2"}, 読む("SELECT 入力フォーム, カウント FROM T_摘要 WHERE ユーザID=1 AND 摘要='A商事 売上'").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)))
+        Assert.Equal(100000L, 集計("1051", "01"))
+    End Sub
+
+    ''' <summary>カードポイント (H3) is a household screen, so it runs on account4.mdb.</summary>
+    <Fact>
+    Public Sub カードポイントの伝票は家庭版の口座に入る()
+        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
+        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "001_FamilyAccount8", "src", "bin", Path.GetFileName(Path.GetDirectoryName(出力)), "net48", "account4.mdb"), "account4.mdb")
+        利用者1で開く()
+        接続を閉じる()
+        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = FamilyAccount8.mdl基本モジュール.cn.ConnectionString.Replace("account4_Sole.mdb", "account4.mdb")
+        FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
+        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("1002", "-1", "Tポイント", False)
+        Using f As New FamilyAccount8.frmカードポイント入力
+            f.Show()
+            f.日付ピッカー.Value = #3/10/2026#
+            f.入出金コンボ.SelectedIndex = 0
+            f.科目選択コンボ.SelectedValue = "400201"
+            f.金額テキスト.Text = "800"
+            f.登録ボタン.PerformClick()
+            Assert.Equal(-800L, CLng(f.dgv1(6, 0).Value))
+        End Using
+        Assert.Equal(-800L, 集計("1002", "01"))
+    End Sub
+
+End Class

@@ -386,9 +386,7 @@ Public Class frm現金入力
             Case 9 ' 削除
                 If MessageBox.Show("選択された情報を削除します。" & vbCrLf & "一度削除すると取り消すことは出来ません。" & vbCrLf & "よろしいですか？", "削除の確認", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                     伝票削除(CInt(dgv1(0, e.RowIndex).Value), True)
-                    ' The row is removed without a reload, so 残高 in the remaining rows stays as
-                    ' loaded until the next DataBind.
-                    dgv1.Rows.RemoveAt(e.RowIndex)
+                    DataBind()
                 End If
         End Select
         科目選択コンボ.BlnDgvclick = False

@@ -260,10 +260,8 @@ Public Class frmカード入力
                                    & "よろしいですか？", _
                                    "削除の確認", _
                                    MessageBoxButtons.YesNo) = DialogResult.Yes Then
-                    ' The row is removed locally without a reload, so balances in the remaining
-                    ' rows stay as shown until the next DataBind.
                     Call 伝票削除(CInt(dgv1(0, e.RowIndex).Value), True)
-                    dgv1.Rows.RemoveAt(e.RowIndex)
+                    DataBind()
                 End If
         End Select
         科目選択コンボ.BlnDgvclick = False

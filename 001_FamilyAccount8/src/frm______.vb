@@ -311,9 +311,7 @@ Public Class frm普通預金入力
 
                         RecNo = .Item(0, e.RowIndex).Value
                         伝票削除(RecNo, True)
-                        ' The row is removed without a requery, so the other rows keep the 残高
-                        ' values they were loaded with.
-                        dgv1.Rows.RemoveAt(e.RowIndex)
+                        DataBind()
                     End If
             End Select
         End With

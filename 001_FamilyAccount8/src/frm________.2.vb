@@ -265,8 +265,8 @@ Public Class frm買掛金未払金入力
                     Dim intDensyouId As Integer = dgv1.Item(0, e.RowIndex).Value
                     'DBからの情報削除
                     Call 伝票削除(intDensyouId, True)
-                    'グリッドからの情報を削除
-                    dgv1.Rows.RemoveAt(e.RowIndex)
+                    'グリッドの再表示
+                    DataBind()
                 End If
 
         End Select

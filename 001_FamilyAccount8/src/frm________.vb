@@ -267,9 +267,7 @@ Public Class frm売掛金未収金入力
                     = Windows.Forms.DialogResult.Yes Then
 
                     伝票削除(dgv1(0, e.RowIndex).Value, True)
-                    ' The row is removed without reloading, so the remaining rows keep the
-                    ' balances already shown until the next DataBind.
-                    dgv1.Rows.RemoveAt(e.RowIndex)
+                    DataBind()
 
                 End If
 

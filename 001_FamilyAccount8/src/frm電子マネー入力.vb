@@ -195,7 +195,7 @@ Public Class frm電子マネー入力
                                 "よろしいですか？", "削除の確認", MessageBoxButtons.YesNo) _
                     = Windows.Forms.DialogResult.Yes Then
                     伝票削除(dgv1(0, e.RowIndex).Value, True)
-                    dgv1.Rows.RemoveAt(e.RowIndex)
+                    DataBind()
                 End If
         End Select
     End Sub

@@ -273,7 +273,7 @@ Public Class frm現金入力
         ' Direction is passed as the combo index, so the Items order fixes the code: 0 is 出金(減)
         ' and 1 is 入金(増). Tag is either -1 or the ID of the slip loaded by 訂正. The returned value
         ' is matched against the hidden 伝票ID column below.
-        bottanNo = mdl伝票モジュール.現金追加(Me.日付ピッカー.Value, CShort(Me.入出金コンボ.SelectedIndex), CLng(Me.金額テキスト.Text), CInt(Me.科目選択コンボ.SelectedValue), Me.摘要コンボ.Text, CInt(Me.登録ボタン.Tag), Me.摘要コンボ.SelectedIndex)
+        bottanNo = mdl伝票モジュール.現金追加(Me.日付ピッカー.Value, CShort(Me.入出金コンボ.SelectedIndex), CLng(Me.金額テキスト.Text), CInt(Me.科目選択コンボ.SelectedValue), Me.摘要コンボ.Text, CInt(Me.登録ボタン.Tag), IIf(Me.摘要コンボ.SelectedIndex > -1, Me.摘要コンボ.SelectedValue, -1))
 
         DataBind()
 
@@ -386,9 +386,7 @@ Public Class frm現金入力
             Case 9 ' 削除
                 If MessageBox.Show("選択された情報を削除します。" & vbCrLf & "一度削除すると取り消すことは出来ません。" & vbCrLf & "よろしいですか？", "削除の確認", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                     伝票削除(CInt(dgv1(0, e.RowIndex).Value), True)
-                    ' The row is removed without a reload, so 残高 in the remaining rows stays as
-                    ' loaded until the next DataBind.
-                    dgv1.Rows.RemoveAt(e.RowIndex)
+                    DataBind()
                 End If
         End Select
         科目選択コンボ.BlnDgvclick = False

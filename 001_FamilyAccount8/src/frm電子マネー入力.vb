@@ -2,21 +2,27 @@ Option Compare Text
 
 ''' <summary>
 ''' Entry screen for one 電子マネー account (1001, one sub-account per card company), laid out like
-''' frm普通預金入力: month list, add, edit, copy and delete of slips.
+''' frm普通預金入力: month list, add, edit, copy and delete of slips. frmカードポイント入力 is the same
+''' screen on account 1002.
 ''' </summary>
 Public Class frm電子マネー入力
 
     Private Const CNS_KOZINZIGYONUSHI As String = "KOZINZIGYOUNUSHI"
 
+    ''' <summary>The account this screen posts to, and its help document (household editions).</summary>
+    Protected 勘定科目ID As String = "1001"
+    Protected 手引きファイル名 As String = My.Settings.TEBIKI_EMONEY_PDF_FILE_NAME
+
     ''' <summary>
     ''' Account ID in 勘定科目ID + 補助科目ID form ("1001" + "01"). It changes with combo補助科目.
     ''' </summary>
-    Private _yokinKamokuID As String = "100101"
+    Private _yokinKamokuID As String
     Private i As Integer
     Private j As Integer
     Private old_month As Integer
 
     Private Sub 電子マネー入力_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        _yokinKamokuID = 勘定科目ID & "01"
         Dim myDataAdapter As System.Data.OleDb.OleDbDataAdapter
         Dim myDataTable As DataTable
         Dim myDataCommand As New System.Data.OleDb.OleDbCommand
@@ -34,10 +40,11 @@ Public Class frm電子マネー入力
             .CommandText = "SELECT M_勘定科目.勘定科目ID & M_補助科目.補助科目ID AS 科目ID,M_補助科目.補助科目名 AS 名称 " & _
             "  FROM M_勘定科目,M_補助科目 " & _
             " WHERE M_勘定科目.勘定科目ID = M_補助科目.勘定科目ID" & _
-            " AND M_勘定科目.勘定科目ID='1001'" & _
+            " AND M_勘定科目.勘定科目ID=?" & _
             " AND M_補助科目.補助科目ID <> '00' AND M_補助科目.入力可否=0 " & _
             "  AND M_補助科目.ユーザID = ?"
             .Connection = cn
+            .Parameters.Add("@勘定科目ID", OleDb.OleDbType.VarChar).Value = 勘定科目ID
             .Parameters.Add("@ユーザID", OleDb.OleDbType.Integer)
             .Parameters("@ユーザID").Value = frmMDIParent.giUserID
 
@@ -221,7 +228,7 @@ Public Class frm電子マネー入力
             If My.Settings.STR_VERSION = CNS_KOZINZIGYONUSHI Then
                 gsubOpenPDFFile("\document\個人事業主版\", My.Settings.TEBIKI_K_DENSIMONEY)
             Else
-                gsubOpenPDFFile("\document\手引き\", My.Settings.TEBIKI_EMONEY_PDF_FILE_NAME)
+                gsubOpenPDFFile("\document\手引き\", 手引きファイル名)
             End If
         Catch ex As Exception
             MessageBox.Show("次のエラーが発生しました。：" & ex.Message, "家庭決算書", MessageBoxButtons.OK, MessageBoxIcon.Stop)

@@ -398,7 +398,6 @@ Partial Class frmカード入力
         Me.金額テキスト.Name = "金額テキスト"
         Me.金額テキスト.Size = New System.Drawing.Size(94, 19)
         Me.金額テキスト.TabIndex = 4
-        Me.金額テキスト.Text = "¥0"
         Me.金額テキスト.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         '科目選択コンボ
@@ -625,7 +624,7 @@ Partial Class frmカード入力
         Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 90.0!))
         Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 28.0!))
+        Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel7.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
         Me.TableLayoutPanel7.Size = New System.Drawing.Size(661, 758)
         Me.TableLayoutPanel7.TabIndex = 1

@@ -47,7 +47,11 @@ Partial Public Class frmMDIParent
         End If
     End Sub
 
-    Private Sub frmMDIParent_MdiChildActivate(sender As Object, e As EventArgs) Handles Me.MdiChildActivate
+    ''' <summary>
+    ''' Also run as the File menu opens: Mono raises MdiChildActivate only when a child is shown, not
+    ''' when another child is brought to the front or the last one closes.
+    ''' </summary>
+    Private Sub frmMDIParent_MdiChildActivate(sender As Object, e As EventArgs) Handles Me.MdiChildActivate, ファイルToolStripMenuItem.DropDownOpening
         ' When the last child closes, ActiveMdiChild is Nothing and both menu items are disabled.
         If ActiveMdiChild Is Nothing Then
             ToolStripMenuItem4.Enabled = False

@@ -3,9 +3,8 @@
 ''' a copy of the account4.mdb its build makes, in a temp folder.
 ''' </summary>
 Public Class AdminTests
-    Implements IDisposable
+    Inherits データベースの写し
 
-    Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "admin-" & Path.GetRandomFileName())
     Private WithEvents 応答 As New Timer With {.Interval = 50}
     Private 聞かれたこと As New List(Of String)
     Private 開いた画面 As Form
@@ -14,19 +13,13 @@ Public Class AdminTests
     ''' The copy is found through |DataDirectory|, as the start finds account4.mdb beside the exe.
     ''' </summary>
     Public Sub New()
-        Directory.CreateDirectory(作業フォルダ)
-        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
-        Dim 構成 As String = Path.GetFileName(Path.GetDirectoryName(出力))
-        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "002_FamilyAccountAdmin", "src", "bin", 構成, "net48", "account4.mdb"),
-                  Path.Combine(作業フォルダ, "account4.mdb"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", 作業フォルダ)
+        MyBase.New("002_FamilyAccountAdmin", "account4.mdb")
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         If 開いた画面 IsNot Nothing Then 開いた画面.Close()
         応答.Stop()
-        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        Directory.Delete(作業フォルダ, True)
+        MyBase.Dispose()
     End Sub
 
     Private ReadOnly Property 画面 As FamilyAccountAdmin.frmMDIParentAdmin

@@ -3,30 +3,6 @@
 ''' </summary>
 Partial Public Class DataLayerTests
 
-    Private Sub 接続を閉じる()
-        FamilyAccount8.mdl基本モジュール.cn.Close()
-    End Sub
-
-    ''' <summary>The program's connection on the copy, and user 1 made from the template rows as the start makes it.</summary>
-    Private Sub 利用者1で開く()
-        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=account4_Sole.mdb;Persist Security Info=True;Jet OLEDB:Database Password=x;"
-        FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
-        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
-        FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
-    End Sub
-
-    ''' <summary>Reads through the program's own connection, late bound (each program holds its own OleDb stand-in).</summary>
-    Private Function 読む(ByVal sql As String, ByVal ParamArray 値 As Object()) As DataTable
-        Dim cn As Object = FamilyAccount8.mdl基本モジュール.cn
-        Dim cmd As Object = Activator.CreateInstance(cn.GetType.Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, cn)
-        For Each v As Object In 値
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dt As New DataTable
-        Activator.CreateInstance(cn.GetType.Assembly.GetType("System.Data.OleDb.OleDbDataAdapter"), cmd).Fill(dt)
-        Return dt
-    End Function
-
     <Fact>
     Public Sub 伝票登録で伝票集計が動きQ_BSPLに出る()
         利用者1で開く()

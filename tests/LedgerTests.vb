@@ -3,34 +3,16 @@
 ''' account4_Sole.mdb の写しに伝票登録で伝票を入れ、画面のコードで読む。
 ''' </summary>
 Public Class LedgerTests
-    Implements IDisposable
-
-    Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "ledger-" & Path.GetRandomFileName())
-    Private ReadOnly 元のフォルダ As String = Environment.CurrentDirectory
+    Inherits データベースの写し
 
     Public Sub New()
-        Directory.CreateDirectory(作業フォルダ)
-        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
-        Dim 構成 As String = Path.GetFileName(Path.GetDirectoryName(出力))
-        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "001_FamilyAccount8", "src", "bin", 構成, "net48", "account4_Sole.mdb"),
-                  Path.Combine(作業フォルダ, "account4_Sole.mdb"))
-        Environment.CurrentDirectory = 作業フォルダ
         ' 起動時と同じく利用者1を雛形から作る
-        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = "Data Source=account4_Sole.mdb"
-        FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
-        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
-        FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
+        利用者1で開く()
         ' 4月: 売上 50,000 入金、仕入 12,000 出金 / 5月: 通信費 2,000 出金、売上 30,000 入金
         伝票("2026/04/01", "1000", "00", "5001", "00", 50000, "A社売上")
         伝票("2026/04/10", "4002", "02", "1000", "00", 12000, "仕入")
         伝票("2026/05/05", "4002", "05", "1000", "00", 2000, "電話代")
         伝票("2026/05/25", "1000", "00", "5001", "00", 30000, "B社売上")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FamilyAccount8.mdl基本モジュール.cn.Close()
-        Environment.CurrentDirectory = 元のフォルダ
-        Directory.Delete(作業フォルダ, True)
     End Sub
 
     Private Sub 伝票(日付 As String, 借方 As String, 借方補助 As String, 貸方 As String, 貸方補助 As String, 金額 As Long, 摘要 As String)

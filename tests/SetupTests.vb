@@ -3,32 +3,20 @@
 ''' own code on a copy of the built account4_Sole.mdb (the default edition 個人事業版) in a temp folder.
 ''' </summary>
 Public Class SetupTests
-    Implements IDisposable
+    Inherits データベースの写し
 
-    Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "setup-" & Path.GetRandomFileName())
-    Private ReadOnly 元のフォルダ As String = Environment.CurrentDirectory
     Private WithEvents 確認応答 As New Timer With {.Interval = 100}
 
     ''' <summary>User 1 made from the template rows, as the first start makes it.</summary>
     Public Sub New()
-        Directory.CreateDirectory(作業フォルダ)
-        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
-        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "001_FamilyAccount8", "src", "bin", Path.GetFileName(Path.GetDirectoryName(出力)), "net48", "account4_Sole.mdb"),
-                  Path.Combine(作業フォルダ, "account4_Sole.mdb"))
-        Environment.CurrentDirectory = 作業フォルダ
-        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=account4_Sole.mdb;"
-        FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
-        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
-        FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
+        利用者1で開く()
         確認応答.Start()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         確認応答.Stop()
         FamilyAccount8.My.MyProject.Forms.frmMDIParent = Nothing
-        FamilyAccount8.mdl基本モジュール.cn.Close()
-        Environment.CurrentDirectory = 元のフォルダ
-        Directory.Delete(作業フォルダ, True)
+        MyBase.Dispose()
     End Sub
 
     ''' <summary>Answers はい to the form's 「よろしいですか？」 (and closes any other message) while it waits.</summary>
@@ -37,14 +25,6 @@ Public Class SetupTests
             f.DialogResult = DialogResult.Yes
         Next
     End Sub
-
-    Private Function 読む(ByVal sql As String) As DataTable
-        Dim cn As Object = FamilyAccount8.mdl基本モジュール.cn
-        Dim cmd As Object = Activator.CreateInstance(cn.GetType.Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, cn)
-        Dim dt As New DataTable
-        Activator.CreateInstance(cn.GetType.Assembly.GetType("System.Data.OleDb.OleDbDataAdapter"), cmd).Fill(dt)
-        Return dt
-    End Function
 
     ''' <summary>A row the user types in: under Mono the grid leaves its other cells Nothing.</summary>
     Private Sub 行を入力(ByVal dgv As DataGridView, ByVal 名前 As String, ByVal 金額 As String, Optional ByVal 種類 As String = Nothing)

@@ -6,29 +6,16 @@ Imports FamilyAccount8.mdl伝票モジュール
 ''' run through the program's own code on a copy of a built database in a temp folder.
 ''' </summary>
 Public Class StatementTests
-    Implements IDisposable
-
-    Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "statements-" & Path.GetRandomFileName())
-    Private ReadOnly 元のフォルダ As String = Environment.CurrentDirectory
+    Inherits データベースの写し
 
     Public Sub New()
-        Directory.CreateDirectory(作業フォルダ)
-        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
-        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "001_FamilyAccount8", "src", "bin", Path.GetFileName(Path.GetDirectoryName(出力)), "net48", "account4_Sole.mdb"),
-                  Path.Combine(作業フォルダ, "account4_Sole.mdb"))
-        Environment.CurrentDirectory = 作業フォルダ
-        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=account4_Sole.mdb;"
-        FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
-        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
-        FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
+        利用者1で開く()
         FamilyAccount8.mdl基本モジュール.Set設定値("init", "1")
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         FamilyAccount8.My.MyProject.Forms.frmMDIParent.Close()
-        FamilyAccount8.mdl基本モジュール.cn.Close()
-        Environment.CurrentDirectory = 元のフォルダ
-        Directory.Delete(作業フォルダ, True)
+        MyBase.Dispose()
     End Sub
 
     ''' <summary>The main window, shown as the program shows it.</summary>

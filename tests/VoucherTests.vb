@@ -94,13 +94,8 @@ Partial Public Class DataLayerTests
     ''' <summary>カードポイント (H3) is a household screen, so it runs on account4.mdb.</summary>
     <Fact>
     Public Sub カードポイントの伝票は家庭版の口座に入る()
-        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
-        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "001_FamilyAccount8", "src", "bin", Path.GetFileName(Path.GetDirectoryName(出力)), "net48", "account4.mdb"), "account4.mdb")
-        利用者1で開く()
-        接続を閉じる()
-        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = FamilyAccount8.mdl基本モジュール.cn.ConnectionString.Replace("account4_Sole.mdb", "account4.mdb")
-        FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
-        FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
+        写す("001_FamilyAccount8", "account4.mdb")
+        利用者1で開く("account4.mdb")
         FamilyAccount8.mdl伝票モジュール.補助科目登録("1002", "-1", "Tポイント", False)
         Using f As New FamilyAccount8.frmカードポイント入力
             f.Show()

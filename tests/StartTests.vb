@@ -5,29 +5,17 @@ Imports System.Reflection
 ''' of the built account4_Sole.mdb in a temp folder. A timer plays the user in the licence dialog.
 ''' </summary>
 Public Class StartTests
-    Implements IDisposable
+    Inherits データベースの写し
 
-    Private ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "start-" & Path.GetRandomFileName())
-    Private ReadOnly 元のフォルダ As String = Environment.CurrentDirectory
     Private ReadOnly メッセージ As New List(Of String)
 
     Public Sub New()
-        Directory.CreateDirectory(作業フォルダ)
-        Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
-        Dim 構成 As String = Path.GetFileName(Path.GetDirectoryName(出力))
-        File.Copy(Path.Combine(出力, "..", "..", "..", "..", "001_FamilyAccount8", "src", "bin", 構成, "net48", "account4_Sole.mdb"),
-                  Path.Combine(作業フォルダ, "account4_Sole.mdb"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", 作業フォルダ)
-        Environment.CurrentDirectory = 作業フォルダ
         FamilyAccount8.ライセンス認証.bln終了 = False
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         FamilyAccount8.My.MyProject.Forms.frmMDIParent = Nothing
-        FamilyAccount8.mdl基本モジュール.cn.Close()
-        Environment.CurrentDirectory = 元のフォルダ
-        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        Directory.Delete(作業フォルダ, True)
+        MyBase.Dispose()
     End Sub
 
     ''' <summary>

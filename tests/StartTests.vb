@@ -71,6 +71,9 @@ Public Class StartTests
     Public Sub 初期設定を保存した二回目の起動は初回の画面を出さない()
         Assert.True(起動する(Sub(f) f.OK_Button.PerformClick()))
         Assert.Equal({"frmようこそ", "frm初期設定_BSPL"}, 初回の画面().OrderBy(Function(s) s))
+        ' Saved for the start's user: the main window shown above may already be gone (another test's
+        ' Application.Exit closes it under Mono), and a new default instance has no user.
+        FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
         FamilyAccount8.mdl基本モジュール.Set設定値("init", "1")
 
         Assert.True(起動する(Sub(f) f.OK_Button.PerformClick()))

@@ -1,0 +1,44 @@
+''' <summary>
+''' The FAMILY edition's login (H1) on a copy of account4.mdb: a user registered, refused with a wrong
+''' password, let in with the right one, and the password changed.
+''' </summary>
+Public Class HouseholdTests
+    Inherits データベースの写し
+
+    Public Sub New()
+        MyBase.New("001_FamilyAccount8", "account4.mdb")
+        FamilyAccount8.mdl基本モジュール.cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=account4.mdb;"
+    End Sub
+
+    <Fact>
+    Public Sub 登録したユーザーはパスワードを確かめてログインしパスワードを変えられる()
+        Using r As New FamilyAccount8.frmRegistUser
+            r.Show()
+            r.txtUserName.Text = "hanako"
+            r.txtNewPassword.Text = "pw1"
+            r.txtChkPassword.Text = "pw1"
+            r.OKBtn.PerformClick()
+        End Using
+        Assert.Equal(13, 読む("SELECT COUNT(*) FROM M_13月 WHERE ユーザID=1").Rows(0)(0))
+        Using c As New FamilyAccount8.frmChgPW
+            c.USER_ID = "1"
+            c.OLD_PW = "pw1"
+            c.Show()
+            c.txtOldPW.Text = "pw1"
+            c.txtNewPW.Text = "pw2"
+            c.txtChkPW.Text = "pw2"
+            c.btnOK.PerformClick()
+        End Using
+        Using f As New FamilyAccount8.frmログイン
+            f.Show()
+            f.txtPassword.Text = "pw1"
+            f.btnOK.PerformClick()
+            Assert.Equal("パスワードが違います。", f.lblMsg.Text)
+            f.txtPassword.Text = "pw2"
+            f.btnOK.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal("hanako", FamilyAccount8.My.MyProject.Forms.frmMDIParent.gsUserName)
+    End Sub
+
+End Class

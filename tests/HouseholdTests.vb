@@ -1,6 +1,6 @@
 ''' <summary>
-''' The FAMILY edition's login (H1) on a copy of account4.mdb: a user registered, refused with a wrong
-''' password, let in with the right one, and the password changed.
+''' The household editions on a copy of account4.mdb: the FAMILY login (H1) with a user registered, refused
+''' with a wrong password, let in with the right one and the password changed; 家庭の経営分析 (H4).
 ''' </summary>
 Public Class HouseholdTests
     Inherits データベースの写し
@@ -39,6 +39,17 @@ Public Class HouseholdTests
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
         Assert.Equal("hanako", FamilyAccount8.My.MyProject.Forms.frmMDIParent.gsUserName)
+    End Sub
+
+    <Fact>
+    Public Sub 家庭の経営分析は一年の収入と消費と財産から比率を出す()
+        利用者1で開く("account4.mdb")
+        FamilyAccount8.mdl伝票モジュール.伝票登録(#4/25/2026#, "1000", "00", "5000", "00", 300000, "給料")
+        FamilyAccount8.mdl伝票モジュール.伝票登録(#4/30/2026#, "4002", "01", "1000", "00", 100000, "食糧費")
+        Using f As New FamilyAccount8.frm家庭の経営分析
+            f.Show()
+            Assert.Equal({"66.6 ％", "66.6 ％", "100 ％", "2 年"}, {f.lbTuuzyouSyouhi.Text, f.lbToukiSyouhi.Text, f.lbZaisanritu.Text, f.lbSeikatukanounen.Text})
+        End Using
     End Sub
 
 End Class

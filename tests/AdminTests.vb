@@ -1,5 +1,5 @@
 ''' <summary>
-''' The admin program (issue 12): each job run from its main window, through its forms and module, on
+''' The admin program: each job run from its main window, through its forms and module, on
 ''' a copy of the account4.mdb its build makes, in a temp folder.
 ''' </summary>
 Public Class AdminTests

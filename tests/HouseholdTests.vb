@@ -1,6 +1,6 @@
 ''' <summary>
-''' The household editions on a copy of account4.mdb: the FAMILY login (H1) with a user registered, refused
-''' with a wrong password, let in with the right one and the password changed; 家庭の経営分析 (H4).
+''' The household editions on a copy of account4.mdb: the FAMILY login with a user registered, refused
+''' with a wrong password, let in with the right one and the password changed; 家庭の経営分析.
 ''' </summary>
 Public Class HouseholdTests
     Inherits データベースの写し

@@ -1,5 +1,5 @@
 ''' <summary>
-''' その他事業費の追加・変更 (frmその他事業科目追加, U17) and 消費科目の追加・変更 (frmオプション設定, H5):
+''' その他事業費の追加・変更 (frmその他事業科目追加) and 消費科目の追加・変更 (frmオプション設定):
 ''' sub-accounts of 4003 / 4002 added, renamed and hidden through the dialogs' own close button.
 ''' </summary>
 Partial Public Class DataLayerTests

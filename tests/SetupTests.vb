@@ -1,5 +1,5 @@
 ''' <summary>
-''' 初期設定 (issue 5): frm初期設定 and the opening balance sheet frm初期設定_BSPL, run through the forms'
+''' 初期設定: frm初期設定 and the opening balance sheet frm初期設定_BSPL, run through the forms'
 ''' own code on a copy of the built account4_Sole.mdb (the default edition 個人事業版) in a temp folder.
 ''' </summary>
 Public Class SetupTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The user program's start (issue 10): MyApplication.OnInitialize as the program runs it, on a copy
+''' The user program's start: MyApplication.OnInitialize as the program runs it, on a copy
 ''' of the built account4_Sole.mdb in a temp folder. A timer plays the user in the licence dialog.
 ''' </summary>
 Public Class StartTests

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports FamilyAccount8.mdl伝票モジュール
 
 ''' <summary>
-''' The statement and budget screens (issues 7 and 8): frm家庭決算書, frm予算実績比較 and their prints,
+''' The statement and budget screens: frm家庭決算書, frm予算実績比較 and their prints,
 ''' run through the program's own code on a copy of a built database in a temp folder.
 ''' </summary>
 Public Class StatementTests

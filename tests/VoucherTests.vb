@@ -1,5 +1,5 @@
 ''' <summary>
-''' Voucher input screens (issue 6, jobs U4-U9, H2, H3): vouchers entered through the screens' own
+''' Voucher input screens: vouchers entered through the screens' own
 ''' inputs and buttons on a copy of the built database, read back from T_伝票集計.
 ''' </summary>
 Partial Public Class DataLayerTests
@@ -91,7 +91,7 @@ Partial Public Class DataLayerTests
         Assert.Equal(100000L, 集計("1051", "01"))
     End Sub
 
-    ''' <summary>カードポイント (H3) is a household screen, so it runs on account4.mdb.</summary>
+    ''' <summary>カードポイント is a household screen, so it runs on account4.mdb.</summary>
     <Fact>
     Public Sub カードポイントの伝票は家庭版の口座に入る()
         写す("001_FamilyAccount8", "account4.mdb")

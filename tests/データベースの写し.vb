@@ -3,8 +3,9 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' A copy of a database that a program's build makes, in a temp folder that is the working folder and
-''' |DataDirectory| while a test runs, as the programs find their files beside the exe.
+''' A copy of a database as a program's build makes it from Database/*.sql in obj/, which no start
+''' touches, in a temp folder that is the working folder and |DataDirectory| while a test runs, as the
+''' programs find their files beside the exe.
 ''' </summary>
 Public MustInherit Class データベースの写し
     Implements IDisposable
@@ -19,10 +20,10 @@ Public MustInherit Class データベースの写し
         Environment.CurrentDirectory = 作業フォルダ
     End Sub
 
-    ''' <summary>Copies another database of a program's build output into the folder.</summary>
+    ''' <summary>Copies another database of a program's build into the folder.</summary>
     Protected Sub 写す(ByVal プログラム As String, ByVal ファイル名 As String)
         Dim 出力 As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
-        File.Copy(Path.Combine(出力, "..", "..", "..", "..", プログラム, "src", "bin", Path.GetFileName(Path.GetDirectoryName(出力)), "net48", ファイル名),
+        File.Copy(Path.Combine(出力, "..", "..", "..", "..", プログラム, "src", "obj", Path.GetFileName(Path.GetDirectoryName(出力)), "net48", ファイル名),
                   Path.Combine(作業フォルダ, ファイル名))
     End Sub
 

@@ -1,6 +1,6 @@
 ' Stand-in for the Jet OLE DB provider on SQLite: the translator from the Jet SQL the programs send
-' to SQLite SQL. It knows only the constructs the code sends (shared/design/database.md §4): & and
-' text + with Jet's precedence, \, MOD, IIF, SWITCH, IsNull, LEFT/RIGHT/MID, MONTH, CStr, TOP n,
+' to SQLite SQL. It knows only the constructs the code sends: & and
+' text + with Jet's precedence, \, MOD, IIF, SWITCH, IsNull, LEFT, MONTH, CStr, TOP n,
 ' True/False, Yes/No ORDER BY keys (True first), text against a list of numbers, and saved queries
 ' (Q_…) expanded from Z_保存クエリ with their parameters taking the first positions.
 Imports System.Text.RegularExpressions
@@ -11,7 +11,7 @@ Namespace Global.System.Data.OleDb
         Private Shared ReadOnly TokenRe As New Regex("'(?:[^']|'')*'|\[[^\]]*\]|\d+(?:\.\d+)?(?!\w)|[@\w]+(?:\.(?:\w+|\[[^\]]*\]))*|<=|>=|<>|\|\||\S")
         Private Shared ReadOnly Keywords As New HashSet(Of String) From {
             "SELECT", "DISTINCT", "FROM", "WHERE", "GROUP", "BY", "ORDER", "HAVING", "UNION", "ALL", "AS", "ON", "JOIN",
-            "INNER", "LEFT", "RIGHT", "OUTER", "INSERT", "INTO", "VALUES", "UPDATE", "SET", "DELETE", "ASC", "DESC", ","}
+            "INNER", "LEFT", "OUTER", "INSERT", "INTO", "VALUES", "UPDATE", "SET", "DELETE", "ASC", "DESC", ","}
         ' Jet's operator precedence, loosest first; & binds looser than + and MOD (SQLite's || binds tightest).
         Private Shared ReadOnly Prec As New Dictionary(Of String, Integer) From {
             {"OR", 1}, {"AND", 2}, {"NOT", 4}, {"=", 4}, {"<>", 4}, {"<", 4}, {">", 4}, {"<=", 4}, {">=", 4}, {"LIKE", 4}, {"IN", 4},
@@ -21,7 +21,7 @@ Namespace Global.System.Data.OleDb
         ''' <summary>Parameter names in binding order; slot i is bound as @p{i}.</summary>
         Friend ReadOnly Slots As New List(Of String)
         Private t As List(Of String)
-        Private p As Integer, exprs As Integer
+        Private p As Integer
 
         Friend Sub New(ByVal savedQueries As Dictionary(Of String, String()))
             saved = savedQueries
@@ -59,16 +59,15 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>Clauses, commas and expressions up to the closing bracket; kind is that of a lone expression.</summary>
         Private Function Seq(ByRef kind As String) As String
-            Dim out As New List(Of String), items As Integer = 0, orderBy As Boolean = False, fields As Boolean = False, limit As String = ""
+            Dim out As New List(Of String), items As Integer = 0, orderBy As Boolean = False, limit As String = ""
             kind = "e"
             Do While t(p) <> ")"
                 Dim u As String = t(p).ToUpperInvariant
                 If u = "TOP" Then
                     limit = " LIMIT " & t(p + 1)
                     p += 2
-                ElseIf Keywords.Contains(u) AndAlso Not ((u = "LEFT" OrElse u = "RIGHT") AndAlso t(p + 1) = "(") Then
+                ElseIf Keywords.Contains(u) AndAlso Not (u = "LEFT" AndAlso t(p + 1) = "(") Then
                     orderBy = (u = "BY" AndAlso t(p - 1).ToUpperInvariant = "ORDER") OrElse (orderBy AndAlso (u = "," OrElse u = "ASC" OrElse u = "DESC"))
-                    fields = u = "SELECT" OrElse u = "DISTINCT" OrElse (fields AndAlso u = ",")
                     out.Add(t(p))
                     p += 1
                     items += 2
@@ -76,8 +75,6 @@ Namespace Global.System.Data.OleDb
                     Dim e As String = Expr(0, kind)
                     ' Jet's True is -1 and sorts before False; SQLite's is 1.
                     out.Add(If(orderBy AndAlso kind = "b", "-(" & e & ")", e))
-                    ' Jet names an unnamed computed field Expr1000, Expr1001, …
-                    If fields AndAlso kind <> "c" AndAlso t(p).ToUpperInvariant <> "AS" Then out.Add("AS Expr" & (1000 + exprs)) : exprs += 1
                     items += 1
                 End If
             Loop
@@ -172,8 +169,6 @@ Namespace Global.System.Data.OleDb
                     kind = "b"
                     Return "(" & a(0) & " IS NULL)"
                 Case "LEFT" : Return "substr(" & a(0) & ", 1, " & a(1) & ")"
-                Case "RIGHT" : Return "substr(" & a(0) & ", -(" & a(1) & "))"
-                Case "MID" : Return "substr(" & String.Join(", ", a) & ")"
                 Case "MONTH" : Return "CAST(strftime('%m', " & a(0) & ") AS INTEGER)"
                 Case "CSTR" : Return "CAST(" & a(0) & " AS TEXT)"
             End Select

@@ -137,23 +137,17 @@ Namespace Global.AdvanceSoftware.VBReport8
         Public Property Format As String
         Public Property HorizontalAlignment As HorizontalAlignment
         Public Property MergeCells As Boolean
-        ''' <summary>引かれた罫線（"Bottom Thin Black" など）</summary>
-        Public ReadOnly Lines As New List(Of String)
-
+        ' The viewer lists values as plain text, so the borders the report draws are not kept.
         Public Sub LineBottom(ByVal style As BorderStyle, Optional ByVal color As xlColor = xlColor.Black)
-            Lines.Add("Bottom " & style.ToString & " " & color.ToString)
         End Sub
 
         Public Sub LineTop(ByVal style As BorderStyle, ByVal color As xlColor)
-            Lines.Add("Top " & style.ToString & " " & color.ToString)
         End Sub
 
         Public Sub LineLeft(ByVal style As BorderStyle, ByVal color As xlColor)
-            Lines.Add("Left " & style.ToString & " " & color.ToString)
         End Sub
 
         Public Sub LineRight(ByVal style As BorderStyle, ByVal color As xlColor)
-            Lines.Add("Right " & style.ToString & " " & color.ToString)
         End Sub
     End Class
 

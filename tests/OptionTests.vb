@@ -2,7 +2,8 @@
 ''' その他事業費の追加・変更 (frmその他事業科目追加) and 消費科目の追加・変更 (frmオプション設定):
 ''' sub-accounts of 4003 / 4002 added, renamed and hidden through the dialogs' own close button.
 ''' </summary>
-Partial Public Class DataLayerTests
+Public Class OptionTests
+    Inherits データベースの写し
 
     <Fact>
     Public Sub その他事業費は追加と名称変更と非表示が閉じるで保存される()

@@ -2,7 +2,8 @@
 ''' Voucher input screens: vouchers entered through the screens' own
 ''' inputs and buttons on a copy of the built database, read back from T_伝票集計.
 ''' </summary>
-Partial Public Class DataLayerTests
+Public Class VoucherTests
+    Inherits データベースの写し
 
     ''' <summary>Raises the grid's CellClick as a click on the cell does (訂正 7, 複写 8).</summary>
     Private Sub セルを押す(ByVal 表 As DataGridView, ByVal 列 As Integer, ByVal 行 As Integer)

@@ -110,4 +110,39 @@ Public Class VoucherTests
         Assert.Equal(-800L, 集計("1002", "01"))
     End Sub
 
+    ''' <summary>
+    ''' After 登録 no 相手科目 stays chosen, so an amount alone does not enable 登録 again. Under Mono a
+    ''' bound combo set to -1 once went back to its first row, whose 科目ID is 現金's.
+    ''' </summary>
+    <Theory>
+    <InlineData("frm現金入力", "", "400202")>
+    <InlineData("frm普通預金入力", "1003", "400202")>
+    <InlineData("frm売掛金未収金入力", "1051", "500100")>
+    <InlineData("frm買掛金未払金入力", "2020", "400202")>
+    <InlineData("frmカード入力", "2100", "400202")>
+    <InlineData("frm電子マネー入力", "1001", "400202")>
+    <InlineData("frmその他科目入力", "2020", "400202")>
+    Public Sub 登録の後は相手科目が選ばれておらず金額だけでは登録できない(ByVal 画面 As String, ByVal 口座 As String, ByVal 相手科目 As String)
+        利用者1で開く()
+        If 口座 <> "" Then FamilyAccount8.mdl伝票モジュール.補助科目登録(口座, "-1", "口座", False)
+        Using f As Form = Activator.CreateInstance(GetType(FamilyAccount8.frm現金入力).Assembly.GetType("FamilyAccount8." & 画面))
+            f.Show()
+            Dim 部品 = Function(名前 As String) f.Controls.Find(名前, True)(0)
+            Dim 科目 As ComboBox() = If(画面 = "frmその他科目入力", {"借方科目コンボ", "貸方科目コンボ"}, {"科目選択コンボ"}).Select(Function(名前) CType(部品(名前), ComboBox)).ToArray
+            For Each c As ComboBox In 科目
+                c.SelectedValue = If(c Is 科目(0), 相手科目, 口座 & "01")
+            Next
+            CType(部品("日付ピッカー"), DateTimePicker).Value = #3/10/2026#
+            For Each 入出金 As ComboBox In f.Controls.Find("入出金コンボ", True)
+                入出金.SelectedIndex = 0
+            Next
+            部品("金額テキスト").Text = "1000"
+            CType(部品("登録ボタン"), Button).PerformClick()
+            Assert.Equal(1, 読む("SELECT * FROM T_伝票 WHERE ユーザID=1").Rows.Count)
+            Assert.All(科目, Sub(c) Assert.Equal(-1, c.SelectedIndex))
+            部品("金額テキスト").Text = "2000"
+            Assert.False(部品("登録ボタン").Enabled)
+        End Using
+    End Sub
+
 End Class

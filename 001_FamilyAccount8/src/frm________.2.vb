@@ -175,6 +175,7 @@ Public Class frm買掛金未払金入力
 
         入出金コンボ.SelectedIndex = -1
         金額テキスト.Text = 0
+        科目選択コンボ.SelectedIndex = -1 ' a bound combo that stood on a row is back on row 0 after one -1 under Mono
         科目選択コンボ.SelectedIndex = -1
         摘要コンボ.Text = ""
         登録ボタン.Enabled = False

@@ -85,7 +85,9 @@ Public Class frmその他科目入力
 
     Private Sub 入力クリア()
         金額テキスト.Text = 0
+        借方科目コンボ.SelectedIndex = -1 ' a bound combo that stood on a row is back on row 0 after one -1 under Mono
         借方科目コンボ.SelectedIndex = -1
+        貸方科目コンボ.SelectedIndex = -1 ' a bound combo that stood on a row is back on row 0 after one -1 under Mono
         貸方科目コンボ.SelectedIndex = -1
         摘要コンボ.Text = ""
         登録ボタン.Enabled = False

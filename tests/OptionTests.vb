@@ -36,4 +36,27 @@ Public Class OptionTests
         Assert.Equal("09", 読む("SELECT 補助科目ID FROM M_補助科目 WHERE ユーザID=1 AND 勘定科目ID='4002' AND 補助科目名='ペット費'").Rows(0)(0))
     End Sub
 
+    ''' <summary>
+    ''' A name over 50 characters, or none, is refused in the cell it is typed in: the cell gets its name
+    ''' back and the row shows the error, so 閉じる saves the name from before.
+    ''' </summary>
+    <Theory>
+    <InlineData("frmその他事業科目追加", "dgv補助科目2", 51, "名称は50文字以内で入力してください。")>
+    <InlineData("frmオプション設定", "dgv補助科目1", 0, "名称は必ず入力してください。")>
+    Public Sub 五十文字を超える名称と空の名称は入力した行で断られ保存されない(ByVal 画面 As String, ByVal 表の名前 As String, ByVal 長さ As Integer, ByVal エラー As String)
+        利用者1で開く()
+        Using f As Form = Activator.CreateInstance(GetType(FamilyAccount8.frmオプション設定).Assembly.GetType("FamilyAccount8." & 画面))
+            f.Show()
+            Dim 表 As DataGridView = f.Controls.Find(表の名前, True)(0)
+            Dim 科目ID As String = 表(0, 0).Value, 名称 As String = 表(2, 0).Value
+            表.CurrentCell = 表(2, 0)
+            表.BeginEdit(True)
+            表.EditingControl.Text = New String("あ"c, 長さ)
+            表.CurrentCell = 表(2, 1)
+            Assert.Equal(エラー, 表.Rows(0).ErrorText)
+            CType(f.Controls.Find("btn閉じる", True)(0), Button).PerformClick()
+            Assert.Equal(名称, 読む("SELECT 補助科目名 FROM M_補助科目 WHERE ユーザID=1 AND 勘定科目ID=? AND 補助科目ID=?", Left(科目ID, 4), Right(科目ID, 2)).Rows(0)(0))
+        End Using
+    End Sub
+
 End Class

@@ -108,15 +108,17 @@ Public Class frmオプション設定
 
         Dim dgv As DataGridView = TryCast(sender, DataGridView)
 
-        ' CancelEdit restores the value from before the edit; e.Cancel is never set, so focus can
-        ' still leave the cell.
+        ' CancelEdit restores the value from before the edit, and e.Cancel keeps focus in the cell with
+        ' the row's error shown.
         If e.ColumnIndex = 2 Then
             If e.FormattedValue.ToString.Length > 50 Then
                 dgv.Rows(e.RowIndex).ErrorText = "名称は50文字以内で入力してください。"
                 dgv.CancelEdit()
+                e.Cancel = True
             ElseIf e.FormattedValue.ToString.Length = 0 Then
                 dgv.Rows(e.RowIndex).ErrorText = "名称は必ず入力してください。"
                 dgv.CancelEdit()
+                e.Cancel = True
             End If
         End If
 

@@ -89,9 +89,11 @@ Public Class frmその他事業科目追加
                 ' CancelEdit puts back the previous value, and the row error stays visible until
                 ' CellEndEdit clears it.
                 dgv.CancelEdit()
+                e.Cancel = True
             ElseIf e.FormattedValue.ToString.Length = 0 Then
                 dgv.Rows(e.RowIndex).ErrorText = "名称は必ず入力してください。"
                 dgv.CancelEdit()
+                e.Cancel = True
             End If
         End If
     End Sub

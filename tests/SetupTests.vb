@@ -78,6 +78,19 @@ Public Class SetupTests
                      読む("SELECT 補助科目名 & ':' & 残高 & ':' & ユーザー設定1 FROM M_補助科目 WHERE ユーザID=1 AND 勘定科目ID='1050' AND 補助科目ID<>'00' ORDER BY 補助科目ID").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
     End Sub
 
+    ''' <summary>A row counts only if it has a name: an amount on a row with none goes neither into the assets nor into 剰余金.</summary>
+    <Fact>
+    Public Sub 名前のない行の金額は資産にも剰余金にも入らない()
+        Dim f As New FamilyAccount8.frm初期設定
+        f.Show()
+        f.txt現金.Text = "50000"
+        行を入力(f.dgv普通預金, Nothing, "200000")
+        f.btnFinish.PerformClick()
+
+        Assert.Equal({"1000/00:50000", "3001/00:50000"},
+                     読む("SELECT 勘定科目ID & '/' & 補助科目ID & ':' & 金額 FROM T_伝票集計 WHERE ユーザID=1 AND 月=0 AND 金額<>0 ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+    End Sub
+
     <Fact>
     Public Sub 個人事業版の初期設定は16ページで開き棚卸合計は数に戻せる()
         Using f As New FamilyAccount8.frm初期設定

@@ -143,7 +143,7 @@ Partial Public Class frm初期設定
                 For j = 0 To dgv(i).Rows.Count - 1
                     ' A row counts only if it has a name and a numeric amount. CInt rounds to a
                     ' whole number and throws on amounts beyond the Integer range.
-                    If dgv(i)(1, j).ToString.Length > 0 And IsNumeric(dgv(i)(2, j).Value) Then
+                    If Convert.ToString(dgv(i)(1, j).Value).Length > 0 And IsNumeric(dgv(i)(2, j).Value) Then
                         arr.Add(New Object() {dgv(i)(0, j).Value, dgv(i)(1, j).Value, CInt(dgv(i)(2, j).Value), Convert.ToString(dgv(i)(3, j).Value), Convert.ToString(dgv(i)(4, j).Value)})
                     End If
                 Next
@@ -174,7 +174,7 @@ Partial Public Class frm初期設定
 
             For i = index To indexEnd
                 For j = 0 To dgv(i).Rows.Count - 1
-                    If dgv(i)(1, j).ToString.Length > 0 And IsNumeric(dgv(i)(2, j).Value) Then
+                    If Convert.ToString(dgv(i)(1, j).Value).Length > 0 And IsNumeric(dgv(i)(2, j).Value) Then
                         arr.Add(New Object() {dgv(i)(0, j).Value, dgv(i)(1, j).Value, CInt(dgv(i)(2, j).Value), Convert.ToString(dgv(i)(3, j).Value), Convert.ToString(dgv(i)(4, j).Value)})
                     End If
                 Next

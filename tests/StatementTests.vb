@@ -126,6 +126,17 @@ Public Class StatementTests
         Assert.Equal(0, Get予算("5000", "00", 5))
     End Sub
 
+    ''' <summary>An amount past the Integer range is refused as text is: nothing is saved and the screen goes on.</summary>
+    <Fact>
+    Public Sub 整数に収まらない予算額は保存されない()
+        Using f As New FamilyAccount8.frm予算実績比較
+            f.Show()
+            f.ListBox1.SelectedIndex = 4
+            予算修正(f.ucPL1, 行(f.ucPL1, "400202"), "99999999999")
+        End Using
+        Assert.Equal(0, Get予算("4002", "02", 5))
+    End Sub
+
     <Fact>
     Public Sub 損益の予算コピーは他の月と年間に予算を入れる()
         予算登録(5, "4002", "02", 8000)

@@ -63,7 +63,7 @@ Public Class frm予算実績比較
             Exit Sub
         End If
         Dim str予算 As String = InputBox(Trim(sender.科目名) & "の" & _month & "月の予算額", "予算修正", sender.予算額)
-        If Not IsNumeric(str予算) Then Exit Sub
+        If Not IsNumeric(str予算) OrElse Math.Abs(CDbl(str予算)) > Integer.MaxValue Then Exit Sub
         予算登録(_month, Strings.Left(id, 4), Strings.Right(id, 2), CInt(str予算))
         If Strings.Right(id, 2) <> "00" Then
             予算登録(_month, Strings.Left(id, 4), "00", Get予算(Strings.Left(id, 4), "00", _month) + CInt(str予算) - sender.予算額)

@@ -84,4 +84,38 @@ Public Class LedgerTests
         f.Close()
     End Sub
 
+    ''' <summary>
+    ''' 入力画面へ遷移する on a selected row opens the screen of the row's cash, bank, receivable or
+    ''' payable side. The screen opens on its own month (today's in the base year, else January), so
+    ''' the voucher is dated there.
+    ''' </summary>
+    <Fact>
+    Public Sub 仕訳日計表で選んだ行から伝票を入れた入力画面が開いてその伝票を出す()
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("2020", "-1", "B物産", False)
+        Dim 日 As Date = If(Today.Year = FamilyAccount8.mdl基本モジュール.設定年, Today, New Date(FamilyAccount8.mdl基本モジュール.設定年, 1, 1))
+        伝票(日.ToString("yyyy/MM/dd"), "4002", "02", "2020", "01", 7000, "掛仕入")
+        Dim 主 As FamilyAccount8.frmMDIParent = 主画面()
+        主.仕訳日計表ToolStripMenuItem.PerformClick()
+        Dim f As FamilyAccount8.frm仕訳日計表 = FamilyAccount8.My.MyProject.Forms.frm仕訳日計表
+        f.ListBox1.SelectedIndex = 日.Month - 1
+        f.dgv1.ClearSelection()
+        f.dgv1.Rows(Array.IndexOf(列(f.dgv1, 6), "掛仕入")).Selected = True
+        f.ShowInputForm.PerformClick()
+        Dim 入力 As FamilyAccount8.frm買掛金未払金入力 = Assert.IsType(Of FamilyAccount8.frm買掛金未払金入力)(主.ActiveMdiChild)
+        Assert.Contains("掛仕入", 列(入力.dgv1, 2))
+    End Sub
+
+    ''' <summary>The file is written in Encoding.Default, the locale's (UTF-8 under ja_JP.UTF-8).</summary>
+    <Fact>
+    Public Sub 年の終わりにのCSVは来年度の貸借対照表の行を書き出す()
+        主画面().年の終わりにToolStripMenuItem.PerformClick()
+        Dim f As FamilyAccount8.frm年の終わりに = FamilyAccount8.My.MyProject.Forms.frm年の終わりに
+        Dim csv As String = Path.Combine(作業フォルダ, "nextyear.csv")
+        応答しながら(csv, Sub() f.btnCSV.PerformClick())
+        Dim 見せた = {f.UcBS2, f.UcBS1}.SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow).Select(Function(r) $"{r.Cells(0).Value},{r.Cells(1).Value}"))
+        Dim 書いた = File.ReadAllLines(csv, Text.Encoding.Default).Where(Function(s) s <> "")
+        Assert.Equal({"科目,累計"}.Concat(見せた), 書いた)
+        Assert.Contains("　現金,66000", 書いた)
+    End Sub
+
 End Class

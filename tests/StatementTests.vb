@@ -2,47 +2,20 @@ Imports System.Reflection
 Imports FamilyAccount8.mdl伝票モジュール
 
 ''' <summary>
-''' The statement and budget screens: frm家庭決算書, frm予算実績比較 and their prints,
-''' run through the program's own code on a copy of a built database in a temp folder.
+''' The statement and budget screens: frm家庭決算書, frm予算実績比較 and their prints, and the main
+''' window's バージョン情報 and 終了, run through the program's own code on a copy of a built database
+''' in a temp folder.
 ''' </summary>
 Public Class StatementTests
     Inherits データベースの写し
 
     Public Sub New()
         利用者1で開く()
-        FamilyAccount8.mdl基本モジュール.Set設定値("init", "1")
     End Sub
-
-    Public Overrides Sub Dispose()
-        FamilyAccount8.My.MyProject.Forms.frmMDIParent.Close()
-        MyBase.Dispose()
-    End Sub
-
-    ''' <summary>The main window, shown as the program shows it.</summary>
-    Private Function 主画面() As FamilyAccount8.frmMDIParent
-        FamilyAccount8.My.MyProject.Forms.frmMDIParent.Show()
-        Return FamilyAccount8.My.MyProject.Forms.frmMDIParent
-    End Function
 
     Private Function 行(ByVal g As DataGridView, ByVal 値 As String) As DataGridViewRow
         Return g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = 値)
     End Function
-
-    ''' <summary>Runs 操作 while a timer answers each modal dialog it opens: the focused box gets 入力, then OK.</summary>
-    Private Sub 応答しながら(ByVal 入力 As String, ByVal 操作 As Action)
-        Using t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                       If f.Modal AndAlso f.AcceptButton IsNot Nothing Then
-                                           If TypeOf f.ActiveControl Is TextBox OrElse TypeOf f.ActiveControl Is ComboBox Then f.ActiveControl.Text = 入力
-                                           f.AcceptButton.PerformClick()
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            操作()
-        End Using
-    End Sub
 
     ''' <summary>A right click on the 予算 cell of the row, then 予算修正 with 額 typed into the box.</summary>
     Private Sub 予算修正(ByVal g As FamilyAccount8.ucPL, ByVal r As DataGridViewRow, ByVal 額 As String)
@@ -145,6 +118,37 @@ Public Class StatementTests
         予算登録(5, "4002", "00", 8000)
         期初残高削除()
         Assert.Equal(8000, Get予算("4002", "00", 5))
+    End Sub
+
+    <Fact>
+    Public Sub バージョン情報は主画面の中にこのプログラムの版を出しOKで閉じる()
+        Dim 主 As FamilyAccount8.frmMDIParent = 主画面()
+        主.AboutToolStripMenuItem.PerformClick()
+        Dim a As FamilyAccount8.AboutBox = Assert.IsType(Of FamilyAccount8.AboutBox)(主.ActiveMdiChild)
+        Assert.Equal("バージョン " & GetType(FamilyAccount8.AboutBox).Assembly.GetName.Version.ToString, a.LabelVersion.Text)
+        a.OKButton.PerformClick()
+        Assert.True(a.IsDisposed)
+    End Sub
+
+    ''' <summary>
+    ''' The main window's message loop runs as the program's start runs it, and 終了 is clicked from
+    ''' inside it. Should 終了 not end the loop, a timer closes the window after 10 s.
+    ''' </summary>
+    <Fact>
+    Public Sub ファイルの終了は開いている画面ごと主画面を閉じてプログラムを終える()
+        Dim 主 As FamilyAccount8.frmMDIParent = 主画面()
+        主.現金ToolStripMenuItem.PerformClick()
+        Dim 現金 As Form = 主.ActiveMdiChild
+        Dim 理由 As CloseReason
+        AddHandler 主.FormClosing, Sub(s, e) 理由 = e.CloseReason
+        Using 保険 As New Timer With {.Interval = 10000}
+            AddHandler 保険.Tick, Sub() 主.Close()
+            保険.Start()
+            主.BeginInvoke(Sub() 主.ExitToolStripMenuItem.PerformClick())
+            Application.Run(主)
+        End Using
+        Assert.Equal(CloseReason.ApplicationExitCall, 理由)
+        Assert.True(主.IsDisposed And 現金.IsDisposed)
     End Sub
 
     Private Function 書いた値(ByVal p As AdvanceSoftware.VBReport8.ReportPage, ByVal 名前 As String) As String()

@@ -5,7 +5,7 @@
 Public Class VoucherTests
     Inherits データベースの写し
 
-    ''' <summary>Raises the grid's CellClick as a click on the cell does (訂正 7, 複写 8).</summary>
+    ''' <summary>Raises the grid's CellClick as a click on the cell does (訂正 7, 複写 8, 削除 9).</summary>
     Private Sub セルを押す(ByVal 表 As DataGridView, ByVal 列 As Integer, ByVal 行 As Integer)
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(表, {New DataGridViewCellEventArgs(列, 行)})
     End Sub
@@ -13,6 +13,118 @@ Public Class VoucherTests
     Private Function 集計(ByVal 勘定科目ID As String, ByVal 補助科目ID As String) As Long
         Return 読む("SELECT 金額 FROM T_伝票集計 WHERE ユーザID=1 AND 月=3 AND 勘定科目ID=? AND 補助科目ID=?", 勘定科目ID, 補助科目ID).Rows(0)(0)
     End Function
+
+    Private Function 部品(ByVal f As Form, ByVal 名前 As String) As Control
+        Return f.Controls.Find(名前, True).Single
+    End Function
+
+    ''' <summary>Fills a voucher screen's inputs (入出金 only where the screen has one) and presses 登録.</summary>
+    Private Sub 登録する(ByVal f As Form, ByVal 日付 As Date, ByVal 入出金 As Integer, ByVal 科目 As String, ByVal 摘要 As String, ByVal 金額 As String)
+        DirectCast(部品(f, "日付ピッカー"), DateTimePicker).Value = 日付
+        For Each c As ComboBox In f.Controls.Find("入出金コンボ", True)
+            c.SelectedIndex = 入出金
+        Next
+        DirectCast(部品(f, "科目選択コンボ"), ComboBox).SelectedValue = 科目
+        部品(f, "摘要コンボ").Text = 摘要
+        部品(f, "金額テキスト").Text = 金額
+        DirectCast(部品(f, "登録ボタン"), Button).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' 訂正 of the list's first row to 金額, then 複写 of it, each saved with 登録; the account is
+    ''' picked again before each 登録.
+    ''' </summary>
+    Private Sub 訂正して複写する(ByVal f As Form, ByVal 科目 As String, ByVal 金額 As String)
+        For Each 列 As Integer In {7, 8}
+            セルを押す(部品(f, "dgv1"), 列, 0)
+            DirectCast(部品(f, "科目選択コンボ"), ComboBox).SelectedValue = 科目
+            If 列 = 7 Then 部品(f, "金額テキスト").Text = 金額
+            DirectCast(部品(f, "登録ボタン"), Button).PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>削除 on the list's first row, the confirmation answered yes.</summary>
+    Private Sub 削除する(ByVal f As Form)
+        応答しながら("", Sub() セルを押す(部品(f, "dgv1"), 9, 0))
+    End Sub
+
+    Private Function 列(ByVal f As Form, ByVal c As Integer) As String()
+        Return DirectCast(部品(f, "dgv1"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(c).Value.ToString).ToArray
+    End Function
+
+    ''' <summary>
+    ''' The list holds the picked month only: the April voucher is not among March's (the month is
+    ''' Q_明細_現金's second parameter, after the user).
+    ''' </summary>
+    <Fact>
+    Public Sub 現金の伝票は画面で登録訂正複写削除され一覧には選んだ月の伝票だけが出る()
+        利用者1で開く()
+        主画面().現金ToolStripMenuItem.PerformClick()
+        Dim f As FamilyAccount8.frm現金入力 = FamilyAccount8.My.MyProject.Forms.frm現金入力
+        登録する(f, #4/20/2026#, 0, "400202", "四月の仕入", "2000")
+        登録する(f, #3/10/2026#, 0, "400202", "文具", "3000")
+        Assert.Equal({"文具"}, 列(f, 2))
+        訂正して複写する(f, "400202", "5000")
+        Assert.Equal({"5000", "5000"}, 列(f, 5))
+        Assert.Equal(-10000L, 集計("1000", "00"))
+        削除する(f)
+        Assert.Equal({"-5000"}, 列(f, 6))
+        Assert.Equal(-5000L, 集計("1000", "00"))
+        Assert.Equal(5000L, 集計("4002", "02"))
+    End Sub
+
+    ''' <summary>In this edition the main window's 普通預金 item is the one that opens カードポイント in the others.</summary>
+    <Fact>
+    Public Sub 普通預金の伝票は画面で登録訂正複写削除され口座の残高に出る()
+        利用者1で開く()
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("1003", "-1", "A銀行", False)
+        主画面().カードポイントToolStripMenuItem.PerformClick()
+        Dim f As FamilyAccount8.frm普通預金入力 = FamilyAccount8.My.MyProject.Forms.frm普通預金入力
+        登録する(f, #3/10/2026#, 1, "500100", "売上入金", "50000")
+        訂正して複写する(f, "500100", "60000")
+        Assert.Equal({"60000", "120000"}, 列(f, 6))
+        削除する(f)
+        Assert.Equal({"60000"}, 列(f, 6))
+        Assert.Equal(60000L, 集計("1003", "01"))
+    End Sub
+
+    ''' <summary>The main window's カード購入 item, relabelled 買掛金・カード未払金 in this edition.</summary>
+    <Fact>
+    Public Sub 買掛金の伝票は画面で登録訂正複写削除され仕入先の残高に出る()
+        利用者1で開く()
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("2020", "-1", "B物産", False)
+        主画面().カード購入ToolStripMenuItem.PerformClick()
+        Dim f As FamilyAccount8.frm買掛金未払金入力 = FamilyAccount8.My.MyProject.Forms.frm買掛金未払金入力
+        登録する(f, #3/10/2026#, 0, "400202", "掛仕入", "20000")
+        訂正して複写する(f, "400202", "25000")
+        Assert.Equal(50000L, 集計("2020", "01"))
+        削除する(f)
+        Assert.Equal({"25000"}, 列(f, 6))
+        Assert.Equal(25000L, 集計("2020", "01"))
+        Assert.Equal(25000L, 集計("4002", "02"))
+    End Sub
+
+    ''' <summary>カード購入 is a household screen, so it runs on account4.mdb; 元帳 opens the card's daily ledger.</summary>
+    <Fact>
+    Public Sub カードの伝票は画面で登録訂正複写削除され元帳にカードの明細が出る()
+        写す("001_FamilyAccount8", "account4.mdb")
+        利用者1で開く("account4.mdb")
+        FamilyAccount8.mdl伝票モジュール.補助科目登録("2100", "-1", "Aカード", False)
+        Using f As New FamilyAccount8.frmカード入力
+            f.Show()
+            登録する(f, #3/10/2026#, -1, "400201", "スーパー", "8000")
+            訂正して複写する(f, "400201", "9000")
+            Assert.Equal(18000L, 集計("2100", "01"))
+            削除する(f)
+            Assert.Equal(9000L, 集計("2100", "01"))
+            f.cmdMotochou.PerformClick()
+        End Using
+        Dim 元帳 As FamilyAccount8.frm科目日別明細 = FamilyAccount8.My.MyProject.Forms.frm科目日別明細
+        Assert.Equal("カード未払金 / Aカード　3月", 元帳.lblタイトル.Text)
+        Assert.Equal({"スーパー"}, 元帳.dgv1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value.ToString))
+        Assert.Equal("9000", 元帳.dgv1(6, 0).Value.ToString)
+        元帳.Close()
+    End Sub
 
     <Fact>
     Public Sub 電子マネーの伝票は登録訂正複写削除で残高と伝票集計を動かす()

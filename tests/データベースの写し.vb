@@ -12,6 +12,7 @@ Public MustInherit Class データベースの写し
 
     Protected ReadOnly 作業フォルダ As String = Path.Combine(Path.GetTempPath(), "fa-" & Path.GetRandomFileName())
     Private ReadOnly 元のフォルダ As String = Environment.CurrentDirectory
+    Private 主画面を出した As Boolean
 
     Protected Sub New(Optional ByVal プログラム As String = "001_FamilyAccount8", Optional ByVal ファイル名 As String = "account4_Sole.mdb")
         Directory.CreateDirectory(作業フォルダ)
@@ -28,6 +29,7 @@ Public MustInherit Class データベースの写し
     End Sub
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        If 主画面を出した Then FamilyAccount8.My.MyProject.Forms.frmMDIParent.Close()
         FamilyAccount8.mdl基本モジュール.cn.Close()
         Environment.CurrentDirectory = 元のフォルダ
         AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
@@ -40,6 +42,35 @@ Public MustInherit Class データベースの写し
         FamilyAccount8.mdl基本モジュール.InsSetting_NEW(1)
         FamilyAccount8.mdl基本モジュール.InsHojokamoku_NEW(1)
         FamilyAccount8.My.MyProject.Forms.frmMDIParent.giUserID = 1
+    End Sub
+
+    ''' <summary>
+    ''' The main window of user 1 past the initial setup, shown as the program shows it and run
+    ''' through its first idle (which then opens no first-run screen); closed with the copy.
+    ''' </summary>
+    Protected Function 主画面() As FamilyAccount8.frmMDIParent
+        FamilyAccount8.mdl基本モジュール.Set設定値("init", "1")
+        主画面を出した = True
+        Dim 主 As FamilyAccount8.frmMDIParent = FamilyAccount8.My.MyProject.Forms.frmMDIParent
+        主.Show()
+        主.Application_Idle(Nothing, EventArgs.Empty)
+        Return 主
+    End Function
+
+    ''' <summary>Runs 操作 while a timer answers each modal dialog it opens: the focused box gets 入力, then OK.</summary>
+    Protected Sub 応答しながら(ByVal 入力 As String, ByVal 操作 As Action)
+        Using t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                       If f.Modal AndAlso f.AcceptButton IsNot Nothing Then
+                                           If TypeOf f.ActiveControl Is TextBox OrElse TypeOf f.ActiveControl Is ComboBox Then f.ActiveControl.Text = 入力
+                                           f.AcceptButton.PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            操作()
+        End Using
     End Sub
 
     ''' <summary>Reads through the user program's own connection, late bound (each program holds its own OleDb stand-in).</summary>

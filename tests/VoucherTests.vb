@@ -31,13 +31,11 @@ Public Class VoucherTests
     End Sub
 
     ''' <summary>
-    ''' 訂正 of the list's first row to 金額, then 複写 of it, each saved with 登録; the account is
-    ''' picked again before each 登録.
+    ''' 訂正 of the list's first row to 金額, then 複写 of it, each saved with 登録.
     ''' </summary>
-    Private Sub 訂正して複写する(ByVal f As Form, ByVal 科目 As String, ByVal 金額 As String)
+    Private Sub 訂正して複写する(ByVal f As Form, ByVal 金額 As String)
         For Each 列 As Integer In {7, 8}
             セルを押す(部品(f, "dgv1"), 列, 0)
-            DirectCast(部品(f, "科目選択コンボ"), ComboBox).SelectedValue = 科目
             If 列 = 7 Then 部品(f, "金額テキスト").Text = 金額
             DirectCast(部品(f, "登録ボタン"), Button).PerformClick()
         Next
@@ -64,7 +62,7 @@ Public Class VoucherTests
         登録する(f, #4/20/2026#, 0, "400202", "四月の仕入", "2000")
         登録する(f, #3/10/2026#, 0, "400202", "文具", "3000")
         Assert.Equal({"文具"}, 列(f, 2))
-        訂正して複写する(f, "400202", "5000")
+        訂正して複写する(f, "5000")
         Assert.Equal({"5000", "5000"}, 列(f, 5))
         Assert.Equal(-10000L, 集計("1000", "00"))
         削除する(f)
@@ -81,7 +79,7 @@ Public Class VoucherTests
         主画面().カードポイントToolStripMenuItem.PerformClick()
         Dim f As FamilyAccount8.frm普通預金入力 = FamilyAccount8.My.MyProject.Forms.frm普通預金入力
         登録する(f, #3/10/2026#, 1, "500100", "売上入金", "50000")
-        訂正して複写する(f, "500100", "60000")
+        訂正して複写する(f, "60000")
         Assert.Equal({"60000", "120000"}, 列(f, 6))
         削除する(f)
         Assert.Equal({"60000"}, 列(f, 6))
@@ -96,7 +94,7 @@ Public Class VoucherTests
         主画面().カード購入ToolStripMenuItem.PerformClick()
         Dim f As FamilyAccount8.frm買掛金未払金入力 = FamilyAccount8.My.MyProject.Forms.frm買掛金未払金入力
         登録する(f, #3/10/2026#, 0, "400202", "掛仕入", "20000")
-        訂正して複写する(f, "400202", "25000")
+        訂正して複写する(f, "25000")
         Assert.Equal(50000L, 集計("2020", "01"))
         削除する(f)
         Assert.Equal({"25000"}, 列(f, 6))
@@ -113,7 +111,7 @@ Public Class VoucherTests
         Using f As New FamilyAccount8.frmカード入力
             f.Show()
             登録する(f, #3/10/2026#, -1, "400201", "スーパー", "8000")
-            訂正して複写する(f, "400201", "9000")
+            訂正して複写する(f, "9000")
             Assert.Equal(18000L, 集計("2100", "01"))
             削除する(f)
             Assert.Equal(9000L, 集計("2100", "01"))
@@ -239,21 +237,20 @@ Public Class VoucherTests
         If 口座 <> "" Then FamilyAccount8.mdl伝票モジュール.補助科目登録(口座, "-1", "口座", False)
         Using f As Form = Activator.CreateInstance(GetType(FamilyAccount8.frm現金入力).Assembly.GetType("FamilyAccount8." & 画面))
             f.Show()
-            Dim 部品 = Function(名前 As String) f.Controls.Find(名前, True)(0)
-            Dim 科目 As ComboBox() = If(画面 = "frmその他科目入力", {"借方科目コンボ", "貸方科目コンボ"}, {"科目選択コンボ"}).Select(Function(名前) CType(部品(名前), ComboBox)).ToArray
+            Dim 科目 As ComboBox() = If(画面 = "frmその他科目入力", {"借方科目コンボ", "貸方科目コンボ"}, {"科目選択コンボ"}).Select(Function(名前) CType(部品(f, 名前), ComboBox)).ToArray
             For Each c As ComboBox In 科目
                 c.SelectedValue = If(c Is 科目(0), 相手科目, 口座 & "01")
             Next
-            CType(部品("日付ピッカー"), DateTimePicker).Value = #3/10/2026#
+            CType(部品(f, "日付ピッカー"), DateTimePicker).Value = #3/10/2026#
             For Each 入出金 As ComboBox In f.Controls.Find("入出金コンボ", True)
                 入出金.SelectedIndex = 0
             Next
-            部品("金額テキスト").Text = "1000"
-            CType(部品("登録ボタン"), Button).PerformClick()
+            部品(f, "金額テキスト").Text = "1000"
+            CType(部品(f, "登録ボタン"), Button).PerformClick()
             Assert.Equal(1, 読む("SELECT * FROM T_伝票 WHERE ユーザID=1").Rows.Count)
             Assert.All(科目, Sub(c) Assert.Equal(-1, c.SelectedIndex))
-            部品("金額テキスト").Text = "2000"
-            Assert.False(部品("登録ボタン").Enabled)
+            部品(f, "金額テキスト").Text = "2000"
+            Assert.False(部品(f, "登録ボタン").Enabled)
         End Using
     End Sub
 

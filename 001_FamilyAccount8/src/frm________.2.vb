@@ -258,8 +258,6 @@ Public Class frm買掛金未払金入力
                 登録ボタン.Tag = -1
                 登録ボタン可否変更(sender, New System.EventArgs())
 
-            ' The row is removed in place without DataBind, so balances shown in the other rows
-            ' keep their loaded values until the next reload.
             Case 9 '削除
                 If MessageBox.Show("選択された情報を削除します。" & vbCrLf & "一度削除すると取り消すことは出来ません。" & vbCrLf & "よろしいですか？", "削除の確認", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                     '選択されているセルが所属する出力を取得

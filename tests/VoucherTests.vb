@@ -130,18 +130,9 @@ Public Class VoucherTests
         FamilyAccount8.mdl伝票モジュール.補助科目登録("1001", "-1", "Suica", False)
         Using f As New FamilyAccount8.frm電子マネー入力
             f.Show()
-            f.日付ピッカー.Value = #3/10/2026#
-            f.入出金コンボ.SelectedIndex = 0
-            f.科目選択コンボ.SelectedValue = "400203"
-            f.摘要コンボ.Text = "電車"
-            f.金額テキスト.Text = "3000"
-            f.登録ボタン.PerformClick()
+            登録する(f, #3/10/2026#, 0, "400203", "電車", "3000")
             Assert.Equal(-3000L, 集計("1001", "01"))
-            セルを押す(f.dgv1, 7, 0)
-            f.金額テキスト.Text = "5000"
-            f.登録ボタン.PerformClick()
-            セルを押す(f.dgv1, 8, 0)
-            f.登録ボタン.PerformClick()
+            訂正して複写する(f, "5000")
             Assert.Equal(2, f.dgv1.Rows.Count)
             Assert.Equal(-10000L, CLng(f.dgv1(6, 1).Value))
             Assert.Equal(-10000L, 集計("1001", "01"))
@@ -210,11 +201,7 @@ Public Class VoucherTests
         FamilyAccount8.mdl伝票モジュール.補助科目登録("1002", "-1", "Tポイント", False)
         Using f As New FamilyAccount8.frmカードポイント入力
             f.Show()
-            f.日付ピッカー.Value = #3/10/2026#
-            f.入出金コンボ.SelectedIndex = 0
-            f.科目選択コンボ.SelectedValue = "400201"
-            f.金額テキスト.Text = "800"
-            f.登録ボタン.PerformClick()
+            登録する(f, #3/10/2026#, 0, "400201", "", "800")
             Assert.Equal(-800L, CLng(f.dgv1(6, 0).Value))
         End Using
         Assert.Equal(-800L, 集計("1002", "01"))

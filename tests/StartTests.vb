@@ -116,4 +116,12 @@ Public Class StartTests
         Assert.Equal("試用期間終了", 残り)
     End Sub
 
+    ''' <summary>Without its database the start says so and ends, before the licence check.</summary>
+    <Fact>
+    Public Sub データベースに接続できない起動は知らせて終わる()
+        File.Delete(Path.Combine(作業フォルダ, "account4_Sole.mdb"))
+        Assert.False(起動する(Sub(f) f.OK_Button.PerformClick()))
+        Assert.Equal({"ファイルに接続できませんでした。"}, メッセージ)
+    End Sub
+
 End Class

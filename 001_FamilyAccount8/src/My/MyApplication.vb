@@ -12,6 +12,9 @@ Namespace My
         Private Const DbProvider As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=[0];Persist Security Info=True;Jet OLEDB:Database Password=<DB_PASSWORD>;"
 #End Region
 
+        ' MDB接続失敗
+        Private blnDbConnectFailed As Boolean = False
+
         ' ログイン画面表示を遅延させる時間を ミリ秒単位で設定できます。
         Protected Overrides Function OnInitialize(ByVal commandLineArgs As System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
             Me.MinimumSplashScreenDisplayTime = 1500
@@ -24,6 +27,9 @@ Namespace My
             End If
             If My.Settings.STR_VERSION = "KOZINZIGYOUNUSHI" Then
                 mdbConnection_Kozin()
+            End If
+            If blnDbConnectFailed Then
+                Exit Function
             End If
 
 
@@ -102,8 +108,9 @@ Namespace My
                     mdl基本モジュール.cn.Close()
                 End If
             Catch ex As Exception
-                ' On failure startup still goes on, and cn may be set but unusable.
+                ' On failure the flag is set and OnInitialize stops the startup.
                 MsgBox("ファイルに接続できませんでした。")
+                blnDbConnectFailed = True
             End Try
         End Sub
 
@@ -118,6 +125,7 @@ Namespace My
                 End If
             Catch ex As Exception
                 MsgBox("ファイルに接続できませんでした。")
+                blnDbConnectFailed = True
             End Try
         End Sub
 

@@ -15,9 +15,8 @@ Public Class PrtForm_0
 
     Private Sub PrtForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The template is looked up under Resources below the current working directory, so the
-        ' path depends on where the process runs.
-        Dim appDir As String = System.IO.Directory.GetCurrentDirectory()
+        ' The template is looked up under Resources below the application's startup directory.
+        Dim appDir As String = System.Windows.Forms.Application.StartupPath
         ''レポートファイルを開く
         Me.CellReport1.FileName = appDir + "\Resources\ファースト帳票.xlsx"
 
@@ -54,7 +53,7 @@ Public Class PrtForm_0
         End If
         ' Pages are counted from the longer of the two columns at 50 rows each; 120 rows give
         ' Ceiling(2.4) = 3 pages.
-        page = Math.Ceiling(maxrow / (page_rows + 1))
+        page = Math.Max(1, Math.Ceiling(maxrow / (page_rows + 1)))
 
         Me.CellReport1.Cell("**page").Value = page_no & "/" & page & "ページ"
 

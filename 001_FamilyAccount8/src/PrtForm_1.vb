@@ -14,9 +14,9 @@ Public Class PrtForm_1
 
     Private Sub PrtForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The template path depends on the current working directory, not on where the program
-        ' file lies.
-        Dim appDir As String = System.IO.Directory.GetCurrentDirectory()
+        ' The template path depends on where the program file lies, not on the current working
+        ' directory.
+        Dim appDir As String = Application.StartupPath
         ''レポートファイルを開く
         Me.CellReport1.FileName = appDir + "\Resources\家庭決算書帳票.xlsx"
 
@@ -81,8 +81,8 @@ Public Class PrtForm_1
         End If
         ' Each section is paged on its own at 50 rows per page, and the total counts both. For
         ' example, 60 balance rows and 30 income rows give 2 + 1 = 3 pages.
-        page_bs = Math.Ceiling(maxrow_bs / (page_rows + 1))
-        page_pl = Math.Ceiling(maxrow_pl / (page_rows + 1))
+        page_bs = Math.Max(1, Math.Ceiling(maxrow_bs / (page_rows + 1)))
+        page_pl = Math.Max(1, Math.Ceiling(maxrow_pl / (page_rows + 1)))
 
         page_all = page_bs + page_pl
 

@@ -21,9 +21,9 @@ Public Class PrtForm_2
 
     Private Sub PrtForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' The template is looked up under the process's current directory, not the executable's
-        ' folder, so the preview depends on the working directory when it opens.
-        Dim c As String = Directory.GetCurrentDirectory()
+        ' The template is looked up under the executable's folder, so the preview does not depend
+        ' on the working directory when it opens.
+        Dim c As String = Application.StartupPath
         CellReport1.FileName = c & "\Resources\予算実績対照表.xlsx"
         'レポートを起動
         CellReport1.Report.Start()
@@ -70,9 +70,9 @@ Public Class PrtForm_2
         Dim PlNum As Integer = cntPL1 + cntPL2
 
         '貸借シートのページ数(切り上げ)
-        Dim EndBSPages As Integer = System.Math.Ceiling(BsNum / (MaxNum + 1))
+        Dim EndBSPages As Integer = System.Math.Max(1, System.Math.Ceiling(BsNum / (MaxNum + 1)))
         '損益シートのページ数(切り上げ)
-        Dim EndPLPages As Integer = System.Math.Ceiling(PlNum / (MaxNum + 1))
+        Dim EndPLPages As Integer = System.Math.Max(1, System.Math.Ceiling(PlNum / (MaxNum + 1)))
 
         ' Both sections are rounded up separately because the income statement never shares a page
         ' with the balance sheet. With 45 balance-sheet rows and 10 income rows, the total is 2 +

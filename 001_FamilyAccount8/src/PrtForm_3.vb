@@ -19,9 +19,9 @@ Public Class PrtForm_3
     Private Sub PrtForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim straAppDir As String
-        ' The template is looked up under the current working directory, not the program's folder,
-        ' so it is only found while that directory holds Resources.
-        straAppDir = System.IO.Directory.GetCurrentDirectory
+        ' The template is looked up under the program's folder, whatever the current working
+        ' directory is.
+        straAppDir = System.Windows.Forms.Application.StartupPath
 
         CellReport1.FileName = straAppDir + "\Resources\ファースト帳票.xlsx"
 

@@ -26,8 +26,8 @@ Public Class PrtForm_8
 
     Private Sub PrtForm1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'レイアウトファイルを読み込みます。
-        Dim dir As String = System.IO.Directory.GetCurrentDirectory()
-        ' The path is resolved against the process's current directory, so the layout must sit
+        Dim dir As String = System.Windows.Forms.Application.StartupPath
+        ' The path is resolved against the application's startup folder, so the layout must sit
         ' under Resources there.
         CellReport1.FileName = dir + "\Resources\仕訳日計表.xlsx"
 

@@ -37,7 +37,7 @@ Public Class frmChgPW
 
 
         ' 新パスワードが一致していない場合
-        If txtNewPW.Text <> txtChkPW.Text Then
+        If Not String.Equals(txtNewPW.Text, txtChkPW.Text, StringComparison.Ordinal) Then
             lblNewPWMsg.Text = "新パスワードに誤りがあります。"
             txtNewPW.Text = ""
             txtChkPW.Text = ""
@@ -62,16 +62,19 @@ Public Class frmChgPW
         Dim cm As New OleDbCommand
 
         cn.Open()
+        Try
 
-        cm = New OleDbCommand("UPDATE M_ユーザ管理 " & _
-                              "SET パスワード = ? " & _
-                              " WHERE ユーザID = ?", cn)
-        cm.Parameters.AddWithValue("?", txtNewPW.Text)
-        cm.Parameters.AddWithValue("?", mstrID)
+            cm = New OleDbCommand("UPDATE M_ユーザ管理 " & _
+                                  "SET パスワード = ? " & _
+                                  " WHERE ユーザID = ?", cn)
+            cm.Parameters.AddWithValue("?", txtNewPW.Text)
+            cm.Parameters.AddWithValue("?", mstrID)
 
-        cm.ExecuteNonQuery()
+            cm.ExecuteNonQuery()
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
     End Sub
 

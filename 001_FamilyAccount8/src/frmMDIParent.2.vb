@@ -316,7 +316,7 @@ Partial Public Class frmMDIParent
             frm現金入力.MdiParent = Me
             frm現金入力.Show()
         End If
-        Cursor.Current = Cursors.WaitCursor
+        Cursor.Current = Cursors.Default
 
     End Sub
 
@@ -345,7 +345,7 @@ Partial Public Class frmMDIParent
                 frm普通預金入力.Show()
             End If
         End If
-        Cursor.Current = Cursors.WaitCursor
+        Cursor.Current = Cursors.Default
     End Sub
 
     ''' <summary>
@@ -373,7 +373,7 @@ Partial Public Class frmMDIParent
                 frmカード入力.Show()
             End If
         End If
-        Cursor.Current = Cursors.WaitCursor
+        Cursor.Current = Cursors.Default
     End Sub
 
     Private Sub 現預金以外StripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 現預金以外StripButton.Click, 現金普通預金以外の取引ToolStripMenuItem.Click
@@ -386,7 +386,7 @@ Partial Public Class frmMDIParent
             frmその他科目入力.MdiParent = Me
             frmその他科目入力.Show()
         End If
-        Cursor.Current = Cursors.WaitCursor
+        Cursor.Current = Cursors.Default
     End Sub
 
 

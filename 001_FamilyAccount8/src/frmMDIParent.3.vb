@@ -329,7 +329,7 @@ Partial Public Class frmMDIParent
                 frm電子マネー入力.MdiParent = Me
                 frm電子マネー入力.Show()
             End If
-            Cursor.Current = Cursors.WaitCursor
+            Cursor.Current = Cursors.Default
         Catch ex As Exception
             MessageBox.Show("次のエラーが発生しました。：" + ex.Message, "家庭決算書", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -360,7 +360,7 @@ Partial Public Class frmMDIParent
                     frmカードポイント入力.Show()
                 End If
             End If
-            Cursor.Current = Cursors.WaitCursor
+            Cursor.Current = Cursors.Default
         Catch ex As Exception
             MessageBox.Show("次のエラーが発生しました。：" + ex.Message, "家庭決算書", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -378,7 +378,7 @@ Partial Public Class frmMDIParent
                 frmようこそ.MdiParent = Me
                 frmようこそ.Show()
             End If
-            Cursor.Current = Cursors.WaitCursor
+            Cursor.Current = Cursors.Default
         Catch ex As Exception
             MessageBox.Show("次のエラーが発生しました。：" + ex.Message, "家庭決算書", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -22,7 +22,7 @@ Public Class frmRegistUser
             Exit Sub
         End If
 
-        If txtNewPassword.Text <> txtChkPassword.Text Then
+        If Not String.Equals(txtNewPassword.Text, txtChkPassword.Text, StringComparison.Ordinal) Then
             lblPasswordMsg.Text = "パスワードに誤りがあります。"
             txtNewPassword.Text = ""
             txtChkPassword.Text = ""
@@ -54,13 +54,16 @@ Public Class frmRegistUser
 
         'ユーザー情報の登録
         cn.Open()
+        Try
 
-        cmd = New OleDb.OleDbCommand("INSERT INTO M_ユーザ管理 (ユーザID,ユーザ名,パスワード) VALUES  (" & i & " ,? ,?)", cn)
-        cmd.Parameters.AddWithValue("?", txtUserName.Text)
-        cmd.Parameters.AddWithValue("?", txtNewPassword.Text)
-        cmd.ExecuteNonQuery()
+            cmd = New OleDb.OleDbCommand("INSERT INTO M_ユーザ管理 (ユーザID,ユーザ名,パスワード) VALUES  (" & i & " ,? ,?)", cn)
+            cmd.Parameters.AddWithValue("?", txtUserName.Text)
+            cmd.Parameters.AddWithValue("?", txtNewPassword.Text)
+            cmd.ExecuteNonQuery()
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         '標準項目マスタの登録 
         InsSetting_NEW(i)

@@ -299,6 +299,7 @@ Public Class frm科目月別残高
 
         月別推移グラフ.Series.Add(s)
         月別推移グラフ.Series(s).ChartType = DataVisualization.Charting.SeriesChartType.Column
+        月別推移グラフ.ChartAreas(0).AxisX.CustomLabels.Clear()
         月別推移グラフ.ChartAreas(0).AxisX.CustomLabels.Add(2, 0, "1")
         月別推移グラフ.ChartAreas(0).AxisX.CustomLabels.Add(4, 0, "2")
         月別推移グラフ.ChartAreas(0).AxisX.CustomLabels.Add(6, 0, "3")

@@ -57,9 +57,9 @@ Public Class frm売掛金未収金入力
         da = New OleDbDataAdapter(cmd)
         tbl科目名A = New DataTable
         da.Fill(tbl科目名A)
-        combo補助科目.DataSource = tbl科目名A
         combo補助科目.DisplayMember = "名称"
         combo補助科目.ValueMember = "科目ID"
+        combo補助科目.DataSource = tbl科目名A
         ' The combo's SelectedIndexChanged handler compares against _yokinKamokuID, so selecting
         ' the starting ID here does not reload anything.
         combo補助科目.SelectedValue = _yokinKamokuID

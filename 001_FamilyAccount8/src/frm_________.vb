@@ -62,7 +62,7 @@ Public Class frmその他事業科目追加
         'テキストボックス状態
         dgv.BeginEdit(True)
         '追加ボタン制御（カウントが約12個になったら無効にする）
-        TryCast(sender, Button).Enabled = dgv.Rows.Count <= 12
+        TryCast(sender, Button).Enabled = dgv.Rows.Count < 12
     End Sub
 
 
@@ -77,7 +77,7 @@ Public Class frmその他事業科目追加
             dgv.Rows.RemoveAt(dgv.SelectedCells(0).RowIndex)
         End If
         '追加のボタン制御(12個に達した場合無効にする
-        IIf(TryCast(sender, Button) Is btn補助科目削除2, btn補助科目追加2, btn補助科目追加2).Enabled = dgv補助科目2.Rows.Count <= 12
+        IIf(TryCast(sender, Button) Is btn補助科目削除2, btn補助科目追加2, btn補助科目追加2).Enabled = dgv補助科目2.Rows.Count < 12
     End Sub
 
     'バリデートチェック

@@ -105,6 +105,24 @@ Public Class LedgerTests
         Assert.Contains("掛仕入", 列(入力.dgv1, 2))
     End Sub
 
+    ''' <summary>A description that holds a comma is quoted, so the row keeps its six columns.</summary>
+    <Fact>
+    Public Sub 科目日別明細のCSVはカンマを含む内容を一つの列に書く()
+        伝票("2026/05/06", "4002", "05", "1000", "00", 500, "電話代, 追加分")
+        Dim 主 As FamilyAccount8.frmMDIParent = 主画面()
+        主.科目月別残高ToolStripMenuItem.PerformClick()
+        Dim f As FamilyAccount8.frm科目月別残高 = FamilyAccount8.My.MyProject.Forms.frm科目月別残高
+        Dim l As ListBox = f.Uc科目選択リストボックス1
+        l.SelectedIndex = Enumerable.Range(0, l.Items.Count).First(Function(i) l.Items(i)("名称").ToString.Trim = "現金")
+        Dim クリック As New DataGridViewCellMouseEventArgs(2, 4, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgv1, {クリック})
+        Assert.IsType(Of FamilyAccount8.frm科目日別明細)(主.ActiveMdiChild)
+        Dim csv As String = Path.Combine(作業フォルダ, "daily.csv")
+        応答しながら(csv, Sub() 主.ToolStripMenuItem4.PerformClick())
+        Dim 行 As String = File.ReadAllLines(csv, Text.Encoding.Default).Single(Function(s) s.Contains("追加分"))
+        Assert.Equal("2026/05/06,""電話代, 追加分"",通常事業費 / 通信費,0,500,35500", 行)
+    End Sub
+
     ''' <summary>The file is written in Encoding.Default, the locale's (UTF-8 under ja_JP.UTF-8).</summary>
     <Fact>
     Public Sub 年の終わりにのCSVは来年度の貸借対照表の行を書き出す()

@@ -129,6 +129,13 @@ Module mdl基本モジュール
         Return ArraySum(results)
     End Function
 
+    ''' <summary>A CSV field: text that holds a comma, a quote or a line break is quoted, its quotes doubled.</summary>
+    Private Function CsvField(ByVal value As Object) As String
+        Dim s As String = Convert.ToString(value)
+        If s.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return s
+        Return """" & s.Replace("""", """""") & """"
+    End Function
+
     Public Sub WriteToCSV()
         '-------------------------------------------------------------------------------------
         ' 機能      : 表示中の帳票をCSVファイルに書き出す
@@ -161,7 +168,7 @@ Module mdl基本モジュール
                         End If
                     End If
                 End If
-                dtAll = dtAll & bind.Current.Item("名称") & "," & bind.Current.Item("合計") & "," & bind.Current.Item("累計") & vbCrLf
+                dtAll = dtAll & CsvField(bind.Current.Item("名称")) & "," & bind.Current.Item("合計") & "," & bind.Current.Item("累計") & vbCrLf
                 bind.MoveNext()
             Next
             bind.MoveFirst()
@@ -200,8 +207,8 @@ Module mdl基本モジュール
             End If
             i = 0
             Do While i <= ldtTemp.Rows.Count - 1
-                dtAll = dtAll & ldtTemp.Rows(i).Item("日付") & "," & ldtTemp.Rows(i).Item("内容") & _
-                        "," & ldtTemp.Rows(i).Item("相手科目") & "," & ldtTemp.Rows(i).Item("増") & _
+                dtAll = dtAll & ldtTemp.Rows(i).Item("日付") & "," & CsvField(ldtTemp.Rows(i).Item("内容")) & _
+                        "," & CsvField(ldtTemp.Rows(i).Item("相手科目")) & "," & ldtTemp.Rows(i).Item("増") & _
                         "," & ldtTemp.Rows(i).Item("減") & "," & ldtTemp.Rows(i).Item("残高") & vbCrLf
                 i += 1
             Loop
@@ -228,7 +235,7 @@ Module mdl基本モジュール
                         End If
                     End If
                 End If
-                dtAll = dtAll & ldt_.Rows(i).Item("名称") & "," & _
+                dtAll = dtAll & CsvField(ldt_.Rows(i).Item("名称")) & "," & _
                       ldt_.Rows(i).Item("累計") & vbCrLf
                 i += 1
             Loop

@@ -77,10 +77,13 @@ Public Class 伝票
 			.Parameters.Item("@ユーザID").Value = frmMDIParent.giUserID
 		End With
 
-		cmd.ExecuteNonQuery()
-
-		' Closes the connection even if it was already open before this call.
-		cn.Close()
+		Try
+			cmd.ExecuteNonQuery()
+		Finally
+			' Closes the connection even if it was already open before this call.
+			cn.Close()
+			cmd.Dispose()
+		End Try
 	End Sub
 
 End Class

@@ -39,10 +39,11 @@ Public Class ucPL
         '選択科目を配列から取出しキーをセットします
         選択科目ID = Rows(theCellImHoveringOver.RowIndex).Cells(0).Value '科目ID
         科目名 = Rows(theCellImHoveringOver.RowIndex).Cells(1).Value
-        ' Columns 0 to 2 are read as ID, name and budget. A null budget leaves 予算額 at its earlier
-        ' value.
+        ' Columns 0 to 2 are read as ID, name and budget. A null budget sets 予算額 to 0.
         If Not IsDBNull(Rows(theCellImHoveringOver.RowIndex).Cells(2).Value) Then
             予算額 = Rows(theCellImHoveringOver.RowIndex).Cells(2).Value
+        Else
+            予算額 = 0
         End If
 
         RaiseEvent OnClickEdit(Me, e)
@@ -80,7 +81,7 @@ Public Class ucPL
             dg.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.Wheat
         End If
         ' A column 2 value ending in "00", such as 12300, makes the row bold.
-        If Strings.Right(dg.Item(2, e.RowIndex).Value, 2) = "00" Then
+        If Not IsDBNull(dg.Item(2, e.RowIndex).Value) AndAlso Strings.Right(dg.Item(2, e.RowIndex).Value, 2) = "00" Then
             '小分類(合計金額部分)
             dg.Rows(e.RowIndex).DefaultCellStyle.Font =
             New Font(dg.Font, FontStyle.Bold)

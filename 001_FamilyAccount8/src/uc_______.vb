@@ -143,7 +143,7 @@ Public Class uc科目選択コンボ
             Me.ValueMember = "科目ID"
             Me.DataSource = dt
             Me.EndUpdate()
-            Me.SelectedIndex = tmpIndex
+            Me.SelectedIndex = If(tmpIndex < dt.Rows.Count, tmpIndex, -1)
             _databinded = True
 
         Catch ex As Exception
@@ -191,7 +191,8 @@ Public Class uc科目選択コンボ
             fo = New Font(e.Font, FontStyle.Regular)
             ' Rows whose 入力可否 is True are drawn in bold.
             If drv("入力可否") = True Then
-                fo = New Font(fo, FontStyle.Bold)
+                fo.Dispose()
+                fo = New Font(e.Font, FontStyle.Bold)
             End If
             e.Graphics.DrawString(strItem1, fo, br, New RectangleF(e.Bounds.X, e.Bounds.Y, intSepPosition, e.Bounds.Height))
             e.Graphics.DrawLine(Pens.White, intSepPosition, e.Bounds.Y, intSepPosition, e.Bounds.Y + e.Bounds.Height)
@@ -201,6 +202,8 @@ Public Class uc科目選択コンボ
             e.DrawFocusRectangle()
             'リソースを解放する
             e.Graphics.Flush()
+            fo.Dispose()
+            br.Dispose()
         End If
     End Sub
 

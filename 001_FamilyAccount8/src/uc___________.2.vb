@@ -100,7 +100,7 @@ Public Class uc補助科目データグリッド
         ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) _
         Handles Me.CellBeginEdit
         '数値の場合のみ
-        If IsNumeric(Me(e.ColumnIndex, e.RowIndex).Value) Then
+        If e.ColumnIndex = 2 AndAlso IsNumeric(Me(e.ColumnIndex, e.RowIndex).Value) Then
             '編集開始時に通貨表示を数値に戻す
             Me(e.ColumnIndex, e.RowIndex).Value = CInt(Me(e.ColumnIndex, e.RowIndex).Value)
         End If
@@ -180,8 +180,8 @@ Public Class uc補助科目データグリッド
         Me.Rows(e.RowIndex).ErrorText = String.Empty
         '残高項目の場合のみ
         If e.ColumnIndex = 2 Then
-            If Me(e.ColumnIndex, e.RowIndex).FormattedValue = "" Then
-                '空白の場合「\0」を設定
+            If Me(e.ColumnIndex, e.RowIndex).FormattedValue = "" OrElse Not IsNumeric(Me(e.ColumnIndex, e.RowIndex).Value) Then
+                '空白または数値でない場合「\0」を設定
                 Me(e.ColumnIndex, e.RowIndex).Value = FormatCurrency(0)
             Else
                 '入力後のnumericValueをコンマ編集した値にセットする

@@ -25,18 +25,19 @@ Public Class uc科目選択リストボックス
 
         Try
             Dim tmpIndex As Integer = Me.SelectedIndex
-            Dim cmd As New OleDb.OleDbCommand
 
             ' Unlike the combo, this ordering has no leading key for IDs below '400000'.
-            cmd = New OleDb.OleDbCommand("SELECT * FROM Q_入力用科目 ORDER BY (科目ID >= '500000' AND 科目ID <='509999'),(科目ID >= '400000' AND 科目ID <='409999'),(科目ID >= '510000' AND 科目ID <='519999'),(科目ID >= '410000' AND 科目ID <='419999'),科目ID,表示順", mdl基本モジュール.cn)
+            Using cmd As New OleDb.OleDbCommand("SELECT * FROM Q_入力用科目 ORDER BY (科目ID >= '500000' AND 科目ID <='509999'),(科目ID >= '400000' AND 科目ID <='409999'),(科目ID >= '510000' AND 科目ID <='519999'),(科目ID >= '410000' AND 科目ID <='419999'),科目ID,表示順", mdl基本モジュール.cn)
 
-            'パラメータ
-            cmd.Parameters.Add("@ユーザID", OleDb.OleDbType.Integer) 'ユーザID
-            cmd.Parameters("@ユーザID").Value = frmMDIParent.giUserID
+                'パラメータ
+                cmd.Parameters.Add("@ユーザID", OleDb.OleDbType.Integer) 'ユーザID
+                cmd.Parameters("@ユーザID").Value = frmMDIParent.giUserID
 
-            Dim sqlAdapter As New OleDb.OleDbDataAdapter(cmd)
-            dt = New DataTable
-            sqlAdapter.Fill(dt)
+                Using sqlAdapter As New OleDb.OleDbDataAdapter(cmd)
+                    dt = New DataTable
+                    sqlAdapter.Fill(dt)
+                End Using
+            End Using
             'データバインド
 
             Me.BeginUpdate()
@@ -58,6 +59,8 @@ Public Class uc科目選択リストボックス
     ''' Any exception while drawing is swallowed, so a row may simply be left unpainted.
     ''' </summary>
     Private Sub me_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles Me.DrawItem
+        Dim fo As Font = Nothing
+        Dim br As Brush = Nothing
         Try
             'インデックスが-1の時DisplayMemberが未選択の時 
             'も、イベントは発生する
@@ -70,8 +73,6 @@ Public Class uc科目選択リストボックス
                 Dim str As String = drv.Item("名称").ToString
 
                 '描画するブラシの設定 
-                Dim fo As Font
-                Dim br As Brush
                 If (e.State And DrawItemState.Selected) <> 0 Then
                     br = New SolidBrush(Color.White)
                     '選択されている 
@@ -103,11 +104,13 @@ Public Class uc科目選択リストボックス
                     ' Names beginning with a space then "+" are also bold. In Like, "+" is
                     ' literal.
                     If str = "[資産]" Or str = "[資産]" Or str = "[負債]" Or str = "[事業財産]" Or str = "[事業収入]" Or str = "[事業費用]" Or str = "[特別収入]" Or str = "[特別損失]" Or str Like " +*" Then
-                        fo = New Font(fo, FontStyle.Bold)
+                        fo.Dispose()
+                        fo = New Font(e.Font, FontStyle.Bold)
                     End If
                 Else
                     If str = "[資産]" Or str = "[資産]" Or str = "[負債]" Or str = "[正味財産]" Or str = "[収入]" Or str = "[消費]" Or str = "[特別収入]" Or str = "[特別消費]" Or str Like " +*" Then
-                        fo = New Font(fo, FontStyle.Bold)
+                        fo.Dispose()
+                        fo = New Font(e.Font, FontStyle.Bold)
                     End If
                 End If
 
@@ -121,7 +124,8 @@ Public Class uc科目選択リストボックス
             End If
         Catch
         Finally
-
+            If fo IsNot Nothing Then fo.Dispose()
+            If br IsNot Nothing Then br.Dispose()
         End Try
     End Sub
 

@@ -119,6 +119,8 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbCommand
+        Implements IDisposable
+
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
         Public ReadOnly Property Parameters As New OleDbParameterCollection
@@ -158,11 +160,13 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
-        Public Sub Dispose()
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
     Public Class OleDbDataAdapter
+        Implements IDisposable
+
         ' Result columns that Jet keeps as Yes/No even where SQLite loses the declared type (UNION).
         Private Shared ReadOnly YesNo As String() = {"期初", "期末", "非表示", "入力可否", "補助科目有無", "集計可否"}
         Public Property SelectCommand As OleDbCommand
@@ -201,6 +205,9 @@ Namespace Global.System.Data.OleDb
                 If wasClosed Then cn.Close()
             End Try
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     ''' <summary>Jet's +: two texts are joined, anything else is added as numbers; Null gives Null.</summary>

@@ -139,6 +139,21 @@ Public Class AdminTests
         Assert.Equal("", FamilyAccount8.mdl基本モジュール.Get科目名("105200"))
     End Sub
 
+    ''' <summary>Two accounts moved into one minor category in one session get the next two free IDs.</summary>
+    <Fact>
+    Public Sub 同じ小分類へ移した二つの勘定科目は別々の科目IDになる()
+        起動()
+        画面.勘定科目登録StripButton.PerformClick()
+        Dim g = FamilyAccountAdmin.My.MyProject.Forms.frm勘定科目.dgv勘定科目
+        Const 小分類 As Integer = FamilyAccountAdmin.frm勘定科目.GridColId.COL_SUBSUB
+        Const ID As Integer = FamilyAccountAdmin.frm勘定科目.GridColId.COL_ID
+        g(小分類, 行(g, ID, "1310")).Value = "不動産"
+        g(小分類, 行(g, ID, "1320")).Value = "不動産"
+        FamilyAccountAdmin.My.MyProject.Forms.frm勘定科目.btnCommit.PerformClick()
+        Assert.Equal("車両", 値("SELECT 科目名称 FROM M_勘定科目 WHERE 勘定科目ID='1101'"))
+        Assert.Equal("高額品", 値("SELECT 科目名称 FROM M_勘定科目 WHERE 勘定科目ID='1102'"))
+    End Sub
+
     <Fact>
     Public Sub 補助科目は選んだユーザーに追加され削除され選び直すと次のユーザーの画面になる()
         起動()

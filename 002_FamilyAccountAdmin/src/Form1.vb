@@ -495,7 +495,7 @@ Public Class frm勘定科目
                     ' A multiple of 10 means the search has left this major code's range, e.g. 39
                     ' to 40.
                     If loopSub Mod 10 = 0 Then
-                        If mdicMajor.ContainsValue(Strings.Left(loopSub, 1)) Then
+                        If Strings.Left(loopSub, 1) <> loopMajor.ToString() Then
                             MsgBox("登録可能な中分類の件数を超過しました。" & vbCrLf & "分類を変更するか整理してください。")
                             Exit Sub
                         End If
@@ -529,6 +529,10 @@ Public Class frm勘定科目
                     ' map. The stored string is added to 1 numerically, so a highest minor code of
                     ' "312" gives 313.
                     loopSubSub = CInt(mdicSubSubMax(ApplyValue) + 1)
+                    If loopSubSub Mod 10 = 0 Then
+                        MsgBox("登録可能な小分類の件数を超過しました。" & vbCrLf & "分類を変更するか整理してください。")
+                        Exit Sub
+                    End If
                 Else
                     ' With no minor code under this middle code yet, numbering starts at the
                     ' middle code times 10, e.g. 31 gives 310.
@@ -538,7 +542,7 @@ Public Class frm勘定科目
                 While mdicSubSub.ContainsValue(loopSubSub.ToString())
                     loopSubSub = loopSubSub + 1
                     If loopSubSub Mod 10 = 0 Then
-                        If mdicSub.ContainsValue(Strings.Left(loopSubSub, 2)) Then
+                        If Strings.Left(loopSubSub, 2) <> loopSub.ToString() Then
                             MsgBox("登録可能な小分類の件数を超過しました。" & vbCrLf & "分類を変更するか整理してください。")
                             Exit Sub
                         End If
@@ -576,7 +580,7 @@ Public Class frm勘定科目
                     ' 分類内登録可能件数超過チェック
                     If loopID Mod 10 = 0 Then
                         ' 小分類内の科目コードを使い切った場合エラー
-                        If mdicSubSub.ContainsValue(Strings.Left(loopID, 3)) Then
+                        If Strings.Left(loopID, 3) <> loopSubSub.ToString() Then
                             MsgBox("同一分類内で登録可能な科目件数を超過しました。" & vbCrLf & "分類を変更するか整理してください。")
                             Exit Sub
                         End If
@@ -585,6 +589,10 @@ Public Class frm勘定科目
 
                 End While
                 ApplyValue = loopID.ToString()
+                mdicID.Add(dgv勘定科目(GridColId.COL_MAJOR, e.RowIndex).Value _
+                    & "-" & dgv勘定科目(GridColId.COL_SUB, e.RowIndex).Value _
+                    & "-" & dgv勘定科目(GridColId.COL_SUBSUB, e.RowIndex).Value _
+                    & "-" & dgv勘定科目(GridColId.COL_NAME, e.RowIndex).Value, ApplyValue)
 
             End If
 
@@ -627,7 +635,7 @@ Public Class frm勘定科目
     Private Sub dgv勘定科目_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgv勘定科目.CellFormatting
 
         ' 1行目は除く
-        If e.RowIndex = 0 Then
+        If e.RowIndex <= 0 Then
             Exit Sub
         End If
 
@@ -658,6 +666,7 @@ Public Class frm勘定科目
     End Sub
 
     Private Sub dgv勘定科目_CellPainting(sender As Object, e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgv勘定科目.CellPainting
+        If e.ColumnIndex < 0 Then Exit Sub
         'セルの下寄係線を消す
         e.AdvancedBorderStyle.Bottom = DataGridViewAdvancedCellBorderStyle.None
 

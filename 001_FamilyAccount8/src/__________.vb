@@ -61,9 +61,9 @@ Public Class frmカード入力
         da = New OleDb.OleDbDataAdapter(cmd)
         Dim dt As New DataTable
         da.Fill(dt)
-        combo補助科目.DataSource = dt
         combo補助科目.DisplayMember = "名称"
         combo補助科目.ValueMember = "科目ID"
+        combo補助科目.DataSource = dt
         combo補助科目.SelectedValue = _yokinKamokuID
 
         ' Repeated after the combos bind. Raising MinDate to the first day of the set month pulls

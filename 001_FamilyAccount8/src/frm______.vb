@@ -70,11 +70,11 @@ Public Class frm普通預金入力
             myDataTable = New DataTable
             myDataAdapter.Fill(myDataTable)
 
-            ' DisplayMember and ValueMember are set after DataSource, and SelectedValue last, so
+            ' DisplayMember and ValueMember are set before DataSource, and SelectedValue last, so
             ' the default account is selected by ID.
-            combo補助科目.DataSource = myDataTable
             combo補助科目.DisplayMember = "名称"
             combo補助科目.ValueMember = "科目ID"
+            combo補助科目.DataSource = myDataTable
             combo補助科目.SelectedValue = _yokinKamokuID
 
             ' Today is used only when the set year is the current year; otherwise the date stays

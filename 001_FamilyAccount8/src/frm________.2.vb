@@ -58,12 +58,10 @@ Public Class frm買掛金未払金入力
         adp.Fill(dt)
 
         'コンボボックスにセット
-        combo補助科目.DataSource = dt
         ' Overrides the designer's DisplayMember so names are shown while 科目ID stays the value.
         combo補助科目.DisplayMember = "名称"
         combo補助科目.ValueMember = "科目ID"
-        ' Binding the source can raise SelectedIndexChanged and switch _yokinKamokuID to the first
-        ' row; this line returns to "202001" when such a row exists.
+        combo補助科目.DataSource = dt
         combo補助科目.SelectedValue = _yokinKamokuID
 
         ' Outside the current year the picker stays on 1 January of the base year.

@@ -65,7 +65,7 @@ Public Class PrtForm_3
         End If
 
         '合計のページ数
-        intPage = Math.Ceiling(intMaxRC / (intMaxR + 1))
+        intPage = Math.Max(1, Math.Ceiling(intMaxRC / (intMaxR + 1)))
 
         CellReport1.Cell("**page").Value = intPageNo & "/" & intPage & "ページ"
 

@@ -36,10 +36,10 @@ Public Class PrtForm_4
         Dim intPage As Integer        '総ページ
 
         Dim straAppDir As String
-        straAppDir = System.IO.Directory.GetCurrentDirectory
+        straAppDir = Application.StartupPath
 
-        ' This template is also looked up under the current working directory, not the program's
-        ' folder.
+        ' This template is also looked up under the program's folder, not the current working
+        ' directory.
         CellReport1.FileName = straAppDir + "\Resources\家庭決算書帳票_月次推移.xlsx"
 
 

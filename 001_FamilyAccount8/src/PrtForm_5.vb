@@ -42,10 +42,10 @@ Public Class PrtForm_5
         Dim Yosan_nen As Integer
         Dim jisseki_nen_kessango As Integer
 
-        dir = IO.Directory.GetCurrentDirectory
+        dir = Application.StartupPath
 
-        ' The path is relative to the current working directory, so the template must be found
-        ' under Resources there.
+        ' The path is relative to the program's folder, so the template must be found under
+        ' Resources there.
         Me.CellReport1.FileName = dir & "\Resources\" & "予算実績対照表_月次推移.xlsx"
 
         ' The report has to be started and its template file loaded before any Page.Start.

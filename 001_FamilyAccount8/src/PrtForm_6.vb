@@ -34,9 +34,9 @@ Public Class PrtForm_6
         Dim pageNum As Integer  'ページカウンター
 
 
-        ' The template is looked up under the current working directory, so Resources\科目明細.xlsx
-        ' must be found there.
-        stDirectory = Directory.GetCurrentDirectory
+        ' The template is looked up under the program's folder, so Resources\科目明細.xlsx must be
+        ' found there.
+        stDirectory = Application.StartupPath
 
         CellReport1.FileName = stDirectory & "\Resources\科目明細.xlsx"
 

@@ -33,7 +33,7 @@ Public Class PrtForm_7
         Dim stDirectory As String
 
 
-        stDirectory = Directory.GetCurrentDirectory
+        stDirectory = Application.StartupPath
 
         CellReport1.FileName = stDirectory & "\Resources\家庭決算書帳票_月次推移.xlsx"
 
@@ -201,8 +201,8 @@ Public Class PrtForm_7
 
             ' A page holds 43 rows because cnt runs from 0 to 42. For example, 50 accounts give
             ' Ceiling(50 / 43) = 2 pages. January's row count drives paging and the row loop. With
-            ' no rows, Page_cnt is 0.
-            Page_cnt = CInt(Math.Ceiling(CDbl(dt.Rows.Count) / CDbl(maxRow + 1)))
+            ' no rows, the one page printed is counted.
+            Page_cnt = Math.Max(1, CInt(Math.Ceiling(CDbl(dt.Rows.Count) / CDbl(maxRow + 1))))
             CellReport1.Cell("**page").Value = CStr(pageNum) & "/" & CStr(Page_cnt) & "ページ"
 
             For p As Integer = 0 To dt.Rows.Count - 1   '行数（件数）をセット

@@ -75,7 +75,7 @@ Public Class PrtForm_8
             Dim dt1 As New DataTable
             da1.Fill(dt1)
             '合計ページ数
-            Dim pagemax As Integer = Math.Ceiling(dt1.Rows.Count / (lastpageno + 1))
+            Dim pagemax As Integer = Math.Max(1, Math.Ceiling(dt1.Rows.Count / (lastpageno + 1)))
             CellReport1.Cell("**page").Value = page & "/" & pagemax & "ページ"
             For r As Integer = 0 To dt1.Rows.Count - 1
                 'ページの変わり目を検知して新しいページを開始する

@@ -1,6 +1,6 @@
 '------------------------------------------------------------------------------
 ' Typed DataSet account4DataSet, written in the shape of the designer's generated code with only the
-' members ライセンス認証 (_______.vb) calls. The adapters run Jet SQL with positional ? parameters.
+' members ライセンス認証 (ライセンス認証.vb) calls. The adapters run Jet SQL with positional ? parameters.
 '------------------------------------------------------------------------------
 Option Strict On
 Option Explicit On

@@ -52,7 +52,7 @@ Public Class frmその他事業科目追加
         Dim dgv As DataGridView
 
         '操作対象のテーブルレイアウトパネルの判定と、該当行の追加
-        dgv = IIf(TryCast(sender, Button) Is btn補助科目追加2, Me.dgv補助科目2, Me.dgv補助科目2)
+        dgv = Me.dgv補助科目2
         ' The ID -1 marks the row as new. The default name uses the row count before the add, so
         ' with 3 rows the new one is named 補助科目3.
         dgv.Rows.Add(-1, False, "補助科目" & dgv.Rows.Count)
@@ -71,13 +71,13 @@ Public Class frmその他事業科目追加
         Dim dgv As DataGridView
 
         '操作対象のテーブルレイアウトパネルの判定を行う
-        dgv = IIf(TryCast(sender, Button) Is btn補助科目削除2, Me.dgv補助科目2, Me.dgv補助科目2)
+        dgv = Me.dgv補助科目2
         '選択行を削除する
         If dgv.SelectedCells.Count > 0 Then
             dgv.Rows.RemoveAt(dgv.SelectedCells(0).RowIndex)
         End If
         '追加のボタン制御(12個に達した場合無効にする
-        IIf(TryCast(sender, Button) Is btn補助科目削除2, btn補助科目追加2, btn補助科目追加2).Enabled = dgv補助科目2.Rows.Count < 12
+        btn補助科目追加2.Enabled = dgv補助科目2.Rows.Count < 12
     End Sub
 
     'バリデートチェック
@@ -110,7 +110,7 @@ Public Class frmその他事業科目追加
         Dim btn As Button
         Dim dgv As DataGridView = TryCast(sender, DataGridView)
 
-        btn = IIf(TryCast(sender, DataGridView) Is Me.dgv補助科目2, Me.btn補助科目削除2, Me.btn補助科目削除2)
+        btn = Me.btn補助科目削除2
         ' Only rows added in this dialog carry the ID -1, so only those can be deleted; loaded
         ' rows keep their stored IDs. With no cell selected, the button keeps its previous state.
         If dgv.SelectedCells.Count > 0 Then btn.Enabled = (dgv.Rows(dgv.SelectedCells(0).RowIndex).Cells(0).Value = -1)

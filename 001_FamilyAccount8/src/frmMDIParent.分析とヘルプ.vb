@@ -119,7 +119,7 @@ Partial Public Class frmMDIParent
         End Try
     End Sub
 
-    Private Sub ToolStripButton1_Click_1(sender As Object, e As EventArgs) Handles tsb家庭決算書QA.Click, 家庭決算書QAToolStripMenuItem.Click
+    Private Sub tsb家庭決算書QA_Click(sender As Object, e As EventArgs) Handles tsb家庭決算書QA.Click, 家庭決算書QAToolStripMenuItem.Click
         ' Each guide handler wraps the open call so any failure shows as an error box instead of
         ' escaping the click handler.
         Try

@@ -306,7 +306,7 @@ Partial Public Class frmMDIParent
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 現金StripButton.Click, 現金ToolStripMenuItem.Click
+    Private Sub 現金StripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 現金StripButton.Click, 現金ToolStripMenuItem.Click
         Cursor.Current = Cursors.WaitCursor
         If frm現金入力.Visible = True Then
             frm現金入力.BringToFront()
@@ -324,7 +324,7 @@ Partial Public Class frmMDIParent
     ''' Relabelled as receivables in the sole-proprietor edition, this handler opens receivable
     ''' entry there and ordinary-deposit entry otherwise.
     ''' </summary>
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 普通預金StripButton.Click, 普通預金ToolStripMenuItem.Click
+    Private Sub 普通預金StripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 普通預金StripButton.Click, 普通預金ToolStripMenuItem.Click
         Cursor.Current = Cursors.WaitCursor
         If My.Settings.STR_VERSION = CNS_KOZINZIGYONUSHI Then
             If frm売掛金未収金入力.Visible = True Then
@@ -352,7 +352,7 @@ Partial Public Class frmMDIParent
     ''' Relabelled as payables in the sole-proprietor edition, this handler opens payable entry
     ''' there and card entry otherwise.
     ''' </summary>
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles カード購入StripButton.Click, カード購入ToolStripMenuItem.Click
+    Private Sub カード購入StripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles カード購入StripButton.Click, カード購入ToolStripMenuItem.Click
         Cursor.Current = Cursors.WaitCursor
         If My.Settings.STR_VERSION = CNS_KOZINZIGYONUSHI Then
             If frm買掛金未払金入力.Visible = True Then

@@ -554,18 +554,16 @@ Public Class frm勘定科目
 
             '----------------------------科目コード 取得
             Dim loopID As Integer
-
-            ' 登録済みか否か判定
-            If mdicID.ContainsKey(dgv勘定科目(GridColId.COL_MAJOR, e.RowIndex).Value _
+            Dim strIDKey As String = dgv勘定科目(GridColId.COL_MAJOR, e.RowIndex).Value _
                 & "-" & dgv勘定科目(GridColId.COL_SUB, e.RowIndex).Value _
                 & "-" & dgv勘定科目(GridColId.COL_SUBSUB, e.RowIndex).Value _
-                & "-" & dgv勘定科目(GridColId.COL_NAME, e.RowIndex).Value) Then
+                & "-" & dgv勘定科目(GridColId.COL_NAME, e.RowIndex).Value
+
+            ' 登録済みか否か判定
+            If mdicID.ContainsKey(strIDKey) Then
 
                 ' 登録済みの場合
-                ApplyValue = mdicID(dgv勘定科目(GridColId.COL_MAJOR, e.RowIndex).Value _
-                    & "-" & dgv勘定科目(GridColId.COL_SUB, e.RowIndex).Value _
-                    & "-" & dgv勘定科目(GridColId.COL_SUBSUB, e.RowIndex).Value _
-                    & "-" & dgv勘定科目(GridColId.COL_NAME, e.RowIndex).Value)
+                ApplyValue = mdicID(strIDKey)
                 loopID = CInt(ApplyValue)
 
             Else
@@ -589,10 +587,7 @@ Public Class frm勘定科目
 
                 End While
                 ApplyValue = loopID.ToString()
-                mdicID.Add(dgv勘定科目(GridColId.COL_MAJOR, e.RowIndex).Value _
-                    & "-" & dgv勘定科目(GridColId.COL_SUB, e.RowIndex).Value _
-                    & "-" & dgv勘定科目(GridColId.COL_SUBSUB, e.RowIndex).Value _
-                    & "-" & dgv勘定科目(GridColId.COL_NAME, e.RowIndex).Value, ApplyValue)
+                mdicID.Add(strIDKey, ApplyValue)
 
             End If
 

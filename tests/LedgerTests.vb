@@ -23,6 +23,17 @@ Public Class LedgerTests
         Return dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(c).Value)).ToArray
     End Function
 
+    ''' <summary>科目月別残高: clicks 明細 on the month's row, which opens the chosen account's 科目日別明細.</summary>
+    Private Sub 月の明細を開く(f As FamilyAccount8.frm科目月別残高, 月の行 As Integer)
+        Dim クリック As New DataGridViewCellMouseEventArgs(2, 月の行, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgv1, {クリック})
+    End Sub
+
+    Private Sub 科目を選ぶ(f As FamilyAccount8.frm科目月別残高, 名称 As String)
+        Dim l As ListBox = f.Uc科目選択リストボックス1
+        l.SelectedIndex = Enumerable.Range(0, l.Items.Count).First(Function(i) l.Items(i)("名称").ToString.Trim = 名称)
+    End Sub
+
     <Fact>
     Public Sub 科目日別明細は月の伝票を残高つきで出す()
         Dim f As FamilyAccount8.frm科目日別明細 = FamilyAccount8.My.MyProject.Forms.frm科目日別明細
@@ -42,15 +53,12 @@ Public Class LedgerTests
     Public Sub 科目月別残高は資産を月ごとに積み上げ損益は月ごとに出し明細から日別明細を開く()
         Dim f As FamilyAccount8.frm科目月別残高 = FamilyAccount8.My.MyProject.Forms.frm科目月別残高
         f.Show()
-        Dim l As ListBox = f.Uc科目選択リストボックス1
-        Dim 選ぶ = Sub(名称 As String) l.SelectedIndex = Enumerable.Range(0, l.Items.Count).First(Function(i) l.Items(i)("名称").ToString.Trim = 名称)
-        選ぶ("現金")
+        科目を選ぶ(f, "現金")
         Assert.Equal({"0", "0", "0", "38000", "66000", "66000"}, 列(f.dgv1, 1).Take(6))
-        選ぶ("仕入")
+        科目を選ぶ(f, "仕入")
         Assert.Equal({"0", "0", "0", "12000", "0", "0"}, 列(f.dgv1, 1).Take(6))
         ' 4月の「明細」をクリックすると補助科目（仕入）の日別明細が開く
-        Dim クリック As New DataGridViewCellMouseEventArgs(2, 3, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgv1, {クリック})
+        月の明細を開く(f, 3)
         Dim 明細 As FamilyAccount8.frm科目日別明細 = FamilyAccount8.My.MyProject.Forms.frm科目日別明細
         Assert.Equal({"仕入"}, 列(明細.dgv1, 2))
         Assert.Equal({"12000"}, 列(明細.dgv1, 6))
@@ -112,10 +120,8 @@ Public Class LedgerTests
         Dim 主 As FamilyAccount8.frmMDIParent = 主画面()
         主.科目月別残高ToolStripMenuItem.PerformClick()
         Dim f As FamilyAccount8.frm科目月別残高 = FamilyAccount8.My.MyProject.Forms.frm科目月別残高
-        Dim l As ListBox = f.Uc科目選択リストボックス1
-        l.SelectedIndex = Enumerable.Range(0, l.Items.Count).First(Function(i) l.Items(i)("名称").ToString.Trim = "現金")
-        Dim クリック As New DataGridViewCellMouseEventArgs(2, 4, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgv1, {クリック})
+        科目を選ぶ(f, "現金")
+        月の明細を開く(f, 4)
         Assert.IsType(Of FamilyAccount8.frm科目日別明細)(主.ActiveMdiChild)
         Dim csv As String = Path.Combine(作業フォルダ, "daily.csv")
         応答しながら(csv, Sub() 主.ToolStripMenuItem4.PerformClick())

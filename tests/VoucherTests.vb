@@ -193,6 +193,25 @@ Public Class VoucherTests
         Assert.Equal(100000L, 集計("1051", "01"))
     End Sub
 
+    ''' <summary>Text pasted into the amount box that is no number stays there when the box gets the focus again.</summary>
+    <Fact>
+    Public Sub 金額に数字でない文字を貼り付けてから入り直しても止まらない()
+        利用者1で開く()
+        Dim 例外 As Exception = Nothing
+        Dim 記録 As Threading.ThreadExceptionEventHandler = Sub(s, e) 例外 = e.Exception
+        AddHandler Application.ThreadException, 記録
+        Using f As New FamilyAccount8.frm現金入力
+            f.Show()
+            Clipboard.SetText("abc")
+            f.金額テキスト.Focus()
+            f.金額テキスト.Paste()
+            f.日付ピッカー.Focus()
+            f.金額テキスト.Focus()
+        End Using
+        RemoveHandler Application.ThreadException, 記録
+        Assert.Null(例外)
+    End Sub
+
     ''' <summary>カードポイント is a household screen, so it runs on account4.mdb.</summary>
     <Fact>
     Public Sub カードポイントの伝票は家庭版の口座に入る()

@@ -62,7 +62,7 @@ Public Class 通貨入力テキストボックス
 
 	'フォーカス取得時に数値かチェックして通貨単位部分を取り除く
 	Private Sub FocusGet(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
-		If Me.TextLength > 0 Then
+		If IsNumeric(Me.Text) Then
 			Me.Text = CLng(Me.Text)
 			Me.SelectAll()
 		End If

@@ -41,6 +41,31 @@ Public Class HouseholdTests
         Assert.Equal("hanako", FamilyAccount8.My.MyProject.Forms.frmMDIParent.gsUserName)
     End Sub
 
+    ''' <summary>
+    ''' In a household edition 仕訳日計表 opens the 売掛金 screen for an その他預金 (1051) voucher. Its
+    ''' quick-pick grid is blank there, and a click on it picks no account.
+    ''' </summary>
+    <Fact>
+    Public Sub 家庭版で仕訳日計表から開いた売掛金の画面は主な科目の表を押しても科目を選ばない()
+        利用者1で開く("account4.mdb")
+        FamilyAccount8.My.MySettings.Default("STR_VERSION") = "STANDARD"
+        Try
+            FamilyAccount8.mdl伝票モジュール.伝票登録(New Date(FamilyAccount8.mdl基本モジュール.設定年, 1, 10), "1051", "00", "1000", "00", 1000, "預け入れ")
+            Dim 主 As FamilyAccount8.frmMDIParent = 主画面()
+            主.仕訳日計表ToolStripMenuItem.PerformClick()
+            Dim f As FamilyAccount8.frm仕訳日計表 = FamilyAccount8.My.MyProject.Forms.frm仕訳日計表
+            f.ListBox1.SelectedIndex = 0
+            f.dgv1.Rows(0).Selected = True
+            f.ShowInputForm.PerformClick()
+            Dim 入力 As FamilyAccount8.frm売掛金未収金入力 = Assert.IsType(Of FamilyAccount8.frm売掛金未収金入力)(主.ActiveMdiChild)
+            入力.dgvOmonaKamoku.CurrentCell = 入力.dgvOmonaKamoku(0, 0)
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(入力.dgvOmonaKamoku, {New DataGridViewCellEventArgs(0, 0)})
+            Assert.Equal(-1, 入力.科目選択コンボ.SelectedIndex)
+        Finally
+            FamilyAccount8.My.MySettings.Default("STR_VERSION") = "KOZINZIGYOUNUSHI"
+        End Try
+    End Sub
+
     <Fact>
     Public Sub 家庭の経営分析は一年の収入と消費と財産から比率を出す()
         利用者1で開く("account4.mdb")

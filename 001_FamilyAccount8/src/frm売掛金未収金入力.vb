@@ -450,6 +450,9 @@ Public Class frm売掛金未収金入力
                                 "WHERE 表示順='1' OR (表示順>='2' AND LEFT(科目ID, 4) NOT IN(1003) AND  科目ID NOT IN('" & _
                                 _yokinKamokuID & "')) " & _
                                 " ORDER BY (科目ID < '400000'),(科目ID >= '500000' AND 科目ID <='509999'),(科目ID >= '400000' AND 科目ID <='409999'),(科目ID >= '510000' AND  科目ID <='519999'),(科目ID >= '410000' AND 科目ID <='419999'),科目ID,表示順", cn)
+        Else
+            ' The other editions leave the grid's cells blank, so a click names no account.
+            Exit Sub
         End If
         cmnd.Parameters.Add("@ユーザID", OleDbType.Integer)
 

@@ -194,6 +194,20 @@ Public Class AdminTests
         Assert.Equal(0L, 値("SELECT COUNT(*) FROM T_伝票"))
     End Sub
 
+    ''' <summary>行削除 with both cells of a row just added removes that row alone.</summary>
+    <Fact>
+    Public Sub 追加したばかりの補助科目の行は二つのセルを選んで削除できる()
+        起動()
+        Dim f = 補助科目画面("0", "4002")
+        Dim 行数 As Integer = f.dgv補助科目一覧.Rows.Count
+        f.btnRowsAdd.PerformClick()
+        f.dgv補助科目一覧.ClearSelection()
+        f.dgv補助科目一覧(0, 行数).Selected = True
+        f.dgv補助科目一覧(1, 行数).Selected = True
+        f.btnDel.PerformClick()
+        Assert.Equal(行数, f.dgv補助科目一覧.Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub 仮パスワードを選んだユーザーに設定する()
         起動()

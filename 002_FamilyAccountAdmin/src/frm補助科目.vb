@@ -54,6 +54,8 @@ Public Class frm補助科目
         Dim dtHojyo As DataTable
 
         For Each dgvc As DataGridViewCell In dgv補助科目一覧.SelectedCells
+            ' A cell of an added row that an earlier cell removed belongs to no grid any more.
+            If dgvc.DataGridView Is Nothing Then Continue For
             dtHojyo = dgv補助科目一覧.DataSource
             ' Only "通常" and "追加" rows change here; rows already marked "更新" or "削除" are left as
             ' they are.
@@ -203,6 +205,8 @@ Public Class frm補助科目
     Private Sub dgv科目一覧_SelectionChanged(sender As Object, e As EventArgs) Handles dgv科目一覧.SelectionChanged
         Try
             Dim dgvCell As DataGridViewCell = CType(sender, DataGridView).CurrentCell
+            ' Init補助科目 empties the list first, which changes the selection with no current cell.
+            If dgvCell Is Nothing Then Exit Sub
             Dim ocmd選択科目補助 As New OleDb.OleDbCommand("SELECT 補助科目ID, 補助科目名   " &
                                                       "FROM M_補助科目 " &
                                                       " WHERE 勘定科目ID = @勘定科目ID   " &

@@ -59,7 +59,7 @@ Public Class HouseholdTests
             f.ShowInputForm.PerformClick()
             Dim 入力 As FamilyAccount8.frm売掛金未収金入力 = Assert.IsType(Of FamilyAccount8.frm売掛金未収金入力)(主.ActiveMdiChild)
             入力.dgvOmonaKamoku.CurrentCell = 入力.dgvOmonaKamoku(0, 0)
-            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(入力.dgvOmonaKamoku, {New DataGridViewCellEventArgs(0, 0)})
+            セルを押す(入力.dgvOmonaKamoku, 0, 0)
             Assert.Equal(-1, 入力.科目選択コンボ.SelectedIndex)
         Finally
             FamilyAccount8.My.MySettings.Default("STR_VERSION") = "KOZINZIGYOUNUSHI"

@@ -5,11 +5,6 @@
 Public Class VoucherTests
     Inherits データベースの写し
 
-    ''' <summary>Raises the grid's CellClick as a click on the cell does (訂正 7, 複写 8, 削除 9).</summary>
-    Private Sub セルを押す(ByVal 表 As DataGridView, ByVal 列 As Integer, ByVal 行 As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(表, {New DataGridViewCellEventArgs(列, 行)})
-    End Sub
-
     Private Function 集計(ByVal 勘定科目ID As String, ByVal 補助科目ID As String) As Long
         Return 読む("SELECT 金額 FROM T_伝票集計 WHERE ユーザID=1 AND 月=3 AND 勘定科目ID=? AND 補助科目ID=?", 勘定科目ID, 補助科目ID).Rows(0)(0)
     End Function

@@ -73,6 +73,11 @@ Public MustInherit Class データベースの写し
         End Using
     End Sub
 
+    ''' <summary>Raises the grid's CellClick as a click on the cell does (on a voucher list: 訂正 7, 複写 8, 削除 9).</summary>
+    Protected Sub セルを押す(ByVal 表 As DataGridView, ByVal 列 As Integer, ByVal 行 As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(表, {New DataGridViewCellEventArgs(列, 行)})
+    End Sub
+
     ''' <summary>Reads through the user program's own connection, late bound (each program holds its own OleDb stand-in).</summary>
     Protected Function 読む(ByVal sql As String, ByVal ParamArray 値 As Object()) As DataTable
         Dim cn As Object = FamilyAccount8.mdl基本モジュール.cn
